@@ -1,0 +1,50 @@
+Imports System.Windows.Forms
+Imports MySqlConnector
+Imports FlexCell.Grid
+Public Class FrmDayEndEng
+    Dim BimConn As MySqlConnection
+    Dim BimCmnd As MySqlCommand
+    Dim BimRdr As MySqlDataReader
+    Private Sub FrmDayEnd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BimConn = New MySqlConnection
+        BimConn.ConnectionString = MuliFormEng.ConnStr
+        Try
+            BimConn.Open()
+            ' Both dates are copied as text from the shared grid, not re-read from the database.
+            TxtLastDE.Text = MuliFormEng.MainGrid.Cell(29, 2).Text
+            TxtDE.Text = MuliFormEng.MainGrid.Cell(30, 2).Text
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Needs BimConn already opened by the form's Load.
+    ''' </summary>
+    Sub EOD_Today()
+        ' Only a day still marked open (daystart = 1) becomes closed (2) and gets the closer's
+        ' name. A second confirm finds no such row, so this step changes nothing.
+        Dim MysqlQry As String = "UPDATE daystart Set daystart = 2, CloseBy = @CloseBy Where daystart = 1"
+        Dim Cmnd As MySqlCommand = New MySqlCommand(MysqlQry, BimConn)
+        Cmnd.Parameters.AddWithValue("@CloseBy", MuliFormEng.MainGrid.Cell(20, 2).Text)
+        Cmnd.ExecuteNonQuery()
+
+        ' There is no WHERE clause, so every voucher numbering row has DayOpen reset.
+        MysqlQry = "UPDATE voucherno Set DayOpen = 0"
+        Cmnd = New MySqlCommand(MysqlQry, BimConn)
+        Cmnd.ExecuteNonQuery()
+    End Sub
+    Private Sub ButtClosing_Click(sender As Object, e As EventArgs) Handles ButtClosing.Click
+        Dim msg As Integer = MsgBox("Are you sure to day close?" & vbNewLine _
+                                    & "Be sure all the transaction for today has been posted." & vbNewLine _
+                                    & "And Soldavo is not running in any of the client(s) computer.", _
+                                    MsgBoxStyle.YesNo)
+        If msg = vbYes Then
+            EOD_Today()
+            MsgBox("Day close has been completed." & vbNewLine & "Shutdown this software please.")
+        End If
+    End Sub
+
+    Private Sub ButtExit_Click(sender As Object, e As EventArgs) Handles ButtExit.Click
+        Me.Close()
+    End Sub
+End Class

@@ -1,0 +1,52 @@
+Partial Class FrmNewCustomer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TxtHouseNo As TextBox
+    Friend WithEvents Label12 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents MemPhoto As PictureBox
+    Friend WithEvents TxtEmail As TextBox
+    Friend WithEvents Label10 As Label
+    Friend WithEvents TxtMobile As TextBox
+    Friend WithEvents LblMobile As Label
+    Friend WithEvents TxtPhone As TextBox
+    Friend WithEvents Label8 As Label
+    Friend WithEvents TxtArea As TextBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents TxtWardNo As TextBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents ButtSearch As Button
+    Friend WithEvents ButtUpdate As Button
+    Friend WithEvents ButtDelete As Button
+    Friend WithEvents ButtAddNew As Button
+    Friend WithEvents ButtExit As Button
+    Friend WithEvents TxtCity As TextBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents TxtDistrict As TextBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents TxtProvince As TextBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents TxtFullName As TextBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents TxtMembIDNo As TextBox
+    Friend WithEvents LblFind As Label
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Label13 As Label
+    Friend WithEvents TxtCtzNo As TextBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents TxtCtzBy As TextBox
+    Friend WithEvents Label15 As Label
+    Friend WithEvents TxtMother As TextBox
+    Friend WithEvents Label16 As Label
+    Friend WithEvents TxtFather As TextBox
+    Friend WithEvents Label17 As Label
+    Friend WithEvents TxtSPName As TextBox
+    Friend WithEvents Label18 As Label
+    Friend WithEvents CmbMStat As ComboBox
+    Friend WithEvents Label19 As Label
+    Friend WithEvents CmbFamType As ComboBox
+    Friend WithEvents Label20 As Label
+    Friend WithEvents TxtNxtMem As TextBox
+    Friend WithEvents Label24 As Label
+    Friend WithEvents CmbSPInc As ComboBox
+End Class

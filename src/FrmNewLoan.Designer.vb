@@ -1,0 +1,56 @@
+Partial Class FrmNewLoan
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents ButtPrint As System.Windows.Forms.Button
+    Friend WithEvents ButtExport As System.Windows.Forms.Button
+    Friend WithEvents ButtExit As System.Windows.Forms.Button
+    Friend WithEvents ButtAddNew As System.Windows.Forms.Button
+    Friend WithEvents ButtUpdate As System.Windows.Forms.Button
+    Friend WithEvents ButtSearch As System.Windows.Forms.Button
+    Friend WithEvents LstDetail As System.Windows.Forms.ListBox
+    Friend WithEvents LstAccType As System.Windows.Forms.ListBox
+    Friend WithEvents MemPhoto As System.Windows.Forms.PictureBox
+    Friend WithEvents TxtIDNO As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents CmbAccType As System.Windows.Forms.ComboBox
+    Friend WithEvents TxtMembIDNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents LblFind As System.Windows.Forms.Label
+    Friend WithEvents LblInfoz As System.Windows.Forms.Label
+    Friend WithEvents TabLoan As System.Windows.Forms.TabControl
+    Friend WithEvents TabMore As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents CmbSMS As System.Windows.Forms.ComboBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TxtPassAmt As System.Windows.Forms.TextBox
+    Friend WithEvents TxtIntRate As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents TxtLonAim As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents TxtSetlDate As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents TxtInvstDate As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents TxtPasvDate As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents TxtAccDate As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents CmbAccStat As System.Windows.Forms.ComboBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents TxtDh2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtDh1 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtJamani1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents TxtJamani2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblJam1 As System.Windows.Forms.Label
+    Friend WithEvents lblJam2 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents CmbNomini As System.Windows.Forms.ComboBox
+End Class

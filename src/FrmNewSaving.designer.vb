@@ -1,0 +1,56 @@
+Partial Class FrmNewSaving
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents ButtPrint As System.Windows.Forms.Button
+    Friend WithEvents ButtExport As System.Windows.Forms.Button
+    Friend WithEvents ButtExit As System.Windows.Forms.Button
+    Friend WithEvents ButtAddNew As System.Windows.Forms.Button
+    Friend WithEvents ButtUpdate As System.Windows.Forms.Button
+    Friend WithEvents CmbAccType As System.Windows.Forms.ComboBox
+    Friend WithEvents TxtMembIDNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents TxtIntRate As System.Windows.Forms.TextBox
+    Friend WithEvents LblFinder As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents TabDeposit As System.Windows.Forms.TabControl
+    Friend WithEvents TabSaving As System.Windows.Forms.TabPage
+    Friend WithEvents TabMore As System.Windows.Forms.TabPage
+    Friend WithEvents LstAccType As System.Windows.Forms.ListBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents TxtIDNO As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents TxtGname As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents TxtGrel As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TxtNomName As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents TxtNomRel As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Txtminbal As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents TxtNomGrp As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents TxtNomMID As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents TxtNomID As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents CmbColl As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbAccStat As System.Windows.Forms.ComboBox
+    Friend WithEvents MemPhoto As System.Windows.Forms.PictureBox
+    Friend WithEvents MemSign As System.Windows.Forms.PictureBox
+    Friend WithEvents TxtCommit As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents BimGrid As FlexCell.Grid
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents CmbNomini As System.Windows.Forms.ComboBox
+    Friend WithEvents LstDetail As System.Windows.Forms.ListBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+End Class

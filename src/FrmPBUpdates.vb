@@ -1,0 +1,39 @@
+Imports MySqlConnector
+Public Class FrmPBUpdates
+    Dim BimConn As MySqlConnection
+    Dim BimCmnd As MySqlCommand
+    Dim BimRdr As MySqlDataReader
+    Public Kntr As Long
+    Private Sub BimGrid_Click(Sender As Object, e As EventArgs) Handles BimGrid.Click
+        With Frmpayback
+            ' Assumes LstCrd and CmbAccType list types in the same order; an unmatched type gives
+            ' -1, which clears the selection.
+            .CmbAccType.SelectedIndex = .LstCrd.FindStringExact(BimGrid.Cell(BimGrid.ActiveCell.Row, 4).Text)
+            .TxtIDNO.Text = BimGrid.Cell(BimGrid.ActiveCell.Row, 5).Text
+            .MdiParent = MuliFormNep
+            .Show()
+            Kntr += 1
+            ' Every click counts, even a repeat on the same row; with Rows = 5, the fifth click
+            ' enables the button.
+            If Kntr > (BimGrid.Rows - 1) Then
+                ButtPost.Enabled = True
+            End If
+        End With
+    End Sub
+
+    Private Sub ButtPost_Click(sender As Object, e As EventArgs) Handles ButtPost.Click
+        Try
+            MsgBox("अभिलेख हटाउने कार्य सम्पन्न भयो अव दैनिक खातावन्दी गर्न सक्नुहुनेछ ।")
+            FrmDayEnd.ButtClosing.Enabled = True
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub FrmPBUpdates_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    End Sub
+
+    Private Sub BimGrid_Load(sender As Object, e As EventArgs) Handles BimGrid.Load
+
+    End Sub
+End Class

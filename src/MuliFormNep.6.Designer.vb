@@ -1,0 +1,53 @@
+Partial Class MuliFormNep
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mcShrCertficate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcDayCountz As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BimTimer As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mcAboutEVRILIX As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcHelpNew As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcCoopTea As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcItemServiceReg As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcPurchaseBill As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcSalesBill As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcStockDetail As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcShopBills As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcMilkAcc As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcMilkColl As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcMilkSales As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcMilkProduction As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcMilkMarket As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcNewEleAcc As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcEleRead As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcEleReceive As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcEleReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConHlpMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuHlpCreator As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHelpClose As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GrpBrCode As System.Windows.Forms.GroupBox
+    Friend WithEvents lblBranz As System.Windows.Forms.Label
+    Friend WithEvents cmbBranch As System.Windows.Forms.ComboBox
+    Friend WithEvents mcLogOut As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcWithdrRpt As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mmcShrDivdnt As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mmcShrDivdnd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcTopTen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcBrnchConsi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SSMInrBrTrans As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CmdBankIntRate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSoftUpdate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mmcNewTrans As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mmcBrTrans As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mmcVchPrint As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SSMVchPrn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcAuditAdjustment As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcSMSReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LstLedgCode As System.Windows.Forms.ListBox
+    Friend WithEvents CmbAccType As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbStafz As System.Windows.Forms.ComboBox
+    Friend WithEvents LstStafz As System.Windows.Forms.ListBox
+    Friend WithEvents mcJamani As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcRecvIntPost As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcLoanSummary As System.Windows.Forms.ToolStripMenuItem
+End Class
