@@ -57,4 +57,25 @@ Partial Class MuliFormNep
     Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuLedger As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuPaybl As System.Windows.Forms.ToolStripMenuItem
+
+    Private Sub InitializeComponentPart3()
+        Me.LstEng.Location = New System.Drawing.Point(700, 560)
+        Me.LstEng.Name = "LstEng"
+        Me.LstEng.Size = New System.Drawing.Size(60, 20)
+        Me.LstEng.Visible = False
+        Me.LstNep.FormattingEnabled = True
+        Me.LstNep.Location = New System.Drawing.Point(760, 560)
+        Me.LstNep.Name = "LstNep"
+        Me.LstNep.Size = New System.Drawing.Size(60, 20)
+        Me.LstNep.Visible = False
+        Me.LstFont.FormattingEnabled = True
+        Me.LstFont.Location = New System.Drawing.Point(820, 560)
+        Me.LstFont.Name = "LstFont"
+        Me.LstFont.Size = New System.Drawing.Size(60, 20)
+        Me.LstFont.Visible = False
+        Me.PrivivikTimer = New System.Windows.Forms.Timer(Me.components)
+        Me.MainGrid.Rows = 51
+        Me.MainGrid.Cols = 13
+    End Sub
+
 End Class

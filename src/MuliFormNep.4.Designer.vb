@@ -52,4 +52,27 @@ Partial Class MuliFormNep
     Friend WithEvents mcNewTrans As ToolStripMenuItem
     Friend WithEvents mcWindows As ToolStripMenuItem
     Friend WithEvents mcNewMicroGrp As ToolStripMenuItem
+
+    Private Sub InitializeComponentPart4()
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1370, 742)
+        Me.Controls.Add(Me.GrpBrCode)
+        Me.Controls.Add(Me.GrpNameList)
+        Me.Controls.Add(Me.LstEng)
+        Me.Controls.Add(Me.LstNep)
+        Me.Controls.Add(Me.LstFont)
+        Me.Controls.Add(Me.RtfHelp)
+        Me.Controls.Add(Me.MainGrid)
+        Me.Controls.Add(Me.ToolStrip)
+        Me.Controls.Add(Me.StatusStrip)
+        Me.Controls.Add(Me.MenuStrip)
+        Me.ContextMenuStrip = Me.ConMenu
+        Me.IsMdiContainer = True
+        Me.MainMenuStrip = Me.MenuStrip
+        Me.Name = "MuliFormNep"
+        Me.Text = "Soldavo"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+    End Sub
+
 End Class

@@ -56,4 +56,22 @@ Partial Class MuliFormNep
     Friend WithEvents mcErrChecking As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuBankStmt As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents msSMSform As System.Windows.Forms.ToolStripMenuItem
+
+    Private Sub InitializeComponentPart5()
+        Me.MenuStrip.ResumeLayout(False)
+        Me.MenuStrip.PerformLayout()
+        Me.ToolStrip.ResumeLayout(False)
+        Me.ToolStrip.PerformLayout()
+        Me.StatusStrip.ResumeLayout(False)
+        Me.StatusStrip.PerformLayout()
+        Me.ConHlpMenu.ResumeLayout(False)
+        Me.GrpNameList.ResumeLayout(False)
+        Me.GrpNameList.PerformLayout()
+        Me.ConMenu.ResumeLayout(False)
+        Me.GrpBrCode.ResumeLayout(False)
+        Me.GrpBrCode.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
 End Class

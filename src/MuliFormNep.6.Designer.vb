@@ -5,7 +5,7 @@ Partial Class MuliFormNep
     Friend WithEvents mcDayCountz As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BimTimer As System.Windows.Forms.Timer
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents mcAboutEVRILIX As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mcAboutGSD As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mcHelpNew As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mcCoopTea As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mcItemServiceReg As System.Windows.Forms.ToolStripMenuItem

@@ -194,7 +194,7 @@ Partial Class MuliFormNep
         Me.msBanerz = New System.Windows.Forms.ToolStripMenuItem()
         Me.msSMSform = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.mcAboutEVRILIX = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mcAboutGSD = New System.Windows.Forms.ToolStripMenuItem()
         Me.mcHelpNew = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStrip = New System.Windows.Forms.ToolStrip()
         Me.TulMainGrid = New System.Windows.Forms.ToolStripButton()
