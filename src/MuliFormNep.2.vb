@@ -9,6 +9,18 @@ Partial Public Class MuliFormNep
         InitializeComponent()
     End Sub
 
+    ''' <summary>
+    ''' Takes the next voucher number from voucherno into lblLastVch and moves the counter on,
+    ''' in one statement so two users never get the same number.
+    ''' </summary>
+    Public Sub Get_New_Vch()
+        Using VchConn As New MySqlConnector.MySqlConnection(ConnStr)
+            VchConn.Open()
+            Dim VchCmd As New MySqlConnector.MySqlCommand("UPDATE voucherno SET voucherno = LAST_INSERT_ID(voucherno) + 1; SELECT LAST_INSERT_ID();", VchConn)
+            lblLastVch.Text = VchCmd.ExecuteScalar().ToString()
+        End Using
+    End Sub
+
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
