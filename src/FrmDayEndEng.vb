@@ -7,12 +7,12 @@ Public Class FrmDayEndEng
     Dim BimRdr As MySqlDataReader
     Private Sub FrmDayEnd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BimConn = New MySqlConnection
-        BimConn.ConnectionString = MuliFormEng.ConnStr
+        BimConn.ConnectionString = MuliFormNep.ConnStr
         Try
             BimConn.Open()
             ' Both dates are copied as text from the shared grid, not re-read from the database.
-            TxtLastDE.Text = MuliFormEng.MainGrid.Cell(29, 2).Text
-            TxtDE.Text = MuliFormEng.MainGrid.Cell(30, 2).Text
+            TxtLastDE.Text = MuliFormNep.MainGrid.Cell(29, 2).Text
+            TxtDE.Text = MuliFormNep.MainGrid.Cell(30, 2).Text
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -25,7 +25,7 @@ Public Class FrmDayEndEng
         ' name. A second confirm finds no such row, so this step changes nothing.
         Dim MysqlQry As String = "UPDATE daystart Set daystart = 2, CloseBy = @CloseBy Where daystart = 1"
         Dim Cmnd As MySqlCommand = New MySqlCommand(MysqlQry, BimConn)
-        Cmnd.Parameters.AddWithValue("@CloseBy", MuliFormEng.MainGrid.Cell(20, 2).Text)
+        Cmnd.Parameters.AddWithValue("@CloseBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
         Cmnd.ExecuteNonQuery()
 
         ' There is no WHERE clause, so every voucher numbering row has DayOpen reset.

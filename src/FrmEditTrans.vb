@@ -224,10 +224,10 @@ Public Class FrmEditTrans
 
     Private Sub TxtVoucher_DoubleClick(sender As Object, e As EventArgs) Handles TxtVoucher.DoubleClick
         If Val(TxtVoucher.Text) > 0 Then
-            FrmSQL.MdiParent = MuliFormNep
-            FrmSQL.Show()
-            FrmSQL.TxtSQL.Text = "SELECT * FROM mainledger Where voucherno = " & Val(TxtVoucher.Text) & ""
-            FrmSQL.Disply_Rec()
+            FrmSQLEng.MdiParent = MuliFormNep
+            FrmSQLEng.Show()
+            FrmSQLEng.TxtSQL.Text = "SELECT * FROM mainledger Where voucherno = " & Val(TxtVoucher.Text) & ""
+            FrmSQLEng.Disply_Rec()
         End If
     End Sub
 

@@ -116,37 +116,25 @@ Public Class FrmNepCal
             ' The opener sets LblCode to pick which date box receives the value. Any other code,
             ' including the default 0, writes nothing and the form still closes.
             If Val(LblCode.Text) = 1 Then
-                FrmDayBook.TxtDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 2 Then
-                FrmJournal.TxtDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 3 Then
-                FrmBalSheetNep.TxtStDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 4 Then
-                FrmBalSheetNep.TxtEnDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 5 Then
-                FrmTrialBal.TxtStDate.Text = TxtNepDate.Text
+                FrmTrialBalEng.TxtStDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 6 Then
-                FrmTrialBal.TxtEnDate.Text = TxtNepDate.Text
+                FrmTrialBalEng.TxtEnDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 7 Then
                 Frmdaystart.TxtDstart.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 8 Then
                 FrmEditTrans.TxtDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 9 Then
-                FrmFatbari.TxtStDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 10 Then
-                FrmFatbari.TxtEnDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 11 Then
-                FrmFourLedg.TxtStDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 12 Then
-                FrmFourLedg.TxtEnDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 13 Then
-                FrmMaturedDep.TxtStDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 14 Then
-                FrmMaturedDep.TxtEnDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 15 Then
-                FrmNameList.TxtStDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 16 Then
-                FrmNameList.TxtEnDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 16 Then
                 FrmNewCustomer.TxtDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 17 Then
@@ -166,35 +154,25 @@ Public Class FrmNepCal
             ElseIf Val(LblCode.Text) = 24 Then
                 FrmNewSaving.TxtPasDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 25 Then
-                FrmNewShare.TxtAccDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 26 Then
-                FrmNewShare.TxtPasDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 27 Then
                 FrmNewStaff.TxtAccDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 28 Then
-                FrmProfitLoss.TxtStDate.Text = TxtNepDate.Text
+                FrmProfitLossEng.TxtStDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 29 Then
-                FrmProfitLoss.TxtEnDate.Text = TxtNepDate.Text
+                FrmProfitLossEng.TxtEnDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 30 Then
-                FrmSingleLedg.TxtStDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 31 Then
-                FrmSingleLedg.TxtEnDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 32 Then
-                FrmStmtDep.TxtStDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 33 Then
-                FrmStmtDep.TxtEnDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 34 Then
             ElseIf Val(LblCode.Text) = 35 Then
             ElseIf Val(LblCode.Text) = 36 Then
-                FrmStmtShr.TxtStDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 37 Then
-                FrmStmtShr.TxtEnDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 38 Then
                 Frmpayback.TxtDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 39 Then
-                FrmIncExp.TxtStDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 40 Then
-                FrmIncExp.TxtEnDate.Text = TxtNepDate.Text
             End If
             Me.Close()
         Catch ex As Exception

@@ -9,7 +9,7 @@ Public Class FrmNewSavingEng
 
     Private Sub FrmNewSaving_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BimConn = New MySqlConnector.MySqlConnection
-        BimConn.ConnectionString = My.Forms.MuliFormEng.ConnStr
+        BimConn.ConnectionString = My.Forms.MuliFormNep.ConnStr
         Try
             BimConn.Open()
         Catch ex As Exception
@@ -19,8 +19,8 @@ Public Class FrmNewSavingEng
         Load_subledgers()
         Lod_Colectr()
 
-        ' The default open date is read from cell (30, 2) of MuliFormEng.MainGrid.
-        TxtAccDate.Text = My.Forms.MuliFormEng.MainGrid.Cell(30, 2).Text
+        ' The default open date is read from cell (30, 2) of MuliFormNep.MainGrid.
+        TxtAccDate.Text = My.Forms.MuliFormNep.MainGrid.Cell(30, 2).Text
 
         CmbSMS.SelectedIndex = 0
         CmbAccStat.SelectedIndex = 0
@@ -127,7 +127,7 @@ Public Class FrmNewSavingEng
             Com.Parameters.AddWithValue("@NomiRelation", TxtNomRel.Text)
             Com.Parameters.AddWithValue("@ReturnDate", TxtRetDate.Text)
             Com.Parameters.AddWithValue("@AccDate", TxtAccDate.Text)
-            Com.Parameters.AddWithValue("@EntryBy", My.Forms.MuliFormEng.MainGrid.Cell(20, 2).Text)
+            Com.Parameters.AddWithValue("@EntryBy", My.Forms.MuliFormNep.MainGrid.Cell(20, 2).Text)
             Com.ExecuteNonQuery()
             MessageBox.Show(MsgAddA)
         Catch ex As Exception
@@ -238,7 +238,7 @@ Public Class FrmNewSavingEng
     End Sub
 
     Private Sub ButtExport_Click(sender As Object, e As EventArgs) Handles ButtExport.Click
-        With My.Forms.MuliFormEng.SVDlg
+        With My.Forms.MuliFormNep.SVDlg
             .FileName = My.Forms.MuliFormNep.MainGrid.Cell(40, 2).Text
             If .ShowDialog() = DialogResult.OK AndAlso Not .FileName = "" Then
                 ' ".xls" is appended to the chosen name.
@@ -249,10 +249,10 @@ Public Class FrmNewSavingEng
     End Sub
 
     Private Sub TxtMembIDNo_DoubleClick(sender As Object, e As EventArgs) Handles TxtMembIDNo.DoubleClick
-        With My.Forms.MuliFormEng
+        With My.Forms.MuliFormNep
             .GrpNameList.Visible = True
             .TxtFrm.Text = Me.Name
-            .CmbNameList.Focus()
+            .CmbNameFind.Focus()
         End With
     End Sub
 

@@ -17,7 +17,7 @@ Public Class FrmOpnImportEng
     Private Sub FrmOpnImport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         BimConn = New MySqlConnection
-        BimConn.ConnectionString = MuliFormEng.ConnStr
+        BimConn.ConnectionString = MuliFormNep.ConnStr
 
         Try
             BimConn.Open()
@@ -60,7 +60,7 @@ Public Class FrmOpnImportEng
                         cmd.Parameters.AddWithValue("@MemMobile", .Cell(i, 15).Text)
                         cmd.Parameters.AddWithValue("@MemEmail", .Cell(i, 16).Text)
                         cmd.Parameters.AddWithValue("@TheDate", .Cell(i, 17).Text)
-                        cmd.Parameters.AddWithValue("@EntryBy", MuliFormEng.MainGrid.Cell(20, 2).Text)
+                        cmd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
                         cmd.ExecuteNonQuery()
                     End If
                 End With
@@ -86,7 +86,7 @@ Public Class FrmOpnImportEng
                                              "CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, DebNote, CrdNote, BillNo, " &
                                              "CollCode, IsOpening, BrCode, EntryBy) " &
                                              "VALUES (" & Val(.Cell(i, 1).Text) & ", " & Val(.Cell(i, 2).Text) & ", " & Val(.Cell(i, 3).Text) & ", " &
-                                             "@TheDate, " & Val(MuliFormEng.MainGrid.Cell(31, 2).Text) &
+                                             "@TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) &
                                              ", " & i - 3 & ", " & Val(.Cell(i, 4).Text) & ", " &
                                              Val(.Cell(i, 5).Text) & ", @Particular, " & Val(.Cell(i, 7).Text) & ", " & Val(.Cell(i, 8).Text) & ", " &
                                              "@DebNote, @CrdNote, " & Val(.Cell(i, 11).Text) & ", " &
@@ -95,11 +95,11 @@ Public Class FrmOpnImportEng
                     Dim cmd As MySqlCommand = New MySqlCommand(TheQuery, BimConn)
                     ' The date, the TheDateSN value and EntryBy come from fixed MainGrid cells
                     ' (30, 31 and 20), not from the template.
-                    cmd.Parameters.AddWithValue("@TheDate", MuliFormEng.MainGrid.Cell(30, 2).Text)
+                    cmd.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(30, 2).Text)
                     cmd.Parameters.AddWithValue("@Particular", .Cell(i, 6).Text)
                     cmd.Parameters.AddWithValue("@DebNote", .Cell(i, 9).Text)
                     cmd.Parameters.AddWithValue("@CrdNote", .Cell(i, 10).Text)
-                    cmd.Parameters.AddWithValue("@EntryBy", MuliFormEng.MainGrid.Cell(20, 2).Text)
+                    cmd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
                     cmd.ExecuteNonQuery()
 
                 End With
@@ -188,7 +188,7 @@ Public Class FrmOpnImportEng
     End Sub
 
     Private Sub ButtExport_Click(sender As Object, e As EventArgs) Handles ButtExport.Click
-        With MuliFormEng.SVDlg
+        With MuliFormNep.SVDlg
             .FileName = MuliFormNep.MainGrid.Cell(40, 2).Text
             .ShowDialog()
             If .FileName = "" Then Exit Sub

@@ -24,7 +24,7 @@ Public Class FrmPBUpdates
     Private Sub ButtPost_Click(sender As Object, e As EventArgs) Handles ButtPost.Click
         Try
             MsgBox("अभिलेख हटाउने कार्य सम्पन्न भयो अव दैनिक खातावन्दी गर्न सक्नुहुनेछ ।")
-            FrmDayEnd.ButtClosing.Enabled = True
+            FrmDayEndEng.ButtClosing.Enabled = True
         Catch ex As Exception
 
         End Try

@@ -13,15 +13,15 @@ Public Class FrmProfitLossEng
 
         BimConn = New MySqlConnection
 
-        BimConn.ConnectionString = MuliFormEng.ConnStr
+        BimConn.ConnectionString = MuliFormNep.ConnStr
 
         Try
             ' The connection stays open for the life of the form and serves every query; any load
             ' failure only shows its message.
             BimConn.Open()
 
-            TxtStDate.Text = MuliFormEng.MainGrid.Cell(32, 2).Text
-            TxtEnDate.Text = MuliFormEng.MainGrid.Cell(30, 2).Text
+            TxtStDate.Text = MuliFormNep.MainGrid.Cell(32, 2).Text
+            TxtEnDate.Text = MuliFormNep.MainGrid.Cell(30, 2).Text
 
             Call Report_Design()
             CmbFilter.SelectedIndex = 0
@@ -40,12 +40,12 @@ Public Class FrmProfitLossEng
             .OpenFile(Application.StartupPath & "\ReportEn\ProfitLoss.flx")
             ' The template name stored here becomes the default export file name.
             MuliFormNep.MainGrid.Cell(40, 2).Text = Path.GetFileNameWithoutExtension(.Filename)
-            .Cell(2, 3).Text = MuliFormEng.MainGrid.Cell(3, 2).Text
-            .Cell(3, 3).Text = MuliFormEng.MainGrid.Cell(4, 2).Text
+            .Cell(2, 3).Text = MuliFormNep.MainGrid.Cell(3, 2).Text
+            .Cell(3, 3).Text = MuliFormNep.MainGrid.Cell(4, 2).Text
             ' The period heading is the start date, a separator text from the main grid, and the
             ' end date.
-            .Cell(5, 1).Text = TxtStDate.Text + MuliFormEng.MainGrid.Cell(12, 8).Text + TxtEnDate.Text
-            .Cell(1, 1).Text = MuliFormEng.MainGrid.Cell(50, 3).Text
+            .Cell(5, 1).Text = TxtStDate.Text + MuliFormNep.MainGrid.Cell(12, 8).Text + TxtEnDate.Text
+            .Cell(1, 1).Text = MuliFormNep.MainGrid.Cell(50, 3).Text
 
         End With
     End Sub
@@ -182,7 +182,7 @@ Public Class FrmProfitLossEng
             If Val(.Cell(108, 10).Text) >= Val(.Cell(108, 4).Text) Then
                 .Cell(109, 4).Text = Val(.Cell(108, 10).Text) - Val(.Cell(108, 4).Text)
                 .Cell(109, 7).Text = ""
-                .Cell(110, 4).Text = (Val(.Cell(109, 4).Text) / 100) * Val(MuliFormEng.MainGrid.Cell(8, 6).Text)
+                .Cell(110, 4).Text = (Val(.Cell(109, 4).Text) / 100) * Val(MuliFormNep.MainGrid.Cell(8, 6).Text)
                 .Cell(111, 4).Text = Val(.Cell(109, 4).Text) - Val(.Cell(110, 4).Text)
             Else
                 ' On a loss the difference goes on the income side, so row 111 there equals the
@@ -219,9 +219,9 @@ Public Class FrmProfitLossEng
                     BimAverage = Bimtotal / Bimnumbers
                 Next
             Next
-            MuliFormEng.LblJodJamma.Text = MuliFormEng.MainGrid.Cell(4, 8).Text & Round(Bimtotal, 2) & ", " & _
-                MuliFormEng.MainGrid.Cell(5, 8).Text & Round(BimAverage, 2) & ", " & _
-                MuliFormEng.MainGrid.Cell(6, 8).Text & Bimnumbers
+            MuliFormNep.LblJodJamma.Text = MuliFormNep.MainGrid.Cell(4, 8).Text & Round(Bimtotal, 2) & ", " & _
+                MuliFormNep.MainGrid.Cell(5, 8).Text & Round(BimAverage, 2) & ", " & _
+                MuliFormNep.MainGrid.Cell(6, 8).Text & Bimnumbers
         End With
     End Sub
 
@@ -236,7 +236,7 @@ Public Class FrmProfitLossEng
     End Sub
 
     Private Sub ButtExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtExport.Click
-        With MuliFormEng.SVDlg
+        With MuliFormNep.SVDlg
             .FileName = MuliFormNep.MainGrid.Cell(40, 2).Text
             If .ShowDialog() <> DialogResult.OK Then Exit Sub
 

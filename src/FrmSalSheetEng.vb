@@ -12,7 +12,7 @@ Public Class FrmSalSheetEng
 
     Private Sub FrmSalSheet_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         PrivivikConn = New MySqlConnection
-        PrivivikConn.ConnectionString = MuliFormEng.ConnStr
+        PrivivikConn.ConnectionString = MuliFormNep.ConnStr
         Try
             PrivivikConn.Open()
 
@@ -20,7 +20,7 @@ Public Class FrmSalSheetEng
             ' Characters 5 and 6 of the date text in cell (24,2) give the month, turned into a
             ' zero-based index: "03" selects index 2, "Asar". Math.Abs makes "00" select index 1
             ' instead of -1. Text that is not a number throws and is shown by the Catch below.
-            CmbMonth.SelectedIndex = Math.Abs(Mid(MuliFormEng.MainGrid.Cell(24, 2).Text, 5, 2) - 1)
+            CmbMonth.SelectedIndex = Math.Abs(Mid(MuliFormNep.MainGrid.Cell(24, 2).Text, 5, 2) - 1)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -41,8 +41,8 @@ Public Class FrmSalSheetEng
             ' file name.
             MuliFormNep.MainGrid.Cell(40, 2).Text = System.IO.Path.GetFileNameWithoutExtension(PrivivikGrid.Filename)
 
-            .Cell(2, 3).Text = MuliFormEng.MainGrid.Cell(3, 2).Text
-            .Cell(3, 3).Text = MuliFormEng.MainGrid.Cell(4, 2).Text
+            .Cell(2, 3).Text = MuliFormNep.MainGrid.Cell(3, 2).Text
+            .Cell(3, 3).Text = MuliFormNep.MainGrid.Cell(4, 2).Text
             ' Post_Tranjeksan uses this heading as the Particular of the basic-pay entry, so that
             ' entry carries the month as of the last Show.
             .Cell(4, 3).Text = MsgSal & CmbMonth.Text
@@ -54,7 +54,7 @@ Public Class FrmSalSheetEng
     End Sub
 
     Private Sub ButtExport_Click(sender As Object, e As EventArgs) Handles ButtExport.Click
-        Dim PrivivikSV = MuliFormEng.SVDlg
+        Dim PrivivikSV = MuliFormNep.SVDlg
         PrivivikSV.FileName = MuliFormNep.MainGrid.Cell(40, 2).Text
         If PrivivikSV.ShowDialog() = DialogResult.OK AndAlso PrivivikSV.FileName <> "" Then
             ' ".xls" is always appended to whatever name the dialog returns.
@@ -94,7 +94,7 @@ Public Class FrmSalSheetEng
 
                 ' Column 10 = basic × rate (4,6)% + allowance × rate (5,6)% + PFAdd × rate (6,6)%.
                 ' For example, 20000 at 1% plus 2000 at 10% gives 400.
-                .Cell(PrivivikCnt, 10).Text = Val(.Cell(PrivivikCnt, 6).Text) / 100 * Val(MuliFormEng.MainGrid.Cell(4, 6).Text) + Val(.Cell(PrivivikCnt, 7).Text) / 100 * Val(MuliFormEng.MainGrid.Cell(5, 6).Text) + Val(.Cell(PrivivikCnt, 8).Text) / 100 * Val(MuliFormEng.MainGrid.Cell(6, 6).Text)
+                .Cell(PrivivikCnt, 10).Text = Val(.Cell(PrivivikCnt, 6).Text) / 100 * Val(MuliFormNep.MainGrid.Cell(4, 6).Text) + Val(.Cell(PrivivikCnt, 7).Text) / 100 * Val(MuliFormNep.MainGrid.Cell(5, 6).Text) + Val(.Cell(PrivivikCnt, 8).Text) / 100 * Val(MuliFormNep.MainGrid.Cell(6, 6).Text)
 
                 ' Net = basic + allowance − (PFCut + column 10). PFAdd (column 8) is left out. For
                 ' example, 20000 + 5000 − (2000 + 400) = 22600.
@@ -133,7 +133,7 @@ Public Class FrmSalSheetEng
             Next
         End With
 
-        MuliFormEng.LblJodJamma.Text = MuliFormEng.MainGrid.Cell(4, 8).Text & Math.Round(PrivivikSum, 2) & ", " & MuliFormEng.MainGrid.Cell(5, 8).Text & Math.Round(PrivivikAvg, 2) & ", " & MuliFormEng.MainGrid.Cell(6, 8).Text & PrivivikCnt
+        MuliFormNep.LblJodJamma.Text = MuliFormNep.MainGrid.Cell(4, 8).Text & Math.Round(PrivivikSum, 2) & ", " & MuliFormNep.MainGrid.Cell(5, 8).Text & Math.Round(PrivivikAvg, 2) & ", " & MuliFormNep.MainGrid.Cell(6, 8).Text & PrivivikCnt
     End Sub
 
     Private Sub ButtPost_Click(sender As Object, e As EventArgs) Handles ButtPost.Click
@@ -144,7 +144,7 @@ Public Class FrmSalSheetEng
     Sub Post_Tranjeksan()
         ' This call must run first, because every entry below takes its voucher number from
         ' lblLastVch, so the whole month posts under one voucher.
-        MuliFormEng.Get_New_Vch()
+        MuliFormNep.Get_New_Vch()
         Dim PrivivikCnt As Long = 7
         Dim PrivivikCmnd As MySqlCommand, PrivivikQuery As String
         Do
@@ -155,58 +155,58 @@ Public Class FrmSalSheetEng
                 If Val(.Cell(PrivivikCnt, 6).Text) > 0 Then
                     ' Columns 6, 7 and 8 use their own debit ledgers and credit the ledger in cell
                     ' (28,4).
-                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormEng.MainGrid.Cell(24, 2).Text) & ", " & Val(MuliFormEng.lblLastVch.Text) & ", " & Val(MuliFormEng.MainGrid.Cell(17, 6).Text) & ", " & Val(MuliFormEng.MainGrid.Cell(28, 4).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 6).Text) & ", " & Val(.Cell(PrivivikCnt, 6).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
+                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(24, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(17, 6).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 6).Text) & ", " & Val(.Cell(PrivivikCnt, 6).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
                     PrivivikCmnd = New MySqlCommand(PrivivikQuery, PrivivikConn)
-                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormEng.MainGrid.Cell(23, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(23, 2).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@Particular", .Cell(4, 3).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@DebNote", .Cell(PrivivikCnt, 3).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@CrdNote", .Cell(6, 6).Text & ", " & CmbMonth.Text)
-                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormEng.MainGrid.Cell(19, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(19, 2).Text)
                     PrivivikCmnd.ExecuteNonQuery()
                 End If
                 If Val(.Cell(PrivivikCnt, 7).Text) > 0 Then
-                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormEng.MainGrid.Cell(24, 2).Text) & ", " & Val(MuliFormEng.lblLastVch.Text) & ", " & Val(MuliFormEng.MainGrid.Cell(5, 4).Text) & ", " & Val(MuliFormEng.MainGrid.Cell(28, 4).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 7).Text) & ", " & Val(.Cell(PrivivikCnt, 7).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
+                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(24, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(5, 4).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 7).Text) & ", " & Val(.Cell(PrivivikCnt, 7).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
                     PrivivikCmnd = New MySqlCommand(PrivivikQuery, PrivivikConn)
-                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormEng.MainGrid.Cell(23, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(23, 2).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@Particular", .Cell(6, 7).Text & " [" & CmbMonth.Text & "]")
                     PrivivikCmnd.Parameters.AddWithValue("@DebNote", .Cell(PrivivikCnt, 3).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@CrdNote", .Cell(6, 7).Text & ", " & CmbMonth.Text)
-                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormEng.MainGrid.Cell(19, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(19, 2).Text)
                     PrivivikCmnd.ExecuteNonQuery()
                 End If
                 If Val(.Cell(PrivivikCnt, 8).Text) > 0 Then
-                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormEng.MainGrid.Cell(24, 2).Text) & ", " & Val(MuliFormEng.lblLastVch.Text) & ", " & Val(MuliFormEng.MainGrid.Cell(6, 4).Text) & ", " & Val(MuliFormEng.MainGrid.Cell(28, 4).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 8).Text) & ", " & Val(.Cell(PrivivikCnt, 8).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
+                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(24, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(6, 4).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 8).Text) & ", " & Val(.Cell(PrivivikCnt, 8).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
                     PrivivikCmnd = New MySqlCommand(PrivivikQuery, PrivivikConn)
-                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormEng.MainGrid.Cell(23, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(23, 2).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@Particular", .Cell(6, 8).Text & " [" & CmbMonth.Text & "]")
                     PrivivikCmnd.Parameters.AddWithValue("@DebNote", .Cell(PrivivikCnt, 3).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@CrdNote", .Cell(6, 8).Text & ", " & CmbMonth.Text)
-                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormEng.MainGrid.Cell(19, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(19, 2).Text)
                     PrivivikCmnd.ExecuteNonQuery()
                 End If
                 ' PFAdd and PFCut go out as one entry for their sum, for example 2000 + 2000 =
                 ' 4000. That entry debits the ledger in cell (28,4) and credits the one in cell
                 ' (7,4).
                 If Val(.Cell(PrivivikCnt, 8).Text) + Val(.Cell(PrivivikCnt, 9).Text) > 0 Then
-                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormEng.MainGrid.Cell(24, 2).Text) & ", " & Val(MuliFormEng.lblLastVch.Text) & ", " & Val(MuliFormEng.MainGrid.Cell(28, 4).Text) & ", " & Val(MuliFormEng.MainGrid.Cell(7, 4).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 8).Text) + Val(.Cell(PrivivikCnt, 9).Text) & ", " & Val(.Cell(PrivivikCnt, 8).Text) + Val(.Cell(PrivivikCnt, 9).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
+                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(24, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(7, 4).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 8).Text) + Val(.Cell(PrivivikCnt, 9).Text) & ", " & Val(.Cell(PrivivikCnt, 8).Text) + Val(.Cell(PrivivikCnt, 9).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
                     PrivivikCmnd = New MySqlCommand(PrivivikQuery, PrivivikConn)
-                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormEng.MainGrid.Cell(23, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(23, 2).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@Particular", .Cell(6, 9).Text & " [" & CmbMonth.Text & "]")
                     PrivivikCmnd.Parameters.AddWithValue("@DebNote", .Cell(PrivivikCnt, 3).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@CrdNote", .Cell(6, 9).Text & ", " & CmbMonth.Text)
-                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormEng.MainGrid.Cell(19, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(19, 2).Text)
                     PrivivikCmnd.ExecuteNonQuery()
                 End If
                 ' The column 10 amount also debits the ledger in cell (28,4), crediting the one in
                 ' cell (3,6).
                 If Val(.Cell(PrivivikCnt, 10).Text) > 0 Then
-                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormEng.MainGrid.Cell(24, 2).Text) & ", " & Val(MuliFormEng.lblLastVch.Text) & ", " & Val(MuliFormEng.MainGrid.Cell(28, 4).Text) & ", " & Val(MuliFormEng.MainGrid.Cell(3, 6).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 10).Text) & ", " & Val(.Cell(PrivivikCnt, 10).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
+                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(24, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(3, 6).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 10).Text) & ", " & Val(.Cell(PrivivikCnt, 10).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
                     PrivivikCmnd = New MySqlCommand(PrivivikQuery, PrivivikConn)
-                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormEng.MainGrid.Cell(23, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(23, 2).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@Particular", .Cell(6, 10).Text & " [" & CmbMonth.Text & "]")
                     PrivivikCmnd.Parameters.AddWithValue("@DebNote", .Cell(PrivivikCnt, 3).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@CrdNote", .Cell(6, 10).Text & ", " & CmbMonth.Text)
-                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormEng.MainGrid.Cell(19, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(19, 2).Text)
                     PrivivikCmnd.ExecuteNonQuery()
                 End If
             End With

@@ -10,13 +10,13 @@ Public Class FrmTrialBalEng
     ''' </summary>
     Private Sub FrmTrialBal_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BimConn = New MySqlConnection With {
-            .ConnectionString = MuliFormEng.ConnStr
+            .ConnectionString = MuliFormNep.ConnStr
         }
         Try
             BimConn.Open()
             ' The default range is copied from the main grid and must fit the 0000.00.00 mask.
-            TxtStDate.Text = MuliFormEng.MainGrid.Cell(32, 2).Text
-            TxtEnDate.Text = MuliFormEng.MainGrid.Cell(30, 2).Text
+            TxtStDate.Text = MuliFormNep.MainGrid.Cell(32, 2).Text
+            TxtEnDate.Text = MuliFormNep.MainGrid.Cell(30, 2).Text
             Report_Design()
             CmbFilter.SelectedIndex = 0
         Catch ex As Exception
@@ -41,10 +41,10 @@ Public Class FrmTrialBalEng
     Private Sub Report_Design()
         With BimGrid
             .OpenFile(Application.StartupPath & "\ReportEn\TrialBalance.flx")
-            .Cell(2, 3).Text = MuliFormEng.MainGrid.Cell(3, 2).Text
-            .Cell(3, 3).Text = MuliFormEng.MainGrid.Cell(4, 2).Text
-            .Cell(5, 1).Text = TxtStDate.Text & MuliFormEng.MainGrid.Cell(12, 8).Text & TxtEnDate.Text
-            .Cell(1, 1).Text = MuliFormEng.MainGrid.Cell(50, 3).Text
+            .Cell(2, 3).Text = MuliFormNep.MainGrid.Cell(3, 2).Text
+            .Cell(3, 3).Text = MuliFormNep.MainGrid.Cell(4, 2).Text
+            .Cell(5, 1).Text = TxtStDate.Text & MuliFormNep.MainGrid.Cell(12, 8).Text & TxtEnDate.Text
+            .Cell(1, 1).Text = MuliFormNep.MainGrid.Cell(50, 3).Text
         End With
     End Sub
     Private Sub ButtExit_Click(sender As Object, e As EventArgs) Handles ButtExit.Click
@@ -52,7 +52,7 @@ Public Class FrmTrialBalEng
     End Sub
 
     Private Sub ButtExport_Click(sender As Object, e As EventArgs) Handles ButtExport.Click
-        With MuliFormEng.SVDlg
+        With MuliFormNep.SVDlg
             .FileName = MuliFormNep.MainGrid.Cell(40, 2).Text
             Dim Res As DialogResult = .ShowDialog()
             If Res = DialogResult.OK AndAlso .FileName <> "" Then
@@ -187,7 +187,7 @@ Public Class FrmTrialBalEng
                 Next
             Next
         End With
-        MuliFormEng.LblJodJamma.Text = MuliFormEng.MainGrid.Cell(4, 8).Text & Math.Round(Tot, 2) & ", " & MuliFormEng.MainGrid.Cell(5, 8).Text & Math.Round(Amt, 2) & ", " & MuliFormEng.MainGrid.Cell(6, 8).Text & Cnt
+        MuliFormNep.LblJodJamma.Text = MuliFormNep.MainGrid.Cell(4, 8).Text & Math.Round(Tot, 2) & ", " & MuliFormNep.MainGrid.Cell(5, 8).Text & Math.Round(Amt, 2) & ", " & MuliFormNep.MainGrid.Cell(6, 8).Text & Cnt
     End Sub
 
     ''' <summary>
@@ -197,9 +197,9 @@ Public Class FrmTrialBalEng
     Sub Sho_Daily_Trial()
         With BimGrid
             .OpenFile(Application.StartupPath & "\ReportEn\DailyTrial.flx")
-            .Cell(2, 3).Text = MuliFormEng.MainGrid.Cell(3, 2).Text
-            .Cell(3, 3).Text = MuliFormEng.MainGrid.Cell(4, 2).Text
-            .Cell(1, 1).Text = MuliFormEng.MainGrid.Cell(50, 3).Text
+            .Cell(2, 3).Text = MuliFormNep.MainGrid.Cell(3, 2).Text
+            .Cell(3, 3).Text = MuliFormNep.MainGrid.Cell(4, 2).Text
+            .Cell(1, 1).Text = MuliFormNep.MainGrid.Cell(50, 3).Text
 
             Dim Rc As Long = 9
             Dim Cmd As New MySqlCommand("SELECT TheDate, Min(voucherno) As MinVch, Max(voucherno) As MaxVch, Count(*), Sum(DebAmtRs) As DrAmt, Sum(CrdAmtRs) As CrAmt FROM mainledger Group By TheDate, TheDateSN Order By TheDateSN", BimConn)
@@ -242,8 +242,8 @@ Public Class FrmTrialBalEng
     Sub Pratishat()
         With BimGrid
             .OpenFile(Application.StartupPath & "\ReportEn\TrialBalPct.flx")
-            .Cell(2, 4).Text = MuliFormEng.MainGrid.Cell(3, 2).Text
-            .Cell(3, 4).Text = MuliFormEng.MainGrid.Cell(4, 2).Text
+            .Cell(2, 4).Text = MuliFormNep.MainGrid.Cell(3, 2).Text
+            .Cell(3, 4).Text = MuliFormNep.MainGrid.Cell(4, 2).Text
             .Cell(5, 4).Text = TxtStDate.Text & " - " & TxtEnDate.Text
             Dim I As Long = 10
             Dim J As Long = 10
@@ -354,8 +354,8 @@ Public Class FrmTrialBalEng
     Sub Spul_DrCr()
         With BimGrid
             .OpenFile(Application.StartupPath & "\ReportEn\TrialBalPct.flx")
-            .Cell(1, 3).Text = MuliFormEng.MainGrid.Cell(3, 2).Text
-            .Cell(2, 3).Text = MuliFormEng.MainGrid.Cell(4, 2).Text
+            .Cell(1, 3).Text = MuliFormNep.MainGrid.Cell(3, 2).Text
+            .Cell(2, 3).Text = MuliFormNep.MainGrid.Cell(4, 2).Text
             Dim Cmd As New MySqlCommand("SELECT subledgers.GrpCode, Sum(mainledger.DebAmtRs) AS DrAmt FROM mainledger INNER JOIN subledgers ON mainledger.DebLedgCode = subledgers.TitleNo WHERE (mainledger.TheDateSN > 0 And mainledger.TheDateSN <80000) GROUP BY subledgers.GrpCode ORDER BY subledgers.GrpCode", BimConn)
             Dim Rdr As MySqlDataReader = Cmd.ExecuteReader
             While Rdr.Read
@@ -453,9 +453,9 @@ Public Class FrmTrialBalEng
     Public Sub Sho_Details_Hisab()
         With BimGrid
             .OpenFile(Application.StartupPath & "\ReportEn\TrialFull.flx")
-            .Cell(2, 3).Text = MuliFormEng.MainGrid.Cell(3, 2).Text
-            .Cell(3, 3).Text = MuliFormEng.MainGrid.Cell(4, 2).Text
-            .Cell(5, 3).Text = TxtStDate.Text & MuliFormEng.MainGrid.Cell(12, 8).Text & TxtEnDate.Text
+            .Cell(2, 3).Text = MuliFormNep.MainGrid.Cell(3, 2).Text
+            .Cell(3, 3).Text = MuliFormNep.MainGrid.Cell(4, 2).Text
+            .Cell(5, 3).Text = TxtStDate.Text & MuliFormNep.MainGrid.Cell(12, 8).Text & TxtEnDate.Text
             Dim Rc As Long = 11
             ' Every waslat row of an account carries the same LastFyBal, so Avg returns it once
             ' where Sum would multiply it by the number of inserted rows.

@@ -14,8 +14,8 @@ Public Class FrmsubledgerEng
     Private Sub Report_Design()
 
         BimGrid.OpenFile(Application.StartupPath & "\ReportEn\subledger.flx")
-        BimGrid.Cell(2, 3).Text = MuliFormEng.MainGrid.Cell(3, 2).Text
-        BimGrid.Cell(3, 3).Text = MuliFormEng.MainGrid.Cell(4, 2).Text
+        BimGrid.Cell(2, 3).Text = MuliFormNep.MainGrid.Cell(3, 2).Text
+        BimGrid.Cell(3, 3).Text = MuliFormNep.MainGrid.Cell(4, 2).Text
     End Sub
 
     Private Sub ButtExit_Click(sender As Object, e As EventArgs) Handles ButtExit.Click
@@ -24,7 +24,7 @@ Public Class FrmsubledgerEng
 
     Private Sub ButtExport_Click(sender As Object, e As EventArgs) Handles ButtExport.Click
 
-        Dim DlgSave As SaveFileDialog = MuliFormEng.SVDlg
+        Dim DlgSave As SaveFileDialog = MuliFormNep.SVDlg
 
         DlgSave.FileName = MuliFormNep.MainGrid.Cell(40, 2).Text
 
@@ -42,7 +42,7 @@ Public Class FrmsubledgerEng
 
     Private Sub Frmsubledger_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BimConn = New MySqlConnection()
-        BimConn.ConnectionString = MuliFormEng.ConnStr
+        BimConn.ConnectionString = MuliFormNep.ConnStr
 
         Try
             BimConn.Open()

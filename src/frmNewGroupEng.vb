@@ -6,7 +6,7 @@ Public Class FrmNewGroupEng
 
     Private Sub FrmNewGroup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BimConn = New MySqlConnection
-        BimConn.ConnectionString = MuliFormEng.ConnStr
+        BimConn.ConnectionString = MuliFormNep.ConnStr
         Try
             BimConn.Open()
         Catch ex As Exception
@@ -27,8 +27,8 @@ Public Class FrmNewGroupEng
             ' Loading the template replaces the whole grid, so each load starts from the bare
             ' layout.
             .OpenFile(Application.StartupPath & "\ReportEn\GroupList.flx")
-            .Cell(1, 3).Text = MuliFormEng.MainGrid.Cell(3, 2).Text
-            .Cell(2, 3).Text = MuliFormEng.MainGrid.Cell(4, 2).Text
+            .Cell(1, 3).Text = MuliFormNep.MainGrid.Cell(3, 2).Text
+            .Cell(2, 3).Text = MuliFormNep.MainGrid.Cell(4, 2).Text
             While MyReader.Read
                 .Cell(R, 1).Text = (R - 4)
                 .Cell(R, 2).Text = MyReader.Item(0)
@@ -86,7 +86,7 @@ Public Class FrmNewGroupEng
     End Sub
 
     Private Sub ButtExport_Click(sender As Object, e As EventArgs) Handles ButtExport.Click
-        With MuliFormEng.SVDlg
+        With MuliFormNep.SVDlg
             .FileName = MuliFormNep.MainGrid.Cell(40, 2).Text
             .ShowDialog()
             If .FileName <> "" Then
