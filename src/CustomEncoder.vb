@@ -37,11 +37,11 @@ Public Class CustomEncoder
 
             Dim newCharCode As Integer
             If charCode >= 97 AndAlso charCode <= 122 Then ' Lowercase a-z
-                newCharCode = (charCode - 97 + keyCode + 62) Mod 62
+                newCharCode = (charCode - 97 - keyCode Mod 62 + 62) Mod 62
             ElseIf charCode >= 65 AndAlso charCode <= 90 Then ' Uppercase A-Z
-                newCharCode = (charCode - 65 + 26 + keyCode + 62) Mod 62
+                newCharCode = (charCode - 65 + 26 - keyCode Mod 62 + 62) Mod 62
             ElseIf charCode >= 48 AndAlso charCode <= 57 Then ' Numeric 0-9
-                newCharCode = (charCode - 48 + 52 + keyCode + 62) Mod 62
+                newCharCode = (charCode - 48 + 52 - keyCode Mod 62 + 62) Mod 62
             Else
                 ' Only a-z, A-Z and 0-9 are accepted; anything else stops decoding.
                 Throw New ArgumentException("Invalid character in encoded data")

@@ -1,0 +1,66 @@
+Imports System.IO
+Imports System.Reflection
+Imports MySqlConnector
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the program as a user does: the test database back to its schema and first rows, admin signed in
+''' through the main window; message boxes are answered and their texts kept in Messages.
+''' </summary>
+Friend Module TestApp
+    Friend Messages As New List(Of String)
+    Friend Answer As MsgBoxResult = MsgBoxResult.Yes
+    Private WithEvents Closer As Timer
+
+    Friend ReadOnly Property Forms As Soldavo.My.MyProject.MyForms
+        Get
+            Return Soldavo.My.MyProject.Forms
+        End Get
+    End Property
+
+    Friend Function RepoFile(ByVal RelPath As String) As String
+        Dim Dir As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(Dir, RelPath))
+            Dir = Path.GetDirectoryName(Dir)
+        Loop
+        Return Path.Combine(Dir, RelPath)
+    End Function
+
+    Friend Function Start() As Soldavo.MuliFormNep
+        Dim Main As Soldavo.MuliFormNep = Forms.MuliFormNep
+        For Each Frm As Form In Main.MdiChildren
+            Frm.Close()
+        Next
+        Main.ConnStr = Configuration.ConfigurationManager.ConnectionStrings("SoldavoDb").ConnectionString
+        Using Conn As New MySqlConnection(Main.ConnStr)
+            Conn.Open()
+            Dim Cmd As New MySqlCommand("DROP DATABASE IF EXISTS Soldavo;" & File.ReadAllText(RepoFile("src/db/schema.sql")) & ";USE Soldavo;" & File.ReadAllText(RepoFile("src/db/seed.sql")), Conn)
+            Cmd.ExecuteNonQuery()
+        End Using
+        Messages.Clear()
+        Answer = MsgBoxResult.Yes
+        If Closer IsNot Nothing Then Closer.Dispose()
+        Closer = New Timer With {.Interval = 50}
+        Closer.Start()
+        Assert.True(Main.Sign_In("admin", "admin"))
+        Return Main
+    End Function
+
+    ''' <summary>Runs SQL on the test database and gives back the first column of the first row.</summary>
+    Friend Function Scalar(ByVal Sql As String) As Object
+        Using Conn As New MySqlConnection(Forms.MuliFormNep.ConnStr)
+            Conn.Open()
+            Return New MySqlCommand(Sql, Conn).ExecuteScalar()
+        End Using
+    End Function
+
+    Private Sub Closer_Tick(sender As Object, e As EventArgs) Handles Closer.Tick
+        For Each Frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Frm.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(Frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Frm)))
+                Frm.DialogResult = CType(Answer, DialogResult)
+            End If
+        Next
+    End Sub
+End Module
