@@ -195,6 +195,10 @@ Public Class FrmNepCal
                 FrmIncExp.TxtStDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 40 Then
                 FrmIncExp.TxtEnDate.Text = TxtNepDate.Text
+            ElseIf Val(LblCode.Text) = 41 Then
+                FrmNewMilk.TxtAccDate.Text = TxtNepDate.Text
+            ElseIf Val(LblCode.Text) = 42 Then
+                FrmNewMilk.TxtPasDate.Text = TxtNepDate.Text
             End If
             Me.Close()
         Catch ex As Exception

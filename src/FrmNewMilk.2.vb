@@ -1,7 +1,7 @@
 Partial Public Class FrmNewMilk
     Inherits System.Windows.Forms.Form
 
-    Private Sub lstCurMilkTypes_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lstCurMilkTypes_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstCurMilkTypes.SelectedIndexChanged
         Try
             ' LstMilkId holds the ids in the same order as lstCurMilkTypes, so the two lists must
             ' keep equal counts and order. With no selection the index is -1, SelectedItem is
@@ -17,14 +17,14 @@ Partial Public Class FrmNewMilk
         End Try
     End Sub
 
-    Private Sub BtnUpdNewMilk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnUpdNewMilk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdNewMilk.Click
 
         Insert_Update_Del_MilkType("update")
         Get_MilkType(0)
 
     End Sub
 
-    Private Sub BtnDelNewMilk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnDelNewMilk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelNewMilk.Click
 
         Insert_Update_Del_MilkType("delete")
         ' Clearing first drops the deleted type's values and disables Update and Delete until a
@@ -34,7 +34,7 @@ Partial Public Class FrmNewMilk
 
     End Sub
 
-    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
 
         Default_MilkType_fields()
         ' The fields are reset both when the group opens and when it closes.
@@ -45,7 +45,7 @@ Partial Public Class FrmNewMilk
 
     End Sub
 
-    Private Sub TxtMilkSource_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TxtMilkSource_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtMilkSource.TextChanged
         ' Len of an empty or Nothing text is 0, so Add stays disabled until a source is typed.
         BtnAddNewMilk.Enabled = Len(TxtMilkSource.Text) > 0
     End Sub
@@ -59,7 +59,7 @@ Partial Public Class FrmNewMilk
         Me.CmbMilkType.Items.Clear()
     End Sub
 
-    Private Sub CmbMilkType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmbMilkType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbMilkType.SelectedIndexChanged
         ' CmbMilkType must list types in the same order as LstMilkId. An index past the end of the
         ' id list throws here, and this handler has no Try.
         LstMilkId.SelectedIndex = CmbMilkType.SelectedIndex
@@ -74,11 +74,11 @@ Partial Public Class FrmNewMilk
 
     End Sub
 
-    Private Sub TxtSMSDate_MaskInputRejected(sender As Object, e As MaskInputRejectedEventArgs)
+    Private Sub TxtSMSDate_MaskInputRejected(sender As Object, e As MaskInputRejectedEventArgs) Handles TxtSMSDate.MaskInputRejected
 
     End Sub
 
-    Private Sub TxtSMSDate_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub TxtSMSDate_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtSMSDate.KeyDown
 
         If e.KeyCode = Keys.Enter Then
             TxtFatRate.Focus()
@@ -86,11 +86,11 @@ Partial Public Class FrmNewMilk
 
     End Sub
 
-    Private Sub TxtFatRate_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TxtFatRate_TextChanged(sender As Object, e As EventArgs) Handles TxtFatRate.TextChanged
 
     End Sub
 
-    Private Sub TxtFatRate_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub TxtFatRate_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtFatRate.KeyDown
 
         Change_Field_On_Enter(TxtSnfRate, e)
 
@@ -118,11 +118,11 @@ Partial Public Class FrmNewMilk
 
     End Sub
 
-    Private Sub TxtSnfRate_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TxtSnfRate_TextChanged(sender As Object, e As EventArgs) Handles TxtSnfRate.TextChanged
 
     End Sub
 
-    Private Sub TxtSnfRate_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub TxtSnfRate_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtSnfRate.KeyDown
 
         Change_Field_On_Enter(TxtTsRate, e)
 
@@ -146,11 +146,11 @@ Partial Public Class FrmNewMilk
         Change_Field_On_Enter(TxtCmmitQty, e)
     End Sub
 
-    Private Sub TxtCmmitQty_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TxtCmmitQty_TextChanged(sender As Object, e As EventArgs) Handles TxtCmmitQty.TextChanged
 
     End Sub
 
-    Private Sub TxtCmmitQty_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub TxtCmmitQty_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtCmmitQty.KeyDown
         ' CmbSMS is a ComboBox, so the TextBox-only helper can't be used here.
         If e.KeyCode = Keys.Enter Then
             CmbSMS.Focus()
@@ -179,7 +179,7 @@ Partial Public Class FrmNewMilk
         End If
     End Sub
 
-    Private Sub CmbMilkType_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub CmbMilkType_KeyDown(sender As Object, e As KeyEventArgs) Handles CmbMilkType.KeyDown
         If e.KeyCode = Keys.Enter Then
             TxtBrCode.Focus()
         End If
