@@ -394,6 +394,10 @@ Partial Public Class FrmShopSales
         Excel_Dump(BimGrid)
     End Sub
 
+    Private Sub BtnHlpBook_Click(sender As Object, e As EventArgs) Handles BtnHlpBook.Click
+        MuliFormNep.ToolHelp.PerformClick()
+    End Sub
+
     Private Sub ButtExit_Click(sender As Object, e As EventArgs) Handles ButtExit.Click
         Me.Close()
     End Sub
