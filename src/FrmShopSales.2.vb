@@ -12,6 +12,7 @@ Partial Public Class FrmShopSales
 
     Public Sub New()
         InitializeComponent()
+        ChkKlear.CheckState = CInt(Val(MuliFormNep.MainGrid.Cell(49, 8).Text))
         New_Bill()
     End Sub
 
@@ -103,21 +104,20 @@ Partial Public Class FrmShopSales
         Dim cmd As New MySqlCommand("SELECT PrdName, PrdBrand, BigUnit, BUnit, SmlUnit, SUnit, SalesRate, OrgRate FROM productlist WHERE PrdCode = @PrdCode", BimConn)
         cmd.Parameters.AddWithValue("@PrdCode", Val(code))
         Dim rdr As MySqlDataReader = cmd.ExecuteReader
+        Dim p(7) As String
         Get_Product = rdr.Read
-        CmbUnit.Items.Clear() : LstUnit.Items.Clear()
-        If Get_Product Then
-            cmbProducts.Text = rdr(0).ToString
-            txtBrand.Text = rdr(1).ToString
-            CmbUnit.Items.Add(rdr(2).ToString) : LstUnit.Items.Add(rdr(3).ToString)
-            CmbUnit.Items.Add(rdr(4).ToString) : LstUnit.Items.Add(rdr(5).ToString)
-            CmbUnit.SelectedIndex = 0
-            txtRate.Text = rdr(6).ToString
-            txtPurRate.Text = rdr(7).ToString
-        Else
-            cmbProducts.Text = "" : txtBrand.Clear() : txtRate.Clear() : txtPurRate.Clear()
-        End If
+        For i As Integer = 0 To 7
+            p(i) = If(Get_Product, rdr(i).ToString, "")
+        Next
+        ' Closed before the boxes change, because cmbProducts can run this again through its handler.
         rdr.Close()
         BimConn.Close()
+        CmbUnit.Items.Clear() : LstUnit.Items.Clear()
+        If Get_Product Then
+            CmbUnit.Items.AddRange({p(2), p(4)}) : LstUnit.Items.AddRange({p(3), p(5)})
+            CmbUnit.SelectedIndex = 0
+        End If
+        cmbProducts.Text = p(0) : txtBrand.Text = p(1) : txtRate.Text = p(6) : txtPurRate.Text = p(7)
     End Function
 
     ''' <summary>
@@ -194,18 +194,16 @@ Partial Public Class FrmShopSales
 
     Public Sub Sho_ByID()
         If BimConn.State = ConnectionState.Closed Then BimConn.Open()
-        Dim cmd As New MySqlCommand("SELECT MemName, MemVDCMP, MemWardNo, MemTole FROM infomember WHERE MembIDNO = @MembIDNO", BimConn)
+        Dim cmd As New MySqlCommand("SELECT MemName, CONCAT(MemVDCMP, ' ', MemWardNo, ', ', MemTole) FROM infomember WHERE MembIDNO = @MembIDNO", BimConn)
         cmd.Parameters.AddWithValue("@MembIDNO", Val(txtMembIDNO.Text))
         Dim rdr As MySqlDataReader = cmd.ExecuteReader
-        If rdr.Read Then
-            cmbFullName.Text = rdr(0).ToString
-            txtAddress.Text = rdr(1).ToString & " " & rdr(2).ToString & ", " & rdr(3).ToString
-            membfound = True
-        Else
-            cmbFullName.Text = "" : txtAddress.Clear()
-        End If
+        Dim found As Boolean = rdr.Read
+        Dim MemName As String = If(found, rdr(0).ToString, ""), MemAdd As String = If(found, rdr(1).ToString, "")
         rdr.Close()
         BimConn.Close()
+        cmbFullName.Text = MemName
+        txtAddress.Text = MemAdd
+        membfound = found
     End Sub
 
     Private Sub txtBillNo_TextChanged(sender As Object, e As EventArgs) Handles txtBillNo.TextChanged
