@@ -32,6 +32,7 @@ Public Class FrmNewMilkTests
         Frm.TxtMilkRate.Text = "65"
         Frm.BtnUpdNewMilk.PerformClick()
         Assert.Equal(65.0, CDbl(TestApp.Scalar("SELECT MilkRate FROM milkcategory WHERE MilkSource = 'गाई'")))
+        Assert.Equal(1, Frm.lstCurMilkTypes.Items.Count)
 
         Frm.lstCurMilkTypes.SelectedIndex = 0
         Frm.BtnDelNewMilk.PerformClick()
