@@ -173,6 +173,10 @@ Public Class FrmNepCal
                 Frmpayback.TxtDate.Text = TxtNepDate.Text
             ElseIf Val(LblCode.Text) = 39 Then
             ElseIf Val(LblCode.Text) = 40 Then
+            ElseIf Val(LblCode.Text) = 41 Then
+                FrmNewMilk.TxtAccDate.Text = TxtNepDate.Text
+            ElseIf Val(LblCode.Text) = 42 Then
+                FrmNewMilk.TxtPasDate.Text = TxtNepDate.Text
             End If
             Me.Close()
         Catch ex As Exception
