@@ -35,15 +35,22 @@ Friend Module TestApp
         Main.ConnStr = Configuration.ConfigurationManager.ConnectionStrings("SoldavoDb").ConnectionString
         Using Conn As New MySqlConnection(Main.ConnStr)
             Conn.Open()
-            Dim Cmd As New MySqlCommand("DROP DATABASE IF EXISTS Soldavo;" & File.ReadAllText(RepoFile("src/db/schema.sql")) & ";USE Soldavo;" & File.ReadAllText(RepoFile("src/db/seed.sql")), Conn)
+            Dim Cmd As New MySqlCommand("DROP DATABASE IF EXISTS Soldavo;" & File.ReadAllText(RepoFile("src/db/schema.sql")) & " USE Soldavo;" & File.ReadAllText(RepoFile("src/db/seed.sql")), Conn)
             Cmd.ExecuteNonQuery()
         End Using
         Messages.Clear()
         Answer = MsgBoxResult.Yes
+        SignInAs = {"admin", "admin"}
         If Closer IsNot Nothing Then Closer.Dispose()
         Closer = New Timer With {.Interval = 50}
         Closer.Start()
-        Assert.True(Main.Sign_In("admin", "admin"))
+        If Main.Visible Then
+            Assert.True(Main.Sign_In("admin", "admin"))
+        Else
+            Main.Show()
+        End If
+        Application.DoEvents()
+        Assert.Equal("admin", Main.MainGrid.Cell(20, 2).Text)
         Return Main
     End Function
 
@@ -55,8 +62,16 @@ Friend Module TestApp
         End Using
     End Function
 
+    ''' <summary>The user and password typed into the sign-in dialog when it shows.</summary>
+    Friend SignInAs() As String = {"admin", "admin"}
+
     Private Sub Closer_Tick(sender As Object, e As EventArgs) Handles Closer.Tick
         For Each Frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Frm.Text = "लग ईन" AndAlso Frm.Visible Then
+                Frm.Controls(0).Text = SignInAs(0)
+                Frm.Controls(1).Text = SignInAs(1)
+                Frm.DialogResult = DialogResult.OK
+            End If
             If Frm.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(Frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Frm)))
                 Frm.DialogResult = CType(Answer, DialogResult)
