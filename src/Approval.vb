@@ -29,9 +29,10 @@ Module Approval
         End Get
     End Property
 
+    ' Ledger rows wait in templedger until approved.
     ReadOnly Property TblForMainledger As String
         Get
-            Return "mainledger"
+            Return If(TwoStepVer, "templedger", "mainledger")
         End Get
     End Property
 
@@ -49,8 +50,7 @@ Module Approval
         If query & "" = "" Then Exit Sub
         Using ApprConn As New MySqlConnection(MuliFormNep.ConnStr)
             ApprConn.Open()
-            Dim ApprCmd As New MySqlCommand("CREATE TABLE IF NOT EXISTS approvequery (RecNo INT AUTO_INCREMENT PRIMARY KEY, VoucherNo DOUBLE, QueryText LONGTEXT, EntryBy VARCHAR(45), ApproveCode INT DEFAULT 0);" &
-                "INSERT INTO approvequery (VoucherNo, QueryText, EntryBy) VALUES (@VoucherNo, @QueryText, @EntryBy)", ApprConn)
+            Dim ApprCmd As New MySqlCommand("INSERT INTO approvequery (VoucherNo, QueryText, EntryBy) VALUES (@VoucherNo, @QueryText, @EntryBy)", ApprConn)
             ApprCmd.Parameters.AddWithValue("@VoucherNo", voucherNo)
             ApprCmd.Parameters.AddWithValue("@QueryText", query)
             ApprCmd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
@@ -67,8 +67,7 @@ Module Approval
         Try
             Using ApprConn As New MySqlConnection(MuliFormNep.ConnStr)
                 ApprConn.Open()
-                Dim ApprCmd As New MySqlCommand("CREATE TABLE IF NOT EXISTS approvesms (RecNo INT AUTO_INCREMENT PRIMARY KEY, VoucherNo DOUBLE, SMSBody TEXT, Mobile VARCHAR(15), EntryBy VARCHAR(45), ApproveCode INT DEFAULT 0);" &
-                    "INSERT INTO approvesms (VoucherNo, SMSBody, Mobile, EntryBy) VALUES (@VoucherNo, @SMSBody, @Mobile, @EntryBy)", ApprConn)
+                Dim ApprCmd As New MySqlCommand("INSERT INTO approvesms (VoucherNo, SMSBody, Mobile, EntryBy) VALUES (@VoucherNo, @SMSBody, @Mobile, @EntryBy)", ApprConn)
                 ApprCmd.Parameters.AddWithValue("@VoucherNo", voucherNo)
                 ApprCmd.Parameters.AddWithValue("@SMSBody", body)
                 ApprCmd.Parameters.AddWithValue("@Mobile", mobile & "")

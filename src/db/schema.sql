@@ -170,3 +170,10 @@ CREATE TABLE IF NOT EXISTS autonarration (RecNo INT NOT NULL AUTO_INCREMENT, Row
   PRIMARY KEY (RecNo));
 CREATE TABLE IF NOT EXISTS querylog (QSN INT NOT NULL AUTO_INCREMENT, ComandText LONGTEXT, TheDate VARCHAR(15), FireBy VARCHAR(45),
   IPAddress VARCHAR(45), SQLCode INT, PRIMARY KEY (QSN));
+
+-- Two-step approval queues (Approval.Save_Query_For_Approval / Save_SMS_For_Approval): a statement or a
+-- message kept under its voucher number until the voucher is approved.
+CREATE TABLE IF NOT EXISTS approvequery (RecNo INT NOT NULL AUTO_INCREMENT, VoucherNo DOUBLE, QueryText LONGTEXT,
+  EntryBy VARCHAR(45), ApproveCode INT DEFAULT 0, PRIMARY KEY (RecNo));
+CREATE TABLE IF NOT EXISTS approvesms (RecNo INT NOT NULL AUTO_INCREMENT, VoucherNo DOUBLE, SMSBody TEXT, Mobile VARCHAR(15),
+  EntryBy VARCHAR(45), ApproveCode INT DEFAULT 0, PRIMARY KEY (RecNo));
