@@ -35,6 +35,9 @@ class Gateway(BaseHTTPRequestHandler):
         self.end_headers()
         self.wfile.write(data)
 
+    def log_message(self, *args):
+        pass
+
     def do_GET(self):
         self._take(parse_qs(urlparse(self.path).query))
 
