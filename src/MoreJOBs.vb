@@ -17,6 +17,7 @@ Module MoreJOBs
     ''' The BS yyyy.mm.dd date of a day serial (the inverse of DateSN); "" outside the table.
     ''' </summary>
     Function GetNepDate(ByVal serial As Double) As String
+        If Not (serial >= 1 And serial < 100000) Then Return ""
         Return Nep_From_Days(CLng(Math.Floor(serial)) - 1)
     End Function
 
