@@ -100,7 +100,7 @@ Partial Public Class MuliFormNep
     Public EngMode As Boolean
 
     Private Sub MuliFormNep_Load(sender As Object, e As EventArgs) Handles Me.Load
-        ConnStr = Configuration.ConfigurationManager.ConnectionStrings("SoldavoDb").ConnectionString
+        If ConnStr = "" Then ConnStr = Configuration.ConfigurationManager.ConnectionStrings("SoldavoDb").ConnectionString
     End Sub
 
     Private Sub MuliFormNep_Shown(sender As Object, e As EventArgs) Handles Me.Shown

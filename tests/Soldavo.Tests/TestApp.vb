@@ -32,7 +32,7 @@ Friend Module TestApp
         For Each Frm As Form In Main.MdiChildren
             Frm.Close()
         Next
-        Main.ConnStr = Configuration.ConfigurationManager.ConnectionStrings("SoldavoDb").ConnectionString
+        Main.ConnStr = Configuration.ConfigurationManager.OpenExeConfiguration(GetType(TestApp).Assembly.Location).ConnectionStrings.ConnectionStrings("SoldavoDb").ConnectionString
         Using Conn As New MySqlConnection(Main.ConnStr)
             Conn.Open()
             Dim Cmd As New MySqlCommand("DROP DATABASE IF EXISTS Soldavo;" & File.ReadAllText(RepoFile("src/db/schema.sql")) & " USE Soldavo;" & File.ReadAllText(RepoFile("src/db/seed.sql")), Conn)

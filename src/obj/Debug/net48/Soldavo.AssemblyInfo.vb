@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("Soldavo"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Debug"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+26d45ac2185cf1fa58da47cb1f7feef4dec911ca"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+0e47adabf3959745fb2a8468bf7038f80256267d"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("Soldavo"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("Soldavo"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0"),  _
