@@ -113,12 +113,7 @@ Public Class SharedModulesTests
     Public Sub SendMessage_Reaches_The_Gateway_And_Reports_A_Dead_One()
         Dim Port As Integer = New Random().Next(20000, 30000)
         Dim LogFile As String = IO.Path.GetTempFileName()
-        Dim Gateway As String = "stubs/SmsGateway/sms_gateway.py"
-        Dim Dir As IO.DirectoryInfo = New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        Do Until IO.File.Exists(IO.Path.Combine(Dir.FullName, Gateway))
-            Dir = Dir.Parent
-        Loop
-        Gateway = IO.Path.Combine(Dir.FullName, Gateway)
+        Dim Gateway As String = RepoFile("stubs/SmsGateway/sms_gateway.py")
         Dim Stub As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("python3", """" & Gateway & """ " & Port & " """ & LogFile & """") With {.UseShellExecute = False})
         Try
             Main_Window().MainGrid.Cell(41, 2).Text = "http://127.0.0.1:" & Port & "/send"

@@ -20,7 +20,7 @@ Friend Module TestApp
     End Property
 
     Friend Function RepoFile(ByVal RelPath As String) As String
-        Dim Dir As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim Dir As String = Path.GetDirectoryName(GetType(TestApp).Assembly.Location)
         Do Until File.Exists(Path.Combine(Dir, RelPath))
             Dir = Path.GetDirectoryName(Dir)
         Loop
