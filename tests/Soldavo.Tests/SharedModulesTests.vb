@@ -1,29 +1,6 @@
-Imports MySqlConnector
 Imports Soldavo
 
 Public Class SharedModulesTests
-
-    ' The main window's default instance belongs to the calling thread, so each test that needs
-    ' it sets it up itself.
-    Private Shared Function Main_Window() As MuliFormNep
-        Dim Main As MuliFormNep = Global.Soldavo.My.MyProject.Forms.MuliFormNep
-        Main.ConnStr = If(Environment.GetEnvironmentVariable("SOLDAVO_CONN"),
-            "Server=127.0.0.1;Port=3306;Database=Soldavo;User ID=soldavo;Password=soldavo;CharSet=utf8mb4;SslMode=None")
-        Main.MainGrid.Cell(20, 2).Text = "tester"
-        Main.MainGrid.Cell(30, 2).Text = "2081.04.01"
-        Return Main
-    End Function
-
-    Private Shared Function Scalar(ByVal Sql As String, ByVal ParamArray Args() As Object) As Object
-        Using Conn As New MySqlConnection(Main_Window().ConnStr)
-            Conn.Open()
-            Dim Cmd As New MySqlCommand(Sql, Conn)
-            For i As Integer = 0 To Args.Length - 1
-                Cmd.Parameters.AddWithValue("@p" & i, Args(i))
-            Next
-            Return Cmd.ExecuteScalar()
-        End Using
-    End Function
 
     <Theory>
     <InlineData("2081.01.31", "2081.02.01")>
@@ -87,41 +64,29 @@ Public Class SharedModulesTests
 
     <Fact>
     Public Sub Get_New_Vch_Hands_Out_The_Counter_And_Moves_It_On()
-        Dim Before As Double = CDbl(Scalar("SELECT MAX(voucherno) FROM voucherno"))
-        Try
-            Main_Window().Get_New_Vch()
-            Assert.Equal(Before, Val(Main_Window().lblLastVch.Text))
-            Assert.Equal(Before + 1, CDbl(Scalar("SELECT MAX(voucherno) FROM voucherno")))
-        Finally
-            Scalar("UPDATE voucherno SET voucherno = @p0", Before)
-        End Try
+        Dim Main As MuliFormNep = TestApp.Start()
+        Dim Before As Double = CDbl(TestApp.Scalar("SELECT voucherno FROM voucherno"))
+        Main.Get_New_Vch()
+        Assert.Equal(Before, Val(Main.lblLastVch.Text))
+        Assert.Equal(Before + 1, CDbl(TestApp.Scalar("SELECT voucherno FROM voucherno")))
     End Sub
 
     <Fact>
     Public Sub Write_Logs_Writes_One_Querylog_Row()
-        Dim Text As String = "INSERT INTO x VALUES ('it''s', [1, 2]) " & Guid.NewGuid().ToString()
-        Main_Window()
-        MoreJOBs.Write_Logs(Text)
-        Try
-            Assert.Equal("tester|2081.04.01", Scalar("SELECT CONCAT(FireBy, '|', TheDate) FROM querylog WHERE ComandText = @p0", Text))
-        Finally
-            Scalar("DELETE FROM querylog WHERE ComandText = @p0", Text)
-        End Try
+        TestApp.Start()
+        MoreJOBs.Write_Logs("UPDATE x SET a = 'it''s' [ 1, 2 ]")
+        Assert.Equal("admin|2081.04.01|UPDATE x SET a = 'it''s' [ 1, 2 ]", TestApp.Scalar("SELECT CONCAT(FireBy, '|', TheDate, '|', ComandText) FROM querylog ORDER BY QSN DESC LIMIT 1"))
     End Sub
 
     <Fact>
     Public Sub SendMessage_Reaches_The_Gateway_And_Reports_A_Dead_One()
-        Dim Port As Integer = New Random().Next(20000, 30000)
+        ' The gateway listens where the settings (companyinfo.phploc) point.
+        Dim Main As MuliFormNep = TestApp.Start()
+        Dim Port As Integer = New Uri(Main.MainGrid.Cell(41, 2).Text).Port
         Dim LogFile As String = IO.Path.GetTempFileName()
-        Dim Gateway As String = "stubs/SmsGateway/sms_gateway.py"
-        Dim Dir As IO.DirectoryInfo = New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        Do Until IO.File.Exists(IO.Path.Combine(Dir.FullName, Gateway))
-            Dir = Dir.Parent
-        Loop
-        Gateway = IO.Path.Combine(Dir.FullName, Gateway)
-        Dim Stub As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("python3", """" & Gateway & """ " & Port & " """ & LogFile & """") With {.UseShellExecute = False})
+        Dim Stub As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("python3",
+            """" & TestApp.RepoFile("stubs/SmsGateway/sms_gateway.py") & """ " & Port & " """ & LogFile & """") With {.UseShellExecute = False})
         Try
-            Main_Window().MainGrid.Cell(41, 2).Text = "http://127.0.0.1:" & Port & "/send"
             Dim Answer As String = ""
             For i As Integer = 1 To 50
                 Answer = SMSBulk.SendMessage("Dear Ram, नमस्ते", "9800000000")
