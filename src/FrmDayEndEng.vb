@@ -13,6 +13,19 @@ Public Class FrmDayEndEng
             ' Both dates are copied as text from the shared grid, not re-read from the database.
             TxtLastDE.Text = MuliFormNep.MainGrid.Cell(29, 2).Text
             TxtDE.Text = MuliFormNep.MainGrid.Cell(30, 2).Text
+            ' Loans whose repayment schedule failed today are listed in FrmPBUpdates (column 4 the
+            ' type, 5 the account); its ButtPost enables closing again.
+            Dim PbCmd As New MySqlCommand("SELECT * FROM paybackfail WHERE TheDate = @TheDate", BimConn)
+            PbCmd.Parameters.AddWithValue("@TheDate", TxtDE.Text)
+            Dim PbTbl As New DataTable
+            Dim PbAdptr As New MySqlDataAdapter(PbCmd)
+            PbAdptr.Fill(PbTbl)
+            If PbTbl.Rows.Count > 0 Then
+                ButtClosing.Enabled = False
+                FrmPBUpdates.BimGrid.DataSource = PbTbl
+                FrmPBUpdates.MdiParent = MuliFormNep
+                FrmPBUpdates.Show()
+            End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

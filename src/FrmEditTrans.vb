@@ -144,6 +144,8 @@ Public Class FrmEditTrans
         Else
             ButtUpdate.Enabled = True
         End If
+        ' Deleting a loaded row is held to the same limits as updating it.
+        ButtDelete.Enabled = ButtUpdate.Enabled
         ' DR, Dr, CR and Cr are one pair of variables, since Visual Basic names ignore case. The
         ' show button turns red when debit and credit totals differ.
         If Not DR = Cr Then ButtShow.BackColor = Color.Red Else ButtShow.BackColor = ButtDelete.BackColor
@@ -202,8 +204,8 @@ Public Class FrmEditTrans
         BimRpt = Nothing
     End Sub
 
-    Private Sub BimGrid_Click(Sender As Object, e As EventArgs)
-        TxtTC.Text = BimGrid.Cell(BimGrid.ActiveCell.Row, 12).Text
+    Private Sub BimGrid_Click(Sender As Object, e As EventArgs) Handles BimGrid.Click
+        TxtTC.Text = BimGrid.Cell(BimGrid.ActiveCell.Row, 2).Text
     End Sub
 
     Private Sub TxtDate_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtDate.KeyDown

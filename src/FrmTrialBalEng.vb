@@ -172,7 +172,7 @@ Public Class FrmTrialBalEng
     ''' The selected cells are summed; non-numeric text counts as 0 but still raises Cnt, which
     ''' lowers the average. Amt is recomputed each pass, so it ends as Tot / Cnt.
     ''' </summary>
-    Private Sub BimGrid_Click(Sender As Object, e As EventArgs)
+    Private Sub BimGrid_Click(Sender As Object, e As EventArgs) Handles BimGrid.Click
         Dim Tot As Double
         Dim Amt As Double
         Dim J As Long

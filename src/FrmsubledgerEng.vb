@@ -131,10 +131,9 @@ Public Class FrmsubledgerEng
     Public Sub Add_SLedgers()
 
         Try
-            ' GrpCode stores the position of the group in the subledggroup list ordered by
-            ' LedgCode, not the LedgCode itself. Blank or non-numeric number boxes go in as 0
-            ' through Val.
-            Dim Q As String = "INSERT INTO subledgers (LedgerNo, TitleNo, TitleText, DivPct, DefIntPct, Defminbal, GrpCode, LedgNat, LastFYBal) VALUES (" & (CmbMainLedg.SelectedIndex + 2) & ", " & Val(TxtSLCode.Text) & ", @TitleText, " & Val(TxtDivPct.Text) & ", " & Val(TxtIntRate.Text) & ", " & Val(Txtminbal.Text) & ", " & CmbType.SelectedIndex & ", " & CmbSType.SelectedIndex & ", " & Val(TxtLastBal.Text) & ")"
+            ' GrpCode stores the LedgCode, the group's position in the list plus 1 as in
+            ' Frmsubledger. Blank or non-numeric number boxes go in as 0 through Val.
+            Dim Q As String = "INSERT INTO subledgers (LedgerNo, TitleNo, TitleText, DivPct, DefIntPct, Defminbal, GrpCode, LedgNat, LastFYBal) VALUES (" & (CmbMainLedg.SelectedIndex + 2) & ", " & Val(TxtSLCode.Text) & ", @TitleText, " & Val(TxtDivPct.Text) & ", " & Val(TxtIntRate.Text) & ", " & Val(Txtminbal.Text) & ", " & CmbType.SelectedIndex + 1 & ", " & CmbSType.SelectedIndex & ", " & Val(TxtLastBal.Text) & ")"
 
             Dim Com As New MySqlCommand(Q, BimConn)
             Com.Parameters.AddWithValue("@TitleText", TxtTitle.Text)
@@ -150,7 +149,7 @@ Public Class FrmsubledgerEng
 
         ' The WHERE uses the code in the text box, so editing the code targets another record
         ' instead of renumbering this one.
-        Dim Q As String = "Update subledgers Set LedgerNo = " & CmbMainLedg.SelectedIndex + 2 & ", TitleText = @TitleText, DivPct=" & Val(TxtDivPct.Text) & ", DefIntPct = " & Val(TxtIntRate.Text) & ", Defminbal = " & Val(Txtminbal.Text) & ", GrpCode = " & CmbType.SelectedIndex & ", LedgNat = " & CmbSType.SelectedIndex & ", LastFYBal = " & Val(TxtLastBal.Text) & " Where (TitleNo = " & Val(TxtSLCode.Text) & ")"
+        Dim Q As String = "Update subledgers Set LedgerNo = " & CmbMainLedg.SelectedIndex + 2 & ", TitleText = @TitleText, DivPct=" & Val(TxtDivPct.Text) & ", DefIntPct = " & Val(TxtIntRate.Text) & ", Defminbal = " & Val(Txtminbal.Text) & ", GrpCode = " & CmbType.SelectedIndex + 1 & ", LedgNat = " & CmbSType.SelectedIndex & ", LastFYBal = " & Val(TxtLastBal.Text) & " Where (TitleNo = " & Val(TxtSLCode.Text) & ")"
 
         Dim Com As New MySqlCommand(Q, BimConn)
         Com.Parameters.AddWithValue("@TitleText", TxtTitle.Text)
@@ -190,7 +189,7 @@ Public Class FrmsubledgerEng
                     TxtIntRate.Text = Val(.Cell(.ActiveCell.Row, 5).Text)
                     Txtminbal.Text = Val(.Cell(.ActiveCell.Row, 6).Text)
 
-                    CmbType.SelectedIndex = CInt(Val(.Cell(.ActiveCell.Row, 7).Text))
+                    CmbType.SelectedIndex = CInt(Val(.Cell(.ActiveCell.Row, 7).Text)) - 1
                     CmbSType.SelectedIndex = CInt(Val(.Cell(.ActiveCell.Row, 8).Text))
 
                     ' LedgerNo is stored as the combo index plus 2, so LedgerNo 2 to 5 maps back
