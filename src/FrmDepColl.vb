@@ -77,7 +77,7 @@ Partial Public Class FrmDepColl
                 cmbBranch.Items.Add(BimRdr(0).ToString)
             End While
             BimRdr.Close()
-            cmbBranch.SelectedIndex = CInt(Val(MuliFormNep.MainGrid.Cell(19, 2).Text) - 1)
+            If Val(MuliFormNep.MainGrid.Cell(19, 2).Text) <= cmbBranch.Items.Count Then cmbBranch.SelectedIndex = CInt(Val(MuliFormNep.MainGrid.Cell(19, 2).Text) - 1)
             Call Lod_Crd()
             TxtDate.Text = MuliFormNep.MainGrid.Cell(30, 2).Text
             txtDateUpto.Text = MuliFormNep.MainGrid.Cell(30, 2).Text
