@@ -57,4 +57,26 @@ Partial Class FrmLoanReceive
     Friend WithEvents txtDate As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents GrdKista As FlexCell.Grid
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents BtnYouTube As System.Windows.Forms.Button
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents BtnHlpBook As System.Windows.Forms.Button
+    Friend WithEvents ChkBrName As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtPnlDiscPct As System.Windows.Forms.TextBox
+    Friend WithEvents TxtPrvDiscPct As System.Windows.Forms.TextBox
+    Friend WithEvents TxtRegDiscPct As System.Windows.Forms.TextBox
+    Friend WithEvents TxtParticular As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TxtPnlDisc As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents ChkIntReg As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtNewInt As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents LblNotej As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents TxtMinBal As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
 End Class
