@@ -202,7 +202,7 @@ Partial Public Class FrmLoanReceive
                 .MdiParent = MuliFormNep
                 .TxtAccGroup.Text = LstAccType.Text
                 .TxtIDNO.Text = TxtIDNO.Text
-                .TxtLastPaid.Text = If(txtDate.Text = "", 0, MoreJOBs.DateSN(txtDate.Text))
+                .TxtLastPaid.Text = MoreJOBs.DateSN(txtDate.Text)
                 .RBLoan.Checked = True
                 .Show()
                 .Get_Loan_Interest()
@@ -374,11 +374,7 @@ Partial Public Class FrmLoanReceive
     End Sub
 
     Private Sub lblAC_Click(sender As Object, e As EventArgs) Handles lblAC.Click
-        With MuliFormNep
-            .GrpNameList.Visible = True
-            .TxtFrm.Text = Me.Name
-            .CmbNameFind.Focus()
-        End With
+        If Val(TxtIDNO.Text) > 0 Then Find_LonAcc()
     End Sub
 
     Private Sub MemPhoto_Click(sender As Object, e As EventArgs) Handles MemPhoto.Click
