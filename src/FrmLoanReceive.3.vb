@@ -92,6 +92,7 @@ Partial Public Class FrmLoanReceive
                 lblInfoz.Text = MsgNotF
                 Exit Sub
             End If
+            lblInfoz.Text = ""
             With LstGrid
                 .Cell(1, 1).Text = "नाम" : .Cell(1, 2).Text = Rdr(1).ToString
                 .Cell(2, 1).Text = "ठेगाना" : .Cell(2, 2).Text = Rdr(2).ToString & " " & Rdr(3).ToString & ", " & Rdr(4).ToString
@@ -112,7 +113,6 @@ Partial Public Class FrmLoanReceive
                 Cmd = New MySqlCommand("SELECT IFNULL(MAX(BillNo), 0) + 1 FROM mainledger WHERE AccType = 5", BimConn)
                 TxtBillNo.Text = Cmd.ExecuteScalar.ToString
             End If
-            lblInfoz.Text = ""
             Lod_Cust_Photo()
             ButtPost.Enabled = True
             TxtPrnAmt.Focus()

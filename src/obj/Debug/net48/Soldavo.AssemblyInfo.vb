@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("Soldavo"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Debug"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+e22d51771d506aaf0742b01448d8835928ff8fa4"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+c5f1f7e640ac9a508fa101b876476c207bbe7943"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("Soldavo"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("Soldavo"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0"),  _
