@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("Soldavo"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Debug"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+c5f1f7e640ac9a508fa101b876476c207bbe7943"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+26d45ac2185cf1fa58da47cb1f7feef4dec911ca"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("Soldavo"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("Soldavo"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0"),  _
