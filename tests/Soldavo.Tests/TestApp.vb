@@ -33,7 +33,7 @@ Friend Module TestApp
             Frm.Close()
         Next
         Main.ConnStr = Configuration.ConfigurationManager.OpenExeConfiguration(GetType(TestApp).Assembly.Location).ConnectionStrings.ConnectionStrings("SoldavoDb").ConnectionString
-        Using Conn As New MySqlConnection(Main.ConnStr)
+        Using Conn As New MySqlConnection(New MySqlConnectionStringBuilder(Main.ConnStr) With {.Database = ""}.ConnectionString)
             Conn.Open()
             Dim Cmd As New MySqlCommand("DROP DATABASE IF EXISTS Soldavo;" & File.ReadAllText(RepoFile("src/db/schema.sql")) & " USE Soldavo;" & File.ReadAllText(RepoFile("src/db/seed.sql")), Conn)
             Cmd.ExecuteNonQuery()
