@@ -20,7 +20,7 @@ Friend Module TestApp
     End Property
 
     Friend Function RepoFile(ByVal RelPath As String) As String
-        Dim Dir As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim Dir As String = Path.GetDirectoryName(GetType(TestApp).Assembly.Location)
         Do Until File.Exists(Path.Combine(Dir, RelPath))
             Dir = Path.GetDirectoryName(Dir)
         Loop
@@ -32,18 +32,25 @@ Friend Module TestApp
         For Each Frm As Form In Main.MdiChildren
             Frm.Close()
         Next
-        Main.ConnStr = Configuration.ConfigurationManager.ConnectionStrings("SoldavoDb").ConnectionString
-        Using Conn As New MySqlConnection(Main.ConnStr)
+        Main.ConnStr = Configuration.ConfigurationManager.OpenExeConfiguration(GetType(TestApp).Assembly.Location).ConnectionStrings.ConnectionStrings("SoldavoDb").ConnectionString
+        Using Conn As New MySqlConnection(New MySqlConnectionStringBuilder(Main.ConnStr) With {.Database = ""}.ConnectionString)
             Conn.Open()
-            Dim Cmd As New MySqlCommand("DROP DATABASE IF EXISTS Soldavo;" & File.ReadAllText(RepoFile("src/db/schema.sql")) & ";USE Soldavo;" & File.ReadAllText(RepoFile("src/db/seed.sql")), Conn)
+            Dim Cmd As New MySqlCommand("DROP DATABASE IF EXISTS Soldavo;" & File.ReadAllText(RepoFile("src/db/schema.sql")) & " USE Soldavo;" & File.ReadAllText(RepoFile("src/db/seed.sql")), Conn)
             Cmd.ExecuteNonQuery()
         End Using
         Messages.Clear()
         Answer = MsgBoxResult.Yes
+        SignInAs = {"admin", "admin"}
         If Closer IsNot Nothing Then Closer.Dispose()
         Closer = New Timer With {.Interval = 50}
         Closer.Start()
-        Assert.True(Main.Sign_In("admin", "admin"))
+        If Main.Visible Then
+            Assert.True(Main.Sign_In("admin", "admin"))
+        Else
+            Main.Show()
+        End If
+        Application.DoEvents()
+        Assert.Equal("admin", Main.MainGrid.Cell(20, 2).Text)
         Return Main
     End Function
 
@@ -55,8 +62,16 @@ Friend Module TestApp
         End Using
     End Function
 
+    ''' <summary>The user and password typed into the sign-in dialog when it shows.</summary>
+    Friend SignInAs() As String = {"admin", "admin"}
+
     Private Sub Closer_Tick(sender As Object, e As EventArgs) Handles Closer.Tick
         For Each Frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Frm.Text = "लग ईन" AndAlso Frm.Visible Then
+                Frm.Controls(0).Text = SignInAs(0)
+                Frm.Controls(1).Text = SignInAs(1)
+                Frm.DialogResult = DialogResult.OK
+            End If
             If Frm.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(Frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Frm)))
                 Frm.DialogResult = CType(Answer, DialogResult)
