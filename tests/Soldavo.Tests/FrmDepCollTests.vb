@@ -3,18 +3,16 @@ Imports Soldavo
 Public Class FrmDepCollTests
     ''' <summary>
     ''' Collector 7 (staff of member 100) keeps saving accounts 1 and 2 of type 30.01; account 1 holds 1000.
-    ''' The sheet is opened on its own (under the hidden main window an MDI child stays hidden), that collector
-    ''' chosen and the more panel open.
+    ''' The sheet is opened from the main window's menu with that collector chosen and the more panel open.
     ''' </summary>
     Private Function Open_Sheet() As FrmDepColl
-        TestApp.Start()
+        Dim Main As MuliFormNep = TestApp.Start()
         TestApp.Scalar("INSERT INTO infomember (MembIDNO, MemName, MemMobile) VALUES (100, 'संकलक', '0'), (101, 'राम', '9800000001'), (102, 'सीता', '0');" &
             "INSERT INTO infostaff (MembIDNO, IDNO, StatCode, BrCode) VALUES (100, 7, 0, 1);" &
             "INSERT INTO infodeposit (MembIDNO, AccGroup, IDNO, StaffCode, StatCode, SMSCode, BrCode) VALUES (101, 30.01, 1, 7, 0, 0, 1), (102, 30.01, 2, 7, 0, 0, 1);" &
             "INSERT INTO mainledger (MembIDNO, AccGroup, IDNO, TheDate, CrdLedgCode, CrdAmtRs, IsOpening, BrCode) VALUES (101, 30.01, 1, '2081.03.30', 30.01, 1000, 1, 1)")
-        TestApp.Forms.FrmDepColl.Close()
+        Main.SsMColSheet.PerformClick()
         Dim Frm As FrmDepColl = TestApp.Forms.FrmDepColl
-        Frm.Show()
         Frm.CmbColl.SelectedIndex = 0
         Frm.ButtDeb.PerformClick()
         Return Frm
