@@ -265,7 +265,7 @@ Partial Public Class FrmDepColl
     ''' Posts every sheet row with an amount under one voucher: the account is credited (RBDep) or
     ''' debited (RBRet) and the contra ledger TxtDrCode takes the other side. Each row takes the bill
     ''' number TxtBillNo, which steps by one per row when ChkAuto is ticked. Fast posting sends all
-    ''' rows in one batch and sends no SMS. A ticked ChkAprv posts straight to mainledger.
+    ''' rows in one batch and sends no SMS. A ticked ChkAprv (verified) posts without two-step approval.
     ''' </summary>
     Private Sub Post_Sheet(ByVal Fast As Boolean)
         Dim r As Integer, Amt, BillNo, Vch, Crd, Deb As Double
