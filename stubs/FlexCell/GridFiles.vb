@@ -152,13 +152,59 @@ Namespace FlexCell
             WriteCells(fileName)
         End Sub
 
-        ''' <summary>For now: the cells as tab-separated text (row 0 only when it holds text), columns from 1.</summary>
+        ''' <summary>The cells as an Office Open XML workbook (whatever the name's extension), one sheet "Sheet1":
+        ''' row 0 only when it holds text, columns from 1; text that reads back the same as a number is stored as one.</summary>
         Private Sub WriteCells(fileName As String)
             Dim firstRow = If(Enumerable.Range(1, Cols - 1).Any(Function(c) Cell(0, c).Text <> ""), 0, 1)
-            Dim lines = Enumerable.Range(firstRow, Math.Max(0, Rows - firstRow)).Select(
-                Function(r) String.Join(ControlChars.Tab, Enumerable.Range(1, Cols - 1).Select(Function(c) Cell(r, c).Text)))
-            File.WriteAllLines(fileName, lines, Encoding.UTF8)
+            Dim parts As New Dictionary(Of String, String) From {
+                {"[Content_Types].xml", "<Types xmlns=""http://schemas.openxmlformats.org/package/2006/content-types"">" &
+                    "<Default Extension=""rels"" ContentType=""application/vnd.openxmlformats-package.relationships+xml""/>" &
+                    "<Default Extension=""xml"" ContentType=""application/xml""/>" &
+                    "<Override PartName=""/xl/workbook.xml"" ContentType=""application/vnd.openxmlformats-officedocument.spreadsheetml.sheet.main+xml""/>" &
+                    "<Override PartName=""/xl/worksheets/sheet1.xml"" ContentType=""application/vnd.openxmlformats-officedocument.spreadsheetml.worksheet+xml""/></Types>"},
+                {"_rels/.rels", "<Relationships xmlns=""http://schemas.openxmlformats.org/package/2006/relationships"">" &
+                    "<Relationship Id=""rId1"" Type=""http://schemas.openxmlformats.org/officeDocument/2006/relationships/officeDocument"" Target=""xl/workbook.xml""/></Relationships>"},
+                {"xl/workbook.xml", "<workbook xmlns=""http://schemas.openxmlformats.org/spreadsheetml/2006/main"" xmlns:r=""http://schemas.openxmlformats.org/officeDocument/2006/relationships"">" &
+                    "<sheets><sheet name=""Sheet1"" sheetId=""1"" r:id=""rId1""/></sheets></workbook>"},
+                {"xl/_rels/workbook.xml.rels", "<Relationships xmlns=""http://schemas.openxmlformats.org/package/2006/relationships"">" &
+                    "<Relationship Id=""rId1"" Type=""http://schemas.openxmlformats.org/officeDocument/2006/relationships/worksheet"" Target=""worksheets/sheet1.xml""/></Relationships>"}}
+            Dim sheet As New StringBuilder("<worksheet xmlns=""http://schemas.openxmlformats.org/spreadsheetml/2006/main""><sheetData>")
+            For r = firstRow To Rows - 1
+                Dim xlRow = r - firstRow + 1
+                sheet.Append("<row r=""" & xlRow & """>")
+                For c = 1 To Cols - 1
+                    Dim text = Cell(r, c).Text
+                    If text = "" Then Continue For
+                    Dim ref = ColumnLetters(c) & xlRow
+                    Dim number As Double
+                    If Double.TryParse(text, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, number) AndAlso
+                        number.ToString("R", Globalization.CultureInfo.InvariantCulture) = text Then
+                        sheet.Append("<c r=""" & ref & """><v>" & text & "</v></c>")
+                    Else
+                        sheet.Append("<c r=""" & ref & """ t=""inlineStr""><is><t xml:space=""preserve"">" & Security.SecurityElement.Escape(text) & "</t></is></c>")
+                    End If
+                Next
+                sheet.Append("</row>")
+            Next
+            parts("xl/worksheets/sheet1.xml") = sheet.Append("</sheetData></worksheet>").ToString()
+            Using zip As New Compression.ZipArchive(File.Create(fileName), Compression.ZipArchiveMode.Create)
+                For Each part In parts
+                    Using w As New StreamWriter(zip.CreateEntry(part.Key).Open(), New UTF8Encoding(False))
+                        w.Write("<?xml version=""1.0"" encoding=""UTF-8"" standalone=""yes""?>" & part.Value)
+                    End Using
+                Next
+            End Using
         End Sub
+
+        ''' <summary>1 = A, 26 = Z, 27 = AA.</summary>
+        Private Shared Function ColumnLetters(col As Integer) As String
+            Dim s = ""
+            While col > 0
+                s = ChrW(AscW("A"c) + (col - 1) Mod 26) & s
+                col = (col - 1) \ 26
+            End While
+            Return s
+        End Function
 
         ''' <summary>Shows the framework's print preview of the grid's shown cells, scaled to the page width.</summary>
         Public Sub PrintPreview()
