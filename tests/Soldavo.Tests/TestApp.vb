@@ -38,6 +38,7 @@ Friend Module TestApp
             Dim Cmd As New MySqlCommand("DROP DATABASE IF EXISTS Soldavo;" & File.ReadAllText(RepoFile("src/db/schema.sql")) & " USE Soldavo;" & File.ReadAllText(RepoFile("src/db/seed.sql")), Conn)
             Cmd.ExecuteNonQuery()
         End Using
+        Place_Templates()
         Messages.Clear()
         Answer = MsgBoxResult.Yes
         SignInAs = {"admin", "admin"}
@@ -53,6 +54,18 @@ Friend Module TestApp
         Assert.Equal("admin", Main.MainGrid.Cell(20, 2).Text)
         Return Main
     End Function
+
+    ''' <summary>The forms load report templates from Application.StartupPath, which under the test runner is the
+    ''' runner's folder: the templates the build put beside the tests are copied there.</summary>
+    Private Sub Place_Templates()
+        Dim Here As String = Path.GetDirectoryName(GetType(TestApp).Assembly.Location)
+        If Path.GetFullPath(Here) = Path.GetFullPath(Application.StartupPath) Then Exit Sub
+        For Each Src As String In Directory.GetFiles(Here, "*.flx", SearchOption.AllDirectories)
+            Dim Dest As String = Path.Combine(Application.StartupPath, Src.Substring(Here.Length + 1))
+            Directory.CreateDirectory(Path.GetDirectoryName(Dest))
+            File.Copy(Src, Dest, True)
+        Next
+    End Sub
 
     ''' <summary>Runs SQL on the test database and gives back the first column of the first row.</summary>
     Friend Function Scalar(ByVal Sql As String) As Object
