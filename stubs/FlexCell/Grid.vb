@@ -414,6 +414,7 @@ Namespace FlexCell
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             e.Graphics.Clear(BackColorBkg)
+            If Rows = 0 OrElse Cols = 0 Then Return   ' a paint while Reset refills the grid
             Dim sel = Selection
             For Each rs In RowSpans()
                 For Each cs In ColSpans()

@@ -16,6 +16,30 @@ Public Class TemplateTests
         Assert.Equal(TestApp.Scalar("SELECT TitleText FROM subledgers ORDER BY TitleNo LIMIT 1"), Grid.Cell(7, 3).Text)
     End Sub
 
+    ''' <summary>Spare rows ship hidden and open as they are filled; the shown grid survives being refilled.</summary>
+    <Fact>
+    Public Sub The_trial_balance_fills_its_template_and_leaves_the_spare_rows_hidden()
+        Dim Main As MuliFormNep = TestApp.Start()
+        Dim Today As String = Main.MainGrid.Cell(30, 2).Text
+        TestApp.Scalar("INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, DebLedgCode, DebAmtRs) VALUES (1, '" & Today & "', " & MoreJOBs.DateSN(Today) & ", 80, 5000)")
+        TestApp.Scalar("INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, CrdLedgCode, CrdAmtRs) VALUES (1, '" & Today & "', " & MoreJOBs.DateSN(Today) & ", 30.01, 5000)")
+        Main.mcTrialBal.PerformClick()
+        Dim Frm As FrmTrialBalEng = TestApp.Forms.FrmTrialBalEng
+        Frm.ButtShow.PerformClick()
+        Application.DoEvents()
+        Assert.False(Frm.IsDisposed)
+        With Frm.BimGrid
+            Assert.Equal("Debit Accounts", .Cell(9, 2).Text)
+            Assert.Equal(" नगद", .Cell(10, 2).Text)
+            Assert.Equal(" नियमित बचत", .Cell(10, 8).Text)
+            Assert.Equal("5000", .Cell(108, 4).Text)
+            Assert.Equal("5000", .Cell(108, 10).Text)
+            Assert.True(.Row(10).Height > 0)
+            Assert.Equal(0S, .Row(11).Height)
+        End With
+        Assert.Empty(TestApp.Messages)
+    End Sub
+
     ''' <summary>Every template a form names is shipped beside the program and loads.</summary>
     <Fact>
     Public Sub Every_template_the_forms_open_is_there_and_loads()
