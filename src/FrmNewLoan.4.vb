@@ -168,6 +168,19 @@ Partial Public Class FrmNewLoan
         End If
     End Sub
 
+    Private Sub TxtJamani1_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtJamani1.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            TxtJamani2.Focus()
+            TxtJamani2.SelectAll()
+        End If
+    End Sub
+
+    Private Sub TxtJamani2_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtJamani2.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            TxtDh1.Focus()
+            TxtDh1.SelectAll()
+        End If
+    End Sub
 
     Private Sub TxtDh1_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtDh1.KeyDown
         If e.KeyCode = Keys.Enter Then
