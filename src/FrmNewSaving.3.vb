@@ -280,6 +280,7 @@ Partial Public Class FrmNewSaving
             LblInfoz.ImageIndex = 2
             BimRead.Close()
         Else
+            BimRead.Close()
             ' When no account is found, Cell(11, 6) = 1 lets Find_MaxAC choose the number.
             ' Otherwise the account number defaults to the member number.
             If Val(MuliFormNep.MainGrid.Cell(11, 6).Text) = 1 Then
