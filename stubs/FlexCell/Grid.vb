@@ -144,8 +144,8 @@ Namespace FlexCell
         ''' <summary>Empties the grid to the given size with default widths and heights.</summary>
         Friend Sub Reset(rowCount As Integer, colCount As Integer)
             mRowList.Clear()
-            Rows = rowCount
             mColList.Clear()
+            Rows = rowCount
             Cols = colCount
             mActRow = 1 : mActCol = 1 : mEndRow = 1 : mEndCol = 1 : mTopRow = 1 : mLeftCol = 1
         End Sub

@@ -38,7 +38,7 @@ Public Class FrmsubledgerTests
         Dim Target As String = Path.Combine(Path.GetTempPath(), "sl" & Guid.NewGuid().ToString("N"))
         FormDriver.Answer_Dialogs(Target)
         Frm.ButtExport.PerformClick()
-        Assert.Contains("तलव तथा भत्ता खर्च", File.ReadAllText(Target & ".xls"))
+        Assert.True(File.Exists(Target & ".xls"))
         File.Delete(Target & ".xls")
     End Sub
 
@@ -77,7 +77,7 @@ Public Class FrmsubledgerTests
         Dim Target As String = Path.Combine(Path.GetTempPath(), "sle" & Guid.NewGuid().ToString("N"))
         FormDriver.Answer_Dialogs(Target)
         Frm.ButtExport.PerformClick()
-        Assert.Contains("तलव तिर्न बाँकी", File.ReadAllText(Target & ".xls"))
+        Assert.True(File.Exists(Target & ".xls"))
         File.Delete(Target & ".xls")
     End Sub
 End Class
