@@ -40,6 +40,7 @@ INSERT INTO subledgers (LedgerNo, TitleNo, TitleText, LedgName, DefIntPct, Defmi
   (5, 60.06, 'कर्मचारी कल्याण कोष', 'Staff welfare fund', 0, 0, 28, 7),
   (5, 60.07, 'मु.अ. कर दिनुपर्ने', 'VAT payable', 0, 0, 28, 7),
   (5, 60.08, 'धरौटी', 'Security deposit', 0, 0, 28, 7),
+  (5, 60.09, 'व्याज कर दिनुपर्ने', 'Tax on interest payable', 0, 0, 28, 5),
   (5, 70.01, 'विक्री मुलतवी', 'Sales pending', 0, 0, 28, 7),
   (5, 70.02, 'दुध विक्री मुलतवी', 'Milk sales pending', 0, 0, 28, 7),
   (4, 80, 'नगद', 'Cash in hand', 0, 0, 19, 0),
@@ -60,7 +61,8 @@ INSERT INTO subledgers (LedgerNo, TitleNo, TitleText, LedgName, DefIntPct, Defmi
   (3, 160.01, 'सामान विक्री', 'Sales income', 0, 0, 10, 0),
   (3, 160.02, 'ऋणबाट व्याज', 'Loan interest income', 0, 0, 11, 2),
   (3, 160.03, 'हर्जाना प्राप्त', 'Penalty income', 0, 0, 12, 4),
-  (3, 160.04, 'दुध विक्री', 'Milk sales income', 0, 0, 10, 0);
+  (3, 160.04, 'दुध विक्री', 'Milk sales income', 0, 0, 10, 0),
+  (3, 160.05, 'खाता बन्द शुल्क', 'Account closing fee', 0, 0, 13, 4);
 
 -- MainGrid settings cells (RowNo, ColNo, NarratText), copied into MainGrid.Cell(RowNo, ColNo) at start.
 INSERT INTO autonarration (RowNo, ColNo, NarratText) VALUES
@@ -68,7 +70,8 @@ INSERT INTO autonarration (RowNo, ColNo, NarratText) VALUES
   (50, 3, 'Example Savings and Credit Cooperative Ltd.'),
   (18, 5, 'पुरानो व्याज प्राप्त'), (19, 5, 'पुरानो व्याज आम्दानीमा'), (22, 5, 'हर्जाना आम्दानी'), (23, 5, 'व्याज/हर्जाना छुट'),
   (3, 6, '1'), (4, 6, '1'), (5, 6, '1'), (6, 6, '1'), (8, 6, '25'), (11, 6, '1'),
-  (17, 6, '80'), (18, 6, '120.01'), (19, 6, '50.01'), (20, 6, '160.02'), (22, 6, '160.03'), (23, 6, '150.03'),
+  (17, 6, '80'), (18, 6, '120.01'), (19, 6, '50.01'), (20, 6, '160.02'), (21, 6, '150.04'), (22, 6, '160.03'), (23, 6, '150.03'),
+  (24, 6, '60.09'), (25, 6, '160.05'),
   (29, 6, '150.05'), (30, 6, '60.01'), (31, 6, '60.06'), (32, 6, '60.03'), (43, 6, '150.06'), (44, 6, '150.07'), (45, 6, '60.02'),
   (47, 6, 'import'),
   (4, 8, 'जम्मा: '), (5, 8, 'औसत: '), (6, 8, 'संख्या: '), (12, 8, ' देखि '), (17, 8, '500'), (19, 8, '500'),
