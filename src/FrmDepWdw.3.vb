@@ -503,9 +503,13 @@ Partial Public Class FrmDepWdw
     ''' The specimen card kept in infophoto.CardIMG, else the signature shown.
     ''' </summary>
     Private Sub ButtCard_Click(sender As Object, e As EventArgs) Handles ButtCard.Click
-        BimCmnd = New MySqlCommand("SELECT CardIMG FROM infophoto WHERE MembIDNO = @MembIDNO", BimConn)
-        BimCmnd.Parameters.AddWithValue("@MembIDNO", Val(LstGrid.Cell(1, 4).Text))
-        Dim Card As Object = BimCmnd.ExecuteScalar()
+        Dim Card As Object = Nothing
+        Try
+            BimCmnd = New MySqlCommand("SELECT CardIMG FROM infophoto WHERE MembIDNO = @MembIDNO", BimConn)
+            BimCmnd.Parameters.AddWithValue("@MembIDNO", Val(LstGrid.Cell(1, 4).Text))
+            Card = BimCmnd.ExecuteScalar()
+        Catch ex As Exception
+        End Try
         If TypeOf Card Is Byte() Then Sho_Image(Image.FromStream(New IO.MemoryStream(CType(Card, Byte())))) Else Sho_Image(MemSign.Image)
     End Sub
 
