@@ -1,23 +1,18 @@
 Public Class FrmDepWdwTests
-    Implements IDisposable
     Private Frm As Soldavo.FrmDepWdw
     Private Const Balance As String = "SELECT SUM(CrdAmtRs - DebAmtRs) FROM mainledger WHERE AccGroup = 30.01 AND IDNO = "
 
-    ''' <summary>Members 1 and 2 with saving accounts 30.01-1 (1000 in, minimum 100) and 30.01-2; the form shown with account 1 chosen by name.</summary>
+    ''' <summary>Members 1 and 2 with saving accounts 30.01-1 (1000 in, minimum 100) and 30.01-2; the form opened from the menu with account 1 chosen by name.</summary>
     Private Sub Open_Account()
-        TestApp.Start()
+        Dim Main As Soldavo.MuliFormNep = TestApp.Start()
         TestApp.Scalar("INSERT INTO infomember (MembIDNO, MemName) VALUES (1, 'राम'), (2, 'सीता');" &
             "INSERT INTO infodeposit (MembIDNO, AccGroup, IDNO, MinBal, StatCode) VALUES (1, 30.01, 1, 100, 0), (2, 30.01, 2, 0, 0);" &
             "INSERT INTO mainledger (MembIDNO, AccGroup, IDNO, TheDate, CrdLedgCode, CrdAmtRs) VALUES (1, 30.01, 1, '2081.04.01', 30.01, 1000)")
-        Frm = New Soldavo.FrmDepWdw
-        Frm.Show()
+        Main.mcDepWithdraw.PerformClick()
+        Frm = TestApp.Forms.FrmDepWdw
         Frm.CmbNameList.SelectedIndex = Frm.CmbNameList.FindString("राम")
         Assert.Equal("1000", Frm.LstGrid.Cell(3, 2).Text)
         Frm.ChkNo.Checked = True
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        If Frm IsNot Nothing Then Frm.Close()
     End Sub
 
     <Fact>
