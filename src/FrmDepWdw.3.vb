@@ -537,6 +537,26 @@ Partial Public Class FrmDepWdw
         TxtAmount.Focus()
     End Sub
 
+    ''' <summary>
+    ''' The first loan this member stands guarantor for, shown in FrmJamaniNep.
+    ''' </summary>
+    Private Sub BtnShowJamani_Click(sender As Object, e As EventArgs) Handles BtnShowJamani.Click
+        BimCmnd = New MySqlCommand("SELECT JamMIDNo, AccGroup, IDNO FROM infojamani WHERE MembIDNO = @MembIDNO ORDER BY RecNo LIMIT 1", BimConn)
+        BimCmnd.Parameters.AddWithValue("@MembIDNO", Val(LstGrid.Cell(1, 4).Text))
+        BimRdr = BimCmnd.ExecuteReader
+        If Not BimRdr.Read Then BimRdr.Close() : Exit Sub
+        Dim LonMID As String = BimRdr(0).ToString, LonGrp As Object = BimRdr(1), LonID As String = BimRdr(2).ToString
+        BimRdr.Close()
+        With FrmJamaniNep
+            .MdiParent = MuliFormNep
+            .Show()
+            .TxtMembIDNo.Text = LstGrid.Cell(1, 4).Text
+            .TxtLonMID.Text = LonMID
+            .CmbAccType.SelectedIndex = .LstAccType.Items.IndexOf(LonGrp)
+            .TxtIDNO.Text = LonID
+        End With
+    End Sub
+
     Private Sub BtnWDSlip_Click(sender As Object, e As EventArgs) Handles BtnWDSlip.Click
         LstGrid.Cell(6, 2).Text = TxtAmount.Text & " " & Akchherupi(TxtAmount.Text)
         LstGrid.Cell(6, 4).Text = TxtWdBy.Text
