@@ -42,6 +42,7 @@ Friend Module TestApp
         Messages.Clear()
         Answer = MsgBoxResult.Yes
         SignInAs = {"admin", "admin"}
+        If Closer Is Nothing Then AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf Close_All
         If Closer IsNot Nothing Then Closer.Dispose()
         Closer = New Timer With {.Interval = 50}
         Closer.Start()
@@ -64,6 +65,19 @@ Friend Module TestApp
             Dim Dest As String = Path.Combine(Application.StartupPath, Src.Substring(Here.Length + 1))
             Directory.CreateDirectory(Path.GetDirectoryName(Dest))
             File.Copy(Src, Dest, True)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Disposes the windows still open when the run ends; left to the finalizers, Mono's finalizers of their
+    ''' drawing buffers run after the display is gone and crash the runner.
+    ''' </summary>
+    Private Sub Close_All(sender As Object, e As EventArgs)
+        For Each Frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Try
+                Frm.Dispose()
+            Catch ex As Exception
+            End Try
         Next
     End Sub
 
