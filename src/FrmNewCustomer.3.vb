@@ -31,38 +31,38 @@ Partial Public Class FrmNewCustomer
     Private Sub Label8_Click(sender As Object, e As EventArgs) Handles Label8.Click
         Srch_Customer("MemPhone", TxtPhone.Text)
     End Sub
-    Private Sub Label45_Click(sender As Object, e As EventArgs)
+    Private Sub Label45_Click(sender As Object, e As EventArgs) Handles Label45.Click
 
     End Sub
     Private Sub TxtMobile_TextChanged(sender As Object, e As EventArgs) Handles TxtMobile.TextChanged
 
     End Sub
 
-    Private Sub txtMemPW_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtMemPW_TextChanged(sender As Object, e As EventArgs) Handles txtMemPW.TextChanged
 
     End Sub
 
-    Private Sub txtMemPW_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub txtMemPW_KeyDown(sender As Object, e As KeyEventArgs) Handles txtMemPW.KeyDown
 
     End Sub
 
-    Private Sub txtMemPW_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtMemPW_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMemPW.KeyPress
         ' Control characters are let through so Backspace still works; Char.IsDigit also accepts
         ' non-ASCII Unicode digits, not just 0-9.
         If Char.IsDigit(e.KeyChar) = False AndAlso Char.IsControl(e.KeyChar) = False Then
             e.Handled = True
         End If
     End Sub
-    Private Sub txtCnfrmPW_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtCnfrmPW_TextChanged(sender As Object, e As EventArgs) Handles txtCnfrmPW.TextChanged
 
     End Sub
 
-    Private Sub txtCnfrmPW_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtCnfrmPW_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCnfrmPW.KeyPress
         If Char.IsDigit(e.KeyChar) = False AndAlso Char.IsControl(e.KeyChar) = False Then
             e.Handled = True
         End If
     End Sub
-    Private Sub Label39_Click(sender As Object, e As EventArgs)
+    Private Sub Label39_Click(sender As Object, e As EventArgs) Handles Label39.Click
         MsgBox(txtMemPW.Text)
         txtMemPW.PasswordChar = Chr(0)
     End Sub
