@@ -105,4 +105,14 @@ Public Class FrmNewCustomerTests
         Assert.Equal({"कृपया सदस्यता खाता नम्वर/नाम उल्लेख गर्नुहोस ।"}, TestApp.Messages)
         Assert.Equal(0L, CLng(TestApp.Scalar("SELECT COUNT(*) FROM infomember")))
     End Sub
+
+    <Fact>
+    Public Sub Enter_moves_to_the_next_field_on_its_tab_and_ends_at_add()
+        Dim Frm As FrmNewCustomer = Open_Form()
+        Raise(Frm.TxtEmail, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Assert.Same(Frm.TbFamily, Frm.TabCustomer.SelectedTab)
+        Assert.True(Frm.TxtCtzNo.Focused)
+        Raise(Frm.TxtPPNo, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Assert.True(Frm.ButtAddNew.Focused)
+    End Sub
 End Class
