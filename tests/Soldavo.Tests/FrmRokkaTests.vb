@@ -1,28 +1,23 @@
 Imports Soldavo
 
 Public Class FrmRokkaTests
-    ''' <summary>Opens the form as FrmDepWdw's hold button does, for account IDNO of the first type of the filter.</summary>
-    Private Function Open_Form(ByVal Filter As Integer, ByVal IDNO As String) As FrmRokka
-        Dim Main As MuliFormNep = TestApp.Forms.MuliFormNep
+    ''' <summary>Member 101 with saving account 30.01-7 and share account 10.01-101; the hold form opened from
+    ''' FrmDepWdw on the saving account chosen by name.</summary>
+    Private Function Open_Form() As FrmRokka
         TestApp.Scalar("INSERT INTO infomember (MembIDNO, MemName) VALUES (101, 'राम')")
         TestApp.Scalar("INSERT INTO infodeposit (MembIDNO, AccGroup, IDNO, StatCode) VALUES (101, 30.01, 7, 0)")
         TestApp.Scalar("INSERT INTO infoshare (MembIDNO, AccGroup, IDNO, StatCode) VALUES (101, 10.01, 101, 0)")
-        Dim Frm As FrmRokka = TestApp.Forms.FrmRokka
-        With Frm
-            .MdiParent = Main
-            .Show()
-            .CmbFilter.SelectedIndex = Filter
-            .CmbAccType.SelectedIndex = 0
-            .TxtIDNO.Text = IDNO
-            .Accnt_Find()
-        End With
-        Return Frm
+        TestApp.Forms.MuliFormNep.mcDepWithdraw.PerformClick()
+        Dim Dep As FrmDepWdw = TestApp.Forms.FrmDepWdw
+        Dep.CmbNameList.SelectedIndex = Dep.CmbNameList.FindString("राम")
+        Dep.ButtRokka.PerformClick()
+        Return TestApp.Forms.FrmRokka
     End Function
 
     <Fact>
     Public Sub A_deposit_account_is_held_listed_and_released()
         TestApp.Start()
-        Dim Frm As FrmRokka = Open_Form(1, "7")
+        Dim Frm As FrmRokka = Open_Form()
         Assert.Equal({"101", "राम"}, {Frm.TxtMembID.Text, Frm.CmbNameList.Text})
         Frm.TxtReson.Text = "ऋणको जमानी"
         Frm.ButtRokka.PerformClick()
@@ -40,11 +35,15 @@ Public Class FrmRokkaTests
     <Fact>
     Public Sub An_unknown_share_account_cannot_be_held()
         TestApp.Start()
-        Dim Frm As FrmRokka = Open_Form(0, "7")
+        Dim Frm As FrmRokka = Open_Form()
+        Frm.CmbFilter.SelectedIndex = 0
+        Frm.CmbAccType.SelectedIndex = 0
         Assert.Equal("साधारण शेयर M 10.01", Frm.CmbAccType.Text)
+        Frm.TxtIDNO.Text = "7"
+        FormDriver.Raise(Frm.TxtIDNO, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Assert.False(Frm.ButtRokka.Enabled)
         Frm.TxtIDNO.Text = "101"
-        Frm.Accnt_Find()
+        FormDriver.Raise(Frm.TxtIDNO, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Assert.True(Frm.ButtRokka.Enabled)
     End Sub
 
@@ -54,7 +53,7 @@ Public Class FrmRokkaTests
         TestApp.Scalar("INSERT INTO userlist (IDNO, UserName, UserPword, DepLevel, BrCode, StatCode) VALUES (2, 'clerk', 'pw', '111110000', 1, 0)")
         TestApp.SignInAs = {"clerk", "pw"}
         TestApp.Forms.MuliFormNep.mcLogOut.PerformClick()
-        Dim Frm As FrmRokka = Open_Form(1, "7")
+        Dim Frm As FrmRokka = Open_Form()
         Assert.True(Frm.ButtRokka.Enabled)
         Assert.False(Frm.ButtFukuwa.Enabled)
     End Sub
