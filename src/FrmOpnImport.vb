@@ -488,9 +488,9 @@ Public Class FrmOpnImport
                     End If
                 End If
 
-                ' Setting TxtLine fires TxtLine_TextChanged, which resizes the grid again. With 10
-                ' used rows, Rows is 11, TxtLine becomes 8 and Rows then becomes 12.
-                TxtLine.Text = .Rows - 3
+                ' Setting TxtLine fires TxtLine_TextChanged, which sizes the grid to TxtLine + 4 rows,
+                ' the last one read by the imports. With 10 used rows, Rows is 11 and stays 11.
+                TxtLine.Text = .Rows - 4
             End If
         End With
         Me.Cursor = Cursors.Default

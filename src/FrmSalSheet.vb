@@ -96,7 +96,7 @@ Public Class FrmSalSheet
     Sub Show_Statement()
         Dim tbl, qrystr As String
         Dim Yearled As String
-        Yearled = If(TxtStDate.Text < MuliFormNep.MainGrid.Cell(29, 2).Text, "pastyear", "mainledger")
+        Yearled = If(TxtStDate.Text < MuliFormNep.MainGrid.Cell(32, 2).Text, "pastyear", "mainledger")
         Dim branch As String
         ' The branch code is taken as the list position plus one, which matches only while
         ' cmbBranch keeps the main form's order. With no selection, every branch is included.
@@ -368,11 +368,10 @@ Public Class FrmSalSheet
             ' The connection is reopened only if it was closed, and it stays open between rows.
             If BimConn.State = ConnectionState.Closed Then BimConn.Open()
             With BimGrid
-                ' MembIDNO takes column 2 and IDNO takes column 5. Show_Employee fills column 2
-                ' from s.IDNO and column 5 from s.membidno, so the two variables carry those
-                ' fields in that order. Both are set from the grid only here, once per row.
-                MembIDNO = Val(.Cell(ctr, 2).Text)
-                IDNO = Val(.Cell(ctr, 5).Text)
+                ' Show_Employee fills column 2 from s.IDNO and column 5 from s.membidno. Both are
+                ' set from the grid only here, once per row.
+                MembIDNO = Val(.Cell(ctr, 5).Text)
+                IDNO = Val(.Cell(ctr, 2).Text)
 
                 '========================== Posting trasection to database ===========================================================
 
@@ -386,7 +385,7 @@ Public Class FrmSalSheet
                     Cmnda.ExecuteNonQuery()
                     ' This call overwrites IDNO, AccGrpCol and AccGrpVal for the rest of the row.
                     ' Every later insert in the same row, including the first insert of each
-                    ' following block, uses the IDNO it chose rather than column 5.
+                    ' following block, uses the IDNO it chose rather than column 2.
                     Make_AcGrpCol_AcGrpVal_IDNO(6, 12)
                     qrystr = "INSERT INTO mainledger (AccType, MembIDNO, IDNO " & AccGrpCol & ", TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, BrCode, EntryBy, ModiBy) VALUES (148, " & MembIDNO & ", " & IDNO & " " & AccGrpVal & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", 0, " & Val(MuliFormNep.MainGrid.Cell(6, 12).Text) & ", @Particular, 0, " & Val(.Cell(ctr, 6).Text) & ", 0, @DebNote, @CrdNote, 0, 0, " & MuliFormNep.MainGrid.Cell(19, 2).Text & ", @EntryBy,'-')"
                     Dim Cmndb As New MySqlCommand(qrystr, BimConn)

@@ -155,58 +155,58 @@ Public Class FrmSalSheetEng
                 If Val(.Cell(PrivivikCnt, 6).Text) > 0 Then
                     ' Columns 6, 7 and 8 use their own debit ledgers and credit the ledger in cell
                     ' (28,4).
-                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(24, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(17, 6).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 6).Text) & ", " & Val(.Cell(PrivivikCnt, 6).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
+                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(17, 6).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 6).Text) & ", " & Val(.Cell(PrivivikCnt, 6).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
                     PrivivikCmnd = New MySqlCommand(PrivivikQuery, PrivivikConn)
-                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(23, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(30, 2).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@Particular", .Cell(4, 3).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@DebNote", .Cell(PrivivikCnt, 3).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@CrdNote", .Cell(6, 6).Text & ", " & CmbMonth.Text)
-                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(19, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
                     PrivivikCmnd.ExecuteNonQuery()
                 End If
                 If Val(.Cell(PrivivikCnt, 7).Text) > 0 Then
-                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(24, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(5, 4).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 7).Text) & ", " & Val(.Cell(PrivivikCnt, 7).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
+                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(5, 4).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 7).Text) & ", " & Val(.Cell(PrivivikCnt, 7).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
                     PrivivikCmnd = New MySqlCommand(PrivivikQuery, PrivivikConn)
-                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(23, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(30, 2).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@Particular", .Cell(6, 7).Text & " [" & CmbMonth.Text & "]")
                     PrivivikCmnd.Parameters.AddWithValue("@DebNote", .Cell(PrivivikCnt, 3).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@CrdNote", .Cell(6, 7).Text & ", " & CmbMonth.Text)
-                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(19, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
                     PrivivikCmnd.ExecuteNonQuery()
                 End If
                 If Val(.Cell(PrivivikCnt, 8).Text) > 0 Then
-                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(24, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(6, 4).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 8).Text) & ", " & Val(.Cell(PrivivikCnt, 8).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
+                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(6, 4).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 8).Text) & ", " & Val(.Cell(PrivivikCnt, 8).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
                     PrivivikCmnd = New MySqlCommand(PrivivikQuery, PrivivikConn)
-                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(23, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(30, 2).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@Particular", .Cell(6, 8).Text & " [" & CmbMonth.Text & "]")
                     PrivivikCmnd.Parameters.AddWithValue("@DebNote", .Cell(PrivivikCnt, 3).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@CrdNote", .Cell(6, 8).Text & ", " & CmbMonth.Text)
-                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(19, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
                     PrivivikCmnd.ExecuteNonQuery()
                 End If
                 ' PFAdd and PFCut go out as one entry for their sum, for example 2000 + 2000 =
                 ' 4000. That entry debits the ledger in cell (28,4) and credits the one in cell
                 ' (7,4).
                 If Val(.Cell(PrivivikCnt, 8).Text) + Val(.Cell(PrivivikCnt, 9).Text) > 0 Then
-                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(24, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(7, 4).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 8).Text) + Val(.Cell(PrivivikCnt, 9).Text) & ", " & Val(.Cell(PrivivikCnt, 8).Text) + Val(.Cell(PrivivikCnt, 9).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
+                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(7, 4).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 8).Text) + Val(.Cell(PrivivikCnt, 9).Text) & ", " & Val(.Cell(PrivivikCnt, 8).Text) + Val(.Cell(PrivivikCnt, 9).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
                     PrivivikCmnd = New MySqlCommand(PrivivikQuery, PrivivikConn)
-                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(23, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(30, 2).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@Particular", .Cell(6, 9).Text & " [" & CmbMonth.Text & "]")
                     PrivivikCmnd.Parameters.AddWithValue("@DebNote", .Cell(PrivivikCnt, 3).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@CrdNote", .Cell(6, 9).Text & ", " & CmbMonth.Text)
-                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(19, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
                     PrivivikCmnd.ExecuteNonQuery()
                 End If
                 ' The column 10 amount also debits the ledger in cell (28,4), crediting the one in
                 ' cell (3,6).
                 If Val(.Cell(PrivivikCnt, 10).Text) > 0 Then
-                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(24, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(3, 6).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 10).Text) & ", " & Val(.Cell(PrivivikCnt, 10).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
+                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(3, 6).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 10).Text) & ", " & Val(.Cell(PrivivikCnt, 10).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
                     PrivivikCmnd = New MySqlCommand(PrivivikQuery, PrivivikConn)
-                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(23, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(30, 2).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@Particular", .Cell(6, 10).Text & " [" & CmbMonth.Text & "]")
                     PrivivikCmnd.Parameters.AddWithValue("@DebNote", .Cell(PrivivikCnt, 3).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@CrdNote", .Cell(6, 10).Text & ", " & CmbMonth.Text)
-                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(19, 2).Text)
+                    PrivivikCmnd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
                     PrivivikCmnd.ExecuteNonQuery()
                 End If
             End With

@@ -55,8 +55,8 @@ Public Class ExcelTests
                 Assert.Equal("गीता", .Cell(4, 3).Text)
                 Assert.Equal("2081.04.01", .Cell(4, 22).Text)
                 Assert.Equal(23, .Cols)
-                Assert.Equal("2", Frm.TxtLine.Text)
-                Assert.Equal(6, .Rows)
+                Assert.Equal("1", Frm.TxtLine.Text)
+                Assert.Equal(5, .Rows)
             End With
         Finally
             File.Delete(FileName)
