@@ -70,7 +70,7 @@ Public Class FrmMilkCollRep
             If BimConn.State = ConnectionState.Closed Then BimConn.Open()
             Dim RepCmd As New MySqlCommand("SELECT c.TheDate AS `मिति`, c.MembIDNO AS `सदस्य नं.`, m.MemName AS `नाम`, c.MilkQty AS `परिमाण`, c.FatRead AS `फ्याट`, c.SNFRead AS `एस.एन.एफ.`, " &
                 "c.MilkRate AS `दर`, ROUND(c.MilkQty * c.MilkRate, 2) AS `रकम`, c.VoucherNo AS `भौचर नं.`, c.Remarks AS `कैफियत` " &
-                "FROM milkcoll c LEFT JOIN infomember m ON m.MembIDNO = c.MembIDNO " &
+                "FROM milkcoll c LEFT JOIN infomilk k ON k.IDNO = c.MembIDNO LEFT JOIN infomember m ON m.MembIDNO = k.MembIDNO " &
                 "WHERE IFNULL(c.InType, 0) = @InType AND c.TheDate >= @StDate AND c.TheDate <= @EnDate ORDER BY c.DateSN, c.RecNo", BimConn)
             RepCmd.Parameters.AddWithValue("@InType", CmbInType.SelectedIndex)
             RepCmd.Parameters.AddWithValue("@StDate", TxtStDate.Text)

@@ -38,6 +38,7 @@ Public Class FrmMilkSalesRetTests
         Application.DoEvents()
         Dim Rep As FrmMilkCollRep = TestApp.Forms.FrmMilkCollRep
         Assert.Equal(2, Rep.CmbInType.SelectedIndex)
+        Assert.Equal("राम", Rep.BimGrid.Cell(1, 3).Text)
         Assert.Equal("2.5", Rep.BimGrid.Cell(1, 4).Text)
         Assert.Equal("150", Rep.BimGrid.Cell(1, 8).Text)
     End Sub
