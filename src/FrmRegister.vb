@@ -101,7 +101,7 @@ Public Class FrmRegister
             abc += 1
         Loop While abc <= 119
         logmsg = "Software Registered successfully"
-        Write(logmsg)
+        Write_Logs(logmsg)
         MsgBox("Registration completed.")
     End Sub
     Public Sub MyDB_Mack()
