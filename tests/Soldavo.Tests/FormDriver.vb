@@ -2,13 +2,12 @@ Imports System.Reflection
 Imports Soldavo
 
 ''' <summary>
-''' Drives what a user does on a form the tests cannot click: raises a control's events, and answers the
-''' save dialog (with SavePath) and the print preview (closed, noted in Previewed) while a button waits on them.
+''' Drives what a user does on a form the tests cannot click: raises a control's events, clicks grid cells,
+''' closes a print preview a button waits on; Post writes a voucher into the ledger.
 ''' </summary>
 Friend Module FormDriver
-    Friend SavePath As String
     Friend Previewed As Boolean
-    Private WithEvents Answerer As Timer
+    Private WithEvents Closer As Timer
 
     Friend Sub Raise(ByVal Ctl As Control, ByVal Handler As String, ByVal Args As EventArgs)
         GetType(Control).GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ctl, {Args})
@@ -29,24 +28,21 @@ Friend Module FormDriver
             Vals & DebCode & ", 0, " & Amt & ", 0), " & Vals & "0, " & CrdCode & ", 0, " & Amt & ")")
     End Sub
 
-    Friend Sub Answer_Dialogs(ByVal SaveTo As String)
-        SavePath = SaveTo : Previewed = False
-        If Answerer IsNot Nothing Then Answerer.Dispose()
-        Answerer = New Timer With {.Interval = 50}
-        Answerer.Start()
+    ''' <summary>Closes the next print preview that shows (again until it is gone), noting it in Previewed.</summary>
+    Friend Sub Close_Preview()
+        Previewed = False
+        If Closer IsNot Nothing Then Closer.Dispose()
+        Closer = New Timer With {.Interval = 50}
+        Closer.Start()
     End Sub
 
-    Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
-        For Each Frm As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Not Frm.Visible Then Continue For
-            If TypeOf Frm Is PrintPreviewDialog Then
-                Previewed = True
-                Frm.Close()
-            ElseIf Frm.Text = "Save As" Then
-                Dim Ctls As List(Of Control) = Frm.Controls.Cast(Of Control).ToList()
-                Ctls.OfType(Of ComboBox).First(Function(C) C.GetType() Is GetType(ComboBox) AndAlso C.DropDownStyle = ComboBoxStyle.DropDown).Text = SavePath
-                Ctls.OfType(Of Button).First(Function(B) B.Text = "Save").PerformClick()
-            End If
-        Next
+    Private Sub Closer_Tick(sender As Object, e As EventArgs) Handles Closer.Tick
+        Dim Preview As Form = Application.OpenForms.OfType(Of PrintPreviewDialog).FirstOrDefault(Function(F) F.Visible)
+        If Preview IsNot Nothing Then
+            Previewed = True
+            Preview.Close()
+        ElseIf Previewed Then
+            Closer.Stop()
+        End If
     End Sub
 End Module

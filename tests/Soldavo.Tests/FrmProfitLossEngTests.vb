@@ -24,7 +24,7 @@ Public Class FrmProfitLossEngTests
             Assert.Equal("In words : Rupees Four Hundred Fifty Only", .Cell(112, 1).Text)
         End With
         Dim Target As String = Path.Combine(Path.GetTempPath(), "pl" & Guid.NewGuid().ToString("N"))
-        FormDriver.Answer_Dialogs(Target)
+        FileDialogs.Pick(TestApp.Forms.MuliFormNep.SVDlg, Target)
         Frm.ButtExport.PerformClick()
         Assert.True(File.Exists(Target & ".xls"))
         File.Delete(Target & ".xls")

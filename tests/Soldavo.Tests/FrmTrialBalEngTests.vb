@@ -29,9 +29,10 @@ Public Class FrmTrialBalEngTests
         Assert.Equal("जम्मा: 950, औसत: 950, संख्या: 1", TestApp.Forms.MuliFormNep.LblJodJamma.Text)
 
         Dim Target As String = Path.Combine(Path.GetTempPath(), "trial" & Guid.NewGuid().ToString("N"))
-        FormDriver.Answer_Dialogs(Target)
+        FormDriver.Close_Preview()
         Frm.ButtPrint.PerformClick()
         Assert.True(FormDriver.Previewed)
+        FileDialogs.Pick(TestApp.Forms.MuliFormNep.SVDlg, Target)
         Frm.ButtExport.PerformClick()
         Assert.True(File.Exists(Target & ".xls"))
         File.Delete(Target & ".xls")

@@ -36,7 +36,7 @@ Public Class FrmsubledgerTests
         Assert.Equal("तलव तथा भत्ता खर्च", Frm.BimGrid.Cell(Row_Of(Frm.BimGrid, "150.05"), 3).Text)
 
         Dim Target As String = Path.Combine(Path.GetTempPath(), "sl" & Guid.NewGuid().ToString("N"))
-        FormDriver.Answer_Dialogs(Target)
+        FileDialogs.Pick(TestApp.Forms.MuliFormNep.SVDlg, Target)
         Frm.ButtExport.PerformClick()
         Assert.True(File.Exists(Target & ".xls"))
         File.Delete(Target & ".xls")
@@ -75,7 +75,7 @@ Public Class FrmsubledgerTests
         Assert.Equal("तलव तिर्न बाँकी|28|5", TestApp.Scalar("SELECT CONCAT(TitleText, '|', GrpCode, '|', LedgerNo) FROM subledgers WHERE TitleNo = 60.01"))
 
         Dim Target As String = Path.Combine(Path.GetTempPath(), "sle" & Guid.NewGuid().ToString("N"))
-        FormDriver.Answer_Dialogs(Target)
+        FileDialogs.Pick(TestApp.Forms.MuliFormNep.SVDlg, Target)
         Frm.ButtExport.PerformClick()
         Assert.True(File.Exists(Target & ".xls"))
         File.Delete(Target & ".xls")
