@@ -184,3 +184,6 @@ CREATE TABLE IF NOT EXISTS approvequery (RecNo INT NOT NULL AUTO_INCREMENT, Vouc
   EntryBy VARCHAR(45), ApproveCode INT DEFAULT 0, PRIMARY KEY (RecNo));
 CREATE TABLE IF NOT EXISTS approvesms (RecNo INT NOT NULL AUTO_INCREMENT, VoucherNo DOUBLE, SMSBody TEXT, Mobile VARCHAR(15),
   EntryBy VARCHAR(45), ApproveCode INT DEFAULT 0, PRIMARY KEY (RecNo));
+-- FrmDayEndEng reads the failed repayment schedules at load, before any structure update has run.
+CREATE TABLE IF NOT EXISTS paybackfail (RecNo INTEGER PRIMARY KEY NOT NULL, TheDate VARCHAR(15), MembIDNO DOUBLE, AccGroup DOUBLE,
+  IDNO DOUBLE, UserName VARCHAR(45), BrCode INTEGER, UpdCode INTEGER);
