@@ -15,6 +15,8 @@ if ! mysqladmin ping >/dev/null 2>&1; then
   mysqladmin ping >/dev/null 2>&1 || { echo "MariaDB did not start" >&2; exit 1; }
 fi
 
+# The program's SQL was written for MySQL's permissive mode: the server takes it as it is.
+$SQL -e "SET GLOBAL sql_mode = 'NO_ENGINE_SUBSTITUTION'"
 [ "$1" = "--reset" ] && $SQL -e "DROP DATABASE IF EXISTS Soldavo"
 $SQL -e "CREATE USER IF NOT EXISTS 'soldavo'@'localhost' IDENTIFIED BY 'soldavo';
   CREATE USER IF NOT EXISTS 'soldavo'@'127.0.0.1' IDENTIFIED BY 'soldavo';

@@ -249,7 +249,7 @@ Partial Public Class MuliFormNep
     End Sub
 
     Private Sub mcNewEmployee_Click(sender As Object, e As EventArgs) Handles mcNewEmployee.Click, SSMEmpAc.Click
-        Open_Form(If(EngMode, CType(FrmNewStaffEng, Form), FrmNewStaff), 22, 4, 3)
+        Open_Form(FrmNewStaff, 22, 4, 3)
     End Sub
 
     Private Sub mcNewMicroGrp_Click(sender As Object, e As EventArgs) Handles mcNewMicroGrp.Click

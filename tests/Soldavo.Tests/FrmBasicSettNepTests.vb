@@ -27,7 +27,6 @@ Public Class FrmBasicSettNepTests
     <Fact>
     Public Sub A_bulk_interest_raise_changes_the_type_and_writes_history()
         Dim Main As MuliFormNep = TestApp.Start()
-        DBupdate.Upd_DB_Structre()
         TestApp.Scalar("INSERT INTO infodeposit (MembIDNO, AccGroup, IDNO, IntRate) VALUES (101, 30.01, 1, 6), (102, 30.01, 2, 7), (103, 30.02, 3, 10)")
         Dim Frm As FrmBasicSettNep = Open_Form(Main)
         Frm.TabControl1.SelectedTab = Frm.TabPage3

@@ -3,7 +3,6 @@ Imports Soldavo
 Public Class FrmDayEndEngTests
     Private Function Open_Form(ByVal FailedLoans As Integer) As FrmDayEndEng
         Dim Main As MuliFormNep = TestApp.Start()
-        DBupdate.Upd_DB_Structre()
         For I As Integer = 1 To FailedLoans
             TestApp.Scalar("INSERT INTO paybackfail (RecNo, TheDate, MembIDNO, AccGroup, IDNO, UserName, BrCode, UpdCode) VALUES (" & I & ", '2081.04.01', 101, 110.01, " & I + 2 & ", 'admin', 1, 0)")
         Next

@@ -5,7 +5,6 @@ Public Class FrmDepActPasTests
     ''' member 102 saved 300 on 2081.01.10 only.</summary>
     Private Function Show_List(ByVal Irregular As Boolean) As FrmDepActPas
         Dim Main As MuliFormNep = TestApp.Start()
-        DBupdate.Upd_DB_Structre()
         TestApp.Scalar("INSERT INTO infomember (MembIDNO, MemName, MemMobile) VALUES (101, 'राम', '9800000001'), (102, 'सीता', '9800000002')")
         TestApp.Scalar("INSERT INTO infodeposit (MembIDNO, AccGroup, IDNO, StatCode, BrCode) VALUES (101, 30.01, 7, 0, 1), (102, 30.01, 8, 0, 1)")
         FormDriver.Post("2081.04.01", 80, 30.01, 500, 101, 30.01, 7)

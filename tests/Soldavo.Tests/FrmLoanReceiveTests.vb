@@ -40,6 +40,7 @@ Public Class FrmLoanReceiveTests
 
         Assert.Equal(2000, Ledger("IF(CrdLedgCode = 110.01, CrdAmtRs, 0)"))
         Assert.Equal(30, Ledger("IF(CrdLedgCode = 160.02, CrdAmtRs, 0)"))
+        Assert.Equal("ऋणको व्याज प्राप्त", TestApp.Scalar("SELECT Particular FROM mainledger WHERE CrdLedgCode = 160.02"))
         Assert.Equal(3, Ledger("IF(CrdLedgCode = 160.03, CrdAmtRs, 0)"))
         Assert.Equal(2033, Ledger("IF(DebLedgCode = 80, DebAmtRs, 0)"))
         Assert.Equal(2033, Val(TestApp.Scalar("SELECT TotAmt FROM loanreceipt").ToString))

@@ -2,10 +2,9 @@ Imports System.Reflection
 Imports Soldavo
 
 Public Class FrmMilkSalesRetTests
-    ''' <summary>The milk tables come from the structure update; member 101 holds milk account 5.</summary>
+    ''' <summary>Member 101 holds milk account 5.</summary>
     Private Function Open_Bill() As FrmMilkSalesRet
         Dim Main As MuliFormNep = TestApp.Start()
-        DBupdate.Upd_DB_Structre()
         TestApp.Scalar("INSERT INTO infomember (MembIDNO, MemName, MemVDCMP, MemWardNo, MemTole) VALUES (101, 'राम', 'धुलिखेल', 3, 'बजार');" &
             "INSERT INTO infomilk (MembIDNO, IDNO, RecordNo) VALUES (101, 5, 1)")
         TestApp.Messages.Clear()

@@ -2,12 +2,9 @@ Imports System.Reflection
 Imports Soldavo
 
 Public Class FrmNewMilkTests
-    ''' <summary>
-    ''' The milk tables come from the program's own structure update; member 101 exists.
-    ''' </summary>
+    ''' <summary>On the fresh database, member 101 exists.</summary>
     Private Function Open_Form() As FrmNewMilk
         Dim Main As MuliFormNep = TestApp.Start()
-        DBupdate.Upd_DB_Structre()
         TestApp.Scalar("INSERT INTO infomember (MembIDNO, MemName) VALUES (101, 'राम')")
         Main.mcMilkAcc.PerformClick()
         Return TestApp.Forms.FrmNewMilk

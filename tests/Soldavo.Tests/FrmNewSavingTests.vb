@@ -39,6 +39,21 @@ Public Class FrmNewSavingTests
     End Sub
 
     <Fact>
+    Public Sub Signed_in_with_English_the_twin_form_adds_an_account()
+        Dim Main = TestApp.Start()
+        Assert.True(Main.Sign_In("admin", "admin", True))
+        TestApp.Scalar("INSERT INTO infomember (MembIDNO, MemName) VALUES (7, 'Ram Thapa')")
+        Main.mcNewSaving.PerformClick()
+        Dim Frm As Soldavo.FrmNewSavingEng = TestApp.Forms.FrmNewSavingEng
+        Frm.TxtMembIDNo.Text = "7"
+        Frm.CmbAccType.SelectedIndex = 0
+        Frm.TxtIDNO.Text = "5"
+        Frm.ButtAddNew.PerformClick()
+        Assert.Contains("New saving account has been created.", TestApp.Messages)
+        Assert.Equal("7|30.01|5|6", TestApp.Scalar("SELECT CONCAT_WS('|', MembIDNO, AccGroup, IDNO, IntRate) FROM infodeposit"))
+    End Sub
+
+    <Fact>
     Public Sub Update_keeps_the_old_row_in_historydeposit()
         Dim Frm = Open_Saving()
         Add_Account(Frm)

@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Reflection
 Imports Soldavo
 
@@ -51,20 +50,17 @@ Public Class FrmNewStaffTests
     End Sub
 
     <Fact>
-    Public Sub The_English_staff_form_exports_its_list_to_a_workbook()
+    Public Sub Signed_in_with_English_the_staff_item_opens_the_whole_staff_form()
         Dim Main As MuliFormNep = TestApp.Start()
         Assert.True(Main.Sign_In("admin", "admin", True))
+        TestApp.Scalar("INSERT INTO infomember (MembIDNO, MemName) VALUES (101, 'Ram')")
         Main.mcNewEmployee.PerformClick()
-        Dim Frm As FrmNewStaffEng = TestApp.Forms.FrmNewStaffEng
-        Dim FileName As String = Path.Combine(Path.GetTempPath(), "staff-" & Guid.NewGuid().ToString("N"))
-        FileDialogs.Pick(Main.SVDlg, FileName)
-        Frm.ButtExport.PerformClick()
-        Try
-            Assert.True(File.Exists(FileName & ".xls"))
-            Assert.Contains("रिपोर्ट एक्सेलमा सुरक्षित भयो ।" & vbCrLf & FileName, TestApp.Messages)
-        Finally
-            File.Delete(FileName & ".xls")
-        End Try
+        Dim Frm As FrmNewStaff = TestApp.Forms.FrmNewStaff
+        Assert.True(Frm.Visible)
+        Find(Frm, "101")
+        Frm.TxtIDNO.Text = "3"
+        Frm.ButtAddNew.PerformClick()
+        Assert.Equal("3|Ram", TestApp.Scalar("SELECT CONCAT_WS('|', IDNO, ShortName) FROM infostaff WHERE MembIDNO = 101"))
     End Sub
 End Class
 

@@ -4,7 +4,6 @@ Public Class FrmPearlsTests
     <Fact>
     Public Sub The_ratios_are_worked_out_from_the_ledger_and_checked_against_their_limits()
         Dim Main As MuliFormNep = TestApp.Start()
-        DBupdate.Upd_DB_Structre()
         Dim Today As String = Main.MainGrid.Cell(30, 2).Text
         TestApp.Scalar("INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, DebLedgCode, DebAmtRs, CrdLedgCode, CrdAmtRs) VALUES (1, '" & Today & "', " & MoreJOBs.DateSN(Today) & ", 80, 5000, 30.01, 5000)")
         Main.mcPEARLS.PerformClick()
@@ -23,7 +22,6 @@ Public Class FrmPearlsTests
     <Fact>
     Public Sub With_no_postings_every_ratio_row_is_hidden()
         Dim Main As MuliFormNep = TestApp.Start()
-        DBupdate.Upd_DB_Structre()
         Main.mcPEARLS.PerformClick()
         Dim Frm As FrmPearls = TestApp.Forms.FrmPearls
         Frm.ButtShow.PerformClick()

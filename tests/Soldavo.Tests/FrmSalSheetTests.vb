@@ -4,7 +4,6 @@ Public Class FrmSalSheetTests
     <Fact>
     Public Sub The_month_sheet_is_shown_posted_to_the_ledger_and_reported()
         Dim Main As MuliFormNep = TestApp.Start()
-        DBupdate.Upd_DB_Structre()
         TestApp.Scalar("INSERT INTO infomember (MembIDNO, MemName) VALUES (101, 'राम');" &
             "INSERT INTO infostaff (MembIDNO, IDNO, Post, SalaryScale, GradeNo, GradeRate, Allowance, PFAdd, PFCut, StatCode, BrCode) VALUES (101, 3, 'लेखापाल', 30000, 2, 500, 1000, 3000, 3000, 0, 1)")
         Main.mcSalSheet.PerformClick()
@@ -48,11 +47,13 @@ Public Class FrmSalSheetTests
     Public Sub The_English_sheet_posts_on_the_working_day_under_the_user()
         Dim Main As MuliFormNep = TestApp.Start()
         Assert.True(Main.Sign_In("admin", "admin", True))
-        TestApp.Scalar("INSERT INTO infomember (MembIDNO, MemName, FullName) VALUES (101, 'राम', 'Ram');" &
-            "INSERT INTO infostaff (MembIDNO, IDNO, EmpPost, EmpLevel, BasicScale, AllowRs, PFAdd, PFCut, accStat) VALUES (101, 3, 'Accountant', '4', 20000, 5000, 2000, 2000, 0)")
+        ' The staff as FrmNewStaff writes them.
+        TestApp.Scalar("INSERT INTO infomember (MembIDNO, MemName) VALUES (101, 'Ram');" &
+            "INSERT INTO infostaff (MembIDNO, IDNO, Post, GradeNo, SalaryScale, Allowance, PFAdd, PFCut, StatCode) VALUES (101, 3, 'Accountant', 4, 20000, 5000, 2000, 2000, 0)")
         Main.mcSalSheet.PerformClick()
         Dim Frm As FrmSalSheetEng = TestApp.Forms.FrmSalSheetEng
         Frm.ButtShow.PerformClick()
+        Assert.Equal("Ram|Accountant|4", Frm.PrivivikGrid.Cell(7, 3).Text & "|" & Frm.PrivivikGrid.Cell(7, 4).Text & "|" & Frm.PrivivikGrid.Cell(7, 5).Text)
         ' Tax 1% of basic, allowance and PF addition; net = basic + allowance - (PF cut + tax).
         Assert.Equal("270", Frm.PrivivikGrid.Cell(7, 10).Text)
         Assert.Equal("22730", Frm.PrivivikGrid.Cell(100, 11).Text)
@@ -65,5 +66,7 @@ Public Class FrmSalSheetTests
         Assert.Contains("Transaction has been submitted.", TestApp.Messages)
         Assert.Equal(5L, CLng(TestApp.Scalar("SELECT COUNT(*) FROM mainledger WHERE MembIDNO = 101 AND TheDate = '2081.04.01' AND TheDateSN = " & Main.MainGrid.Cell(31, 2).Text & " AND EntryBy = 'admin'")))
         Assert.Equal(20000.0, CDbl(TestApp.Scalar("SELECT DebAmtRs FROM mainledger WHERE DebNote = 'Ram' ORDER BY TransCode LIMIT 1")))
+        Assert.Equal(0L, CLng(TestApp.Scalar("SELECT COUNT(*) FROM mainledger WHERE DebLedgCode = 0 OR CrdLedgCode = 0")))
+        Assert.Equal("150.07/60.01", TestApp.Scalar("SELECT CONCAT(DebLedgCode, '/', CrdLedgCode) FROM mainledger WHERE DebAmtRs = 5000"))
     End Sub
 End Class
