@@ -24,7 +24,8 @@ Public Class FrmDayEndEng
                 ButtClosing.Enabled = False
                 FrmPBUpdates.BimGrid.DataSource = PbTbl
                 FrmPBUpdates.MdiParent = MuliFormNep
-                FrmPBUpdates.Show()
+                ' Shown once this form is up, so that the list comes in front of it.
+                BeginInvoke(New MethodInvoker(AddressOf FrmPBUpdates.Show))
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)

@@ -162,6 +162,10 @@ Partial Public Class MuliFormNep
         If Not Found Then Return False
         EngMode = English
         Load_Settings()
+        ' Hidden or disabled in the designer until a user who may use them has signed in.
+        mcRegister.Visible = Val(Mid(MainGrid.Cell(26, 2).Text, 1, 1)) <> 0
+        mnuOffice.Enabled = Val(Mid(MainGrid.Cell(25, 2).Text, 1, 1)) <> 0
+        mcTulbar.Visible = True
         Return True
     End Function
 
@@ -307,6 +311,11 @@ Partial Public Class MuliFormNep
 
     Private Sub mcMilkAcc_Click(sender As Object, e As EventArgs) Handles mcMilkAcc.Click
         Open_Form(FrmNewMilk, 22, 4, 1)
+    End Sub
+
+    Private Sub mcMilkColl_Click(sender As Object, e As EventArgs) Handles mcMilkColl.Click
+        Open_Form(FrmMilkCollRep, 22, 4, 5)
+        If FrmMilkCollRep.Visible Then FrmMilkCollRep.CmbInType.SelectedIndex = 0
     End Sub
 
     Private Sub RetailToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RetailToolStripMenuItem.Click

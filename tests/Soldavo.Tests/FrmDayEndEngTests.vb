@@ -20,6 +20,7 @@ Public Class FrmDayEndEngTests
         Assert.False(Frm.ButtClosing.Enabled)
         Dim Check As FrmPBUpdates = TestApp.Forms.FrmPBUpdates
         Assert.True(Check.Visible)
+        Assert.Same(Check, TestApp.Forms.MuliFormNep.ActiveMdiChild)
         Assert.Equal(2, Check.BimGrid.Rows)
         FormDriver.Click_Cell(Check.BimGrid, 1, 5)
         Assert.Equal({"3", "व्यापार कर्जा M 110.01"}, {TestApp.Forms.Frmpayback.TxtIDNO.Text, TestApp.Forms.Frmpayback.CmbAccType.Text})

@@ -43,6 +43,18 @@ Public Class FrmMilkSalesRetTests
     End Sub
 
     <Fact>
+    Public Sub The_collection_item_lists_the_milk_collected()
+        Open_Bill().Close()
+        TestApp.Scalar("INSERT INTO milkcoll (MembIDNO, TheDate, DateSN, MilkQty, MilkRate, InType) VALUES (5, '2081.04.01', 1, 12, 50, 0), (5, '2081.04.01', 1, 3, 60, 2)")
+        TestApp.Forms.MuliFormNep.mcMilkColl.PerformClick()
+        Application.DoEvents()
+        Dim Rep As FrmMilkCollRep = TestApp.Forms.FrmMilkCollRep
+        Assert.Equal(0, Rep.CmbInType.SelectedIndex)
+        Assert.Equal(2, Rep.BimGrid.Rows)
+        Assert.Equal("राम|12|600", Rep.BimGrid.Cell(1, 3).Text & "|" & Rep.BimGrid.Cell(1, 4).Text & "|" & Rep.BimGrid.Cell(1, 8).Text)
+    End Sub
+
+    <Fact>
     Public Sub Cash_short_of_the_total_without_an_account_number_is_refused()
         Dim Frm As FrmMilkSalesRet = Open_Bill()
         Frm.CmbMilk.SelectedIndex = 0

@@ -9,6 +9,7 @@ Public Class FrmNepCalTests
     <Fact>
     Public Sub The_month_of_the_working_day_is_laid_out_by_weekday_and_paged_across_the_year()
         Dim Main As MuliFormNep = TestApp.Start()
+        Assert.True(Main.mnuOffice.Enabled)
         Main.mcNepCal.PerformClick()
         Dim Frm As FrmNepCal = TestApp.Forms.FrmNepCal
         Dim Today As String = Main.MainGrid.Cell(30, 2).Text

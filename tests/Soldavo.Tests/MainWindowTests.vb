@@ -38,6 +38,19 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub The_toolbar_item_shows_the_toolbar_whose_button_shows_the_settings_grid()
+        Dim Main As MuliFormNep = TestApp.Start()
+        Assert.True(Main.mcTulbar.Available)
+        Main.mcTulbar.PerformClick()
+        Assert.True(Main.ToolStrip.Visible)
+        Main.TulMainGrid.PerformClick()
+        Assert.True(Main.MainGrid.Visible)
+        Main.TulMainGrid.PerformClick()
+        Main.mcTulbar.PerformClick()
+        Assert.False(Main.ToolStrip.Visible)
+    End Sub
+
+    <Fact>
     Public Sub Log_out_closes_the_forms_and_signs_in_again()
         Dim Main As MuliFormNep = TestApp.Start()
         Main.mcSubLedg.PerformClick()

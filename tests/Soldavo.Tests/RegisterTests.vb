@@ -5,6 +5,7 @@ Public Class RegisterTests
     <Fact>
     Public Sub The_register_shows_this_machines_network_card_and_refuses_a_wrong_product_code()
         Dim Main As MuliFormNep = TestApp.Start()
+        Assert.True(Main.mcRegister.Available)
         Main.mcRegister.PerformClick()
         Dim Frm As FrmRegister = TestApp.Forms.FrmRegister
         Dim Macs = NetworkInterface.GetAllNetworkInterfaces().Where(Function(N) N.OperationalStatus = OperationalStatus.Up AndAlso N.NetworkInterfaceType <> NetworkInterfaceType.Loopback).
