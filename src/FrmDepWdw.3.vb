@@ -125,8 +125,8 @@ Partial Public Class FrmDepWdw
 
     Sub Lod_Cust_Photo()
         Try
-            MemPhoto.Image = Image.FromFile(Application.StartupPath & "\Photo\Pict_" & Val(LstGrid.Cell(1, 4).Text) & ".jpg")
-            MemSign.Image = Image.FromFile(Application.StartupPath & "\Photo\Sign_" & Val(LstGrid.Cell(1, 4).Text) & ".jpg")
+            MemPhoto.Image = Image.FromFile(Application.StartupPath & PhotoDir & "Pict_" & Val(LstGrid.Cell(1, 4).Text) & ".jpg")
+            MemSign.Image = Image.FromFile(Application.StartupPath & PhotoDir & "Sign_" & Val(LstGrid.Cell(1, 4).Text) & ".jpg")
         Catch ex As Exception
         End Try
     End Sub

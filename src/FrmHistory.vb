@@ -2,7 +2,7 @@ Imports MySqlConnector
 ''' <summary>
 ''' Lists the earlier versions of one account (the rows copied to historydeposit or historyloan
 ''' before each update). CmbAcc picks the kind: 2 = saving, 3 = loan; CmbAccType then lists the
-''' same types, in the same order, as the saving or loan form that opened it.
+''' same types, in the same order, as the saving or loan form that opened it (FrmNewLoan: loan types only).
 ''' </summary>
 Public Class FrmHistory
     Inherits System.Windows.Forms.Form
@@ -73,7 +73,7 @@ Public Class FrmHistory
         If CmbAcc.SelectedIndex = 2 Then
             SQLSl = "SELECT TitleText, TitleNo FROM subledgers WHERE (TitleNo > 30 AND TitleNo < 31) ORDER BY TitleNo"
         ElseIf CmbAcc.SelectedIndex = 3 Then
-            SQLSl = "SELECT TitleText, TitleNo FROM subledgers WHERE mid(TitleNo, 1, 2) = 30 OR mid(TitleNo, 1,3) = 110 ORDER BY TitleNo"
+            SQLSl = "SELECT TitleText, TitleNo FROM subledgers WHERE mid(TitleNo, 1,3) = 110 ORDER BY TitleNo"
         Else
             Exit Sub
         End If

@@ -56,8 +56,8 @@ Public Class FrmJamaniNep
         BimConn.ConnectionString = MuliFormNep.ConnStr
         Try
             BimConn.Open()
-            ' The same list, in the same order, as FrmNewLoan's CmbAccType.
-            Dim SubRdr As MySqlDataReader = New MySqlCommand("SELECT TitleText, TitleNo FROM subledgers WHERE mid(TitleNo, 1, 2) = 30 OR mid(TitleNo, 1,3) = 110 ORDER BY TitleNo", BimConn).ExecuteReader()
+            ' The same list, in the same order, as FrmNewLoan's CmbAccType: the loan types.
+            Dim SubRdr As MySqlDataReader = New MySqlCommand("SELECT TitleText, TitleNo FROM subledgers WHERE mid(TitleNo, 1,3) = 110 ORDER BY TitleNo", BimConn).ExecuteReader()
             While SubRdr.Read()
                 CmbAccType.Items.Add(SubRdr(0).ToString & " M " & SubRdr(1).ToString)
                 LstAccType.Items.Add(SubRdr(1))

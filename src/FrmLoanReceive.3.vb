@@ -388,7 +388,7 @@ Partial Public Class FrmLoanReceive
     Public Sub Lod_Cust_Photo()
         Try
             MemPhoto.Image = MemPhoto.ErrorImage
-            MemPhoto.Image = Image.FromFile(Application.StartupPath & "\Photo\Pict_" & Val(LstGrid.Cell(1, 4).Text) & ".jpg")
+            MemPhoto.Image = Image.FromFile(Application.StartupPath & PhotoDir & "Pict_" & Val(LstGrid.Cell(1, 4).Text) & ".jpg")
         Catch ex As Exception
         End Try
     End Sub
@@ -408,7 +408,7 @@ Partial Public Class FrmLoanReceive
             End If
             Rdr.Close()
             Dim newimg As New Bitmap(MemPhoto.Image)
-            newimg.Save(Application.StartupPath & "\Photo\" & "Pict_" & Val(LstGrid.Cell(1, 4).Text) & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+            newimg.Save(Application.StartupPath & PhotoDir & "Pict_" & Val(LstGrid.Cell(1, 4).Text) & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
         Catch ex As Exception
             MsgBox("यो सदस्यको फोटो अपलोड गरिएको छैन।")
         End Try

@@ -104,7 +104,7 @@ Partial Public Class FrmNewCustomer
         MemPhoto.Image = Nothing
         MemPhoto.Tag = 0
         Try
-            MemPhoto.Image = Image.FromFile(Application.StartupPath & "\Photo\" & "Pict_" & Val(TxtMembIDNo.Text) & ".jpg")
+            MemPhoto.Image = Image.FromFile(Application.StartupPath & PhotoDir & "Pict_" & Val(TxtMembIDNo.Text) & ".jpg")
         Catch ex As Exception
         End Try
     End Sub
@@ -116,7 +116,7 @@ Partial Public Class FrmNewCustomer
         If Val(MemPhoto.Tag) = 0 Or MemPhoto.Image Is Nothing Then Exit Sub
         Directory.CreateDirectory(Application.StartupPath & "\Photo")
         Dim anImage As New Bitmap(MemPhoto.Image)
-        anImage.Save(Application.StartupPath & "\Photo\" & "Pict_" & Val(TxtMembIDNo.Text) & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+        anImage.Save(Application.StartupPath & PhotoDir & "Pict_" & Val(TxtMembIDNo.Text) & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
         MemPhoto.Tag = 0
     End Sub
 

@@ -68,6 +68,7 @@ Partial Public Class FrmNewLoan
             Call ClrFields()
             LstDetail.Items.Clear()
             Dim SelCmd As MySqlCommand
+            If BimConn.State = ConnectionState.Closed Then BimConn.Open()
             ' Val keeps only the leading number of the text, so "12ab" searches for 12 and an
             ' empty box searches for 0.
             SelCmd = New MySqlCommand("Select MemName, MemFather, MemVDCMP, MemWardNo, MemTole, MemMobile, BrCode From infomember Where MembIDNO = " & Val(TxtMembIDNo.Text) & "", BimConn)

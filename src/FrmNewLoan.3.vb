@@ -356,7 +356,7 @@ Partial Public Class FrmNewLoan
             ' Show the error image first, so that a missing photo file does not leave the previous
             ' member's photo on screen.
             MemPhoto.Image = MemPhoto.ErrorImage
-            MemPhoto.Image = Image.FromFile(Application.StartupPath & "\Photo\Pict_" & Val(TxtMembIDNo.Text) & ".jpg")
+            MemPhoto.Image = Image.FromFile(Application.StartupPath & PhotoDir & "Pict_" & Val(TxtMembIDNo.Text) & ".jpg")
         Catch ex As Exception
         End Try
     End Sub

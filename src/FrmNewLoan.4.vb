@@ -346,7 +346,7 @@ Partial Public Class FrmNewLoan
             ' photo row was found, the error image is what gets saved.
             If Val(MemPhoto.Tag) = 0 Then
                 Dim newimg As New Bitmap(MemPhoto.Image)
-                newimg.Save(Application.StartupPath & "\Photo\" & "Pict_" & Val(TxtMembIDNo.Text) & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                newimg.Save(Application.StartupPath & PhotoDir & "Pict_" & Val(TxtMembIDNo.Text) & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
             End If
         Catch ex As Exception
             BimConn.Close()

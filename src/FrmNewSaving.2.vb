@@ -115,9 +115,9 @@ Partial Public Class FrmNewSaving
 
             ' Val drops leading zeros, so member "0012" loads Pict_12.jpg. If the photo fails, the
             ' signature is not tried.
-            MemPhoto.Image = Image.FromFile(Application.StartupPath & "\Photo\Pict_" & Val(TxtMembIDNo.Text) & ".jpg")
+            MemPhoto.Image = Image.FromFile(Application.StartupPath & PhotoDir & "Pict_" & Val(TxtMembIDNo.Text) & ".jpg")
             MemPhoto.Tag = 1
-            MemSign.Image = Image.FromFile(Application.StartupPath & "\Photo\Sign_" & Val(TxtMembIDNo.Text) & ".jpg")
+            MemSign.Image = Image.FromFile(Application.StartupPath & PhotoDir & "Sign_" & Val(TxtMembIDNo.Text) & ".jpg")
             MemSign.Tag = 1
         Catch ex As Exception
         End Try

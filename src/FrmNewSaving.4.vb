@@ -370,11 +370,11 @@ Partial Public Class FrmNewSaving
                 Dim bmp As New Bitmap(MemPhoto.Image)
                 ' A failed save, for example when the Photo folder does not exist, also reaches
                 ' the catch. The message can then appear even though both images loaded.
-                bmp.Save(Application.StartupPath & "\Photo\Pict_" & Val(TxtMembIDNo.Text) & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                bmp.Save(Application.StartupPath & PhotoDir & "Pict_" & Val(TxtMembIDNo.Text) & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
             End If
             If Val(MemSign.Tag) = 0 Then
                 Dim bms As New Bitmap(MemSign.Image)
-                bms.Save(Application.StartupPath & "\Photo\Sign_" & Val(TxtMembIDNo.Text) & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                bms.Save(Application.StartupPath & PhotoDir & "Sign_" & Val(TxtMembIDNo.Text) & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
             End If
 
         Catch ex As Exception

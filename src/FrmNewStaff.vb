@@ -102,7 +102,7 @@ Public Class FrmNewStaff
             MemPhoto.Image = MemPhoto.ErrorImage
             ' Photos are looked up as Photo\Pict_<number>.jpg, for example Pict_25.jpg for member
             ' 25. This is the same path Dwnlod_Image saves to.
-            MemPhoto.Image = Image.FromFile(Application.StartupPath & "\Photo\" & "Pict_" & Val(TxtMembIDNo.Text) & ".jpg")
+            MemPhoto.Image = Image.FromFile(Application.StartupPath & PhotoDir & "Pict_" & Val(TxtMembIDNo.Text) & ".jpg")
         Catch ex As Exception
         End Try
     End Sub
@@ -524,7 +524,7 @@ Public Class FrmNewStaff
             ' A local copy is written only when the picture's Tag reads as 0 under Val.
             If Val(MemPhoto.Tag) = 0 Then
                 Dim anImage As New Bitmap(MemPhoto.Image)
-                anImage.Save(Application.StartupPath & "\Photo\" & "Pict_" & Val(TxtMembIDNo.Text) & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                anImage.Save(Application.StartupPath & PhotoDir & "Pict_" & Val(TxtMembIDNo.Text) & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
             End If
         Catch ex As Exception
             ' The connection is closed on any failure. This method and UpdSavRecord reopen it when

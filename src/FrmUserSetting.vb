@@ -84,12 +84,13 @@ Partial Public Class FrmUserSetting
     End Sub
 
     ''' <summary>
-    ''' Rights strings: one "0"/"1" per check box of a group, in the order the main window reads them.
+    ''' Rights strings: one "0"/"1" per check box of a group, in the order the main window reads them. A box
+    ''' the user of this form cannot change (disabled) keeps the right of the user it shows and gives a new user none.
     ''' </summary>
-    Private Function Rights_Str(ByVal ParamArray Boxes() As CheckBox) As String
+    Private Function Rights_Str(ByVal NewUser As Boolean, ByVal ParamArray Boxes() As CheckBox) As String
         Rights_Str = ""
         For Each Box As CheckBox In Boxes
-            Rights_Str &= If(Box.Checked, "1", "0")
+            Rights_Str &= If(Box.Checked And (Box.Enabled Or Not NewUser), "1", "0")
         Next
     End Function
 
@@ -99,15 +100,15 @@ Partial Public Class FrmUserSetting
         Next
     End Sub
 
-    Sub Make_Strings()
-        DepStr = Rights_Str(DepAcc, DepReport, DepAmt, DepWdr, DepChk, DepAdmin, DepIntUpdate)
-        LonStr = Rights_Str(LonAcc, LonReport, LonInv, LonRec, LonDis, LonSett, LonAdmin, LonIntUpdate)
-        ShrStr = Rights_Str(ShrAcc, ShrReport, ShrSal, ShrWdr, ShrDivident, ShrShare)
-        RepStr = Rights_Str(RepNormal, RepAudit, RepAnu, RepMainLedg, RepSubLedg, RepBranch)
-        SetStr = Rights_Str(SetBasic, SetInt, SetSLCode, SetUser, SetSql)
-        OthStr = Rights_Str(OthMembAc, OthMFAc, OthEmpAc, OthGrpInt, OthNewTrans, OthMobiTrans)
-        AdmStr = Rights_Str(AdmEOD, AdmEOY, AdmBranch, AdmBrTrans, AdmPYtrans)
-        SpcStr = Rights_Str(SpcDBMigrate, SpcOthTrans, SpcEditTrans, SpcDelTrans, SpcDevlpr)
+    Sub Make_Strings(ByVal NewUser As Boolean)
+        DepStr = Rights_Str(NewUser, DepAcc, DepReport, DepAmt, DepWdr, DepChk, DepAdmin, DepIntUpdate)
+        LonStr = Rights_Str(NewUser, LonAcc, LonReport, LonInv, LonRec, LonDis, LonSett, LonAdmin, LonIntUpdate)
+        ShrStr = Rights_Str(NewUser, ShrAcc, ShrReport, ShrSal, ShrWdr, ShrDivident, ShrShare)
+        RepStr = Rights_Str(NewUser, RepNormal, RepAudit, RepAnu, RepMainLedg, RepSubLedg, RepBranch)
+        SetStr = Rights_Str(NewUser, SetBasic, SetInt, SetSLCode, SetUser, SetSql)
+        OthStr = Rights_Str(NewUser, OthMembAc, OthMFAc, OthEmpAc, OthGrpInt, OthNewTrans, OthMobiTrans)
+        AdmStr = Rights_Str(NewUser, AdmEOD, AdmEOY, AdmBranch, AdmBrTrans, AdmPYtrans)
+        SpcStr = Rights_Str(NewUser, SpcDBMigrate, SpcOthTrans, SpcEditTrans, SpcDelTrans, SpcDevlpr)
     End Sub
 
     ''' <summary>
@@ -151,8 +152,8 @@ Partial Public Class FrmUserSetting
     ''' <summary>
     ''' The @params every user write takes from the boxes.
     ''' </summary>
-    Private Sub Add_Params(ByVal Cmd As MySqlCommand)
-        Make_Strings()
+    Private Sub Add_Params(ByVal Cmd As MySqlCommand, Optional ByVal NewUser As Boolean = False)
+        Make_Strings(NewUser)
         Cmd.Parameters.AddWithValue("@UserName", TxtUserName.Text)
         Cmd.Parameters.AddWithValue("@UserPword", TxtPassword.Text)
         Cmd.Parameters.AddWithValue("@UserPwHint", TxtPWHint.Text)
@@ -194,7 +195,7 @@ Partial Public Class FrmUserSetting
         If Not PW_Ok() Then Exit Sub
         If MsgBox(MsgAddQ, MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then Exit Sub
         BimCmd = New MySqlCommand("INSERT INTO userlist (UserName, UserPword, UserPwHint, MembID, DepLevel, LonLevel, ShrLevel, RepLevel, SetLevel, OthLevel, AdmLevel, SpcLevel, BrCode, MadeAt, UCount, StatCode, AEVal, EntryBy) VALUES (@UserName, @UserPword, @UserPwHint, @MembID, @DepLevel, @LonLevel, @ShrLevel, @RepLevel, @SetLevel, @OthLevel, @AdmLevel, @SpcLevel, @BrCode, @TheDate, 0, @StatCode, 0, @User)", BimConn)
-        Add_Params(BimCmd)
+        Add_Params(BimCmd, True)
         BimCmd.ExecuteNonQuery()
         logmsg = "New user: " & TxtUserName.Text
         MoreJOBs.Write_Logs(logmsg)

@@ -6,6 +6,12 @@ Imports System.Net
 Module MoreJOBs
 
     ''' <summary>
+    ''' The photo folder between the program's folder and a photo or signature file: "\Photo\" on
+    ''' Windows. Image.FromFile and Image.Save take a path as it is, so it uses this system's separator.
+    ''' </summary>
+    Public ReadOnly PhotoDir As String = IO.Path.DirectorySeparatorChar & "Photo" & IO.Path.DirectorySeparatorChar
+
+    ''' <summary>
     ''' Day serial of a BS yyyy.mm.dd date: BS 2000.01.01 is 1 and each day adds 1. Text that is
     ''' no whole date in the calendar table (empty, half typed) gives 0.
     ''' </summary>

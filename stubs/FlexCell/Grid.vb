@@ -569,6 +569,9 @@ Namespace FlexCell
         Private Sub CommitEdit()
             If mEditor Is Nothing OrElse Not mEditor.Visible Then Return
             mEditor.Visible = False
+            ' Under Mono the hidden editor keeps the keyboard, and the grid, a container, hands its own focus on to
+            ' it: taken out and put back, it is no longer the grid's active control.
+            If mEditor.Focused Then Controls.Remove(mEditor) : Controls.Add(mEditor) : Focus()
             If mEditor.Tag IsNot Nothing Then
                 Dim p = DirectCast(mEditor.Tag, Point)
                 Cell(p.Y, p.X).Text = mEditor.Text

@@ -38,6 +38,24 @@ Public Class FrmEditTransTests
         Assert.Equal("admin|2081.04.01|500", TestApp.Scalar("SELECT CONCAT(DeleteBy, '|', UpdtDate, '|', DebAmtRs) FROM deletedtrans WHERE TransCode = 11"))
     End Sub
 
+    ''' <summary>Clicks a cell and types a letter and Enter, each key going to the control that has the keyboard.</summary>
+    Private Sub Type_Into(ByVal Grid As FlexCell.Grid, ByVal Row As Integer, ByVal Col As Integer, ByVal Letter As Char)
+        FormDriver.Click_Cell(Grid, Row, Col)
+        Grid.Focus()
+        Dim Keyboard As Func(Of Control) = Function() If(Grid.Focused, Grid, Grid.Controls.Cast(Of Control).Single(Function(C) C.Focused))
+        FormDriver.Raise(Keyboard(), "OnKeyPress", New KeyPressEventArgs(Letter))
+        FormDriver.Raise(Keyboard(), "OnKeyDown", New KeyEventArgs(Keys.Enter))
+    End Sub
+
+    <Fact>
+    Public Sub Cell_after_cell_is_edited_by_click_and_type()
+        TestApp.Start()
+        Dim Frm As FrmEditTrans = Open_Form("2081.04.01")
+        Type_Into(Frm.BimGrid, 6, 9, "x"c)
+        Type_Into(Frm.BimGrid, 7, 9, "y"c)
+        Assert.Equal("x|y", Frm.BimGrid.Cell(6, 9).Text & "|" & Frm.BimGrid.Cell(7, 9).Text)
+    End Sub
+
     <Fact>
     Public Sub A_user_without_the_rights_cannot_delete_nor_edit_an_earlier_day()
         TestApp.Start()

@@ -54,6 +54,16 @@ Public Class FrmNewLoanTests
         Frm.ButtUpdate.PerformClick()
         Assert.Equal("13|2081.04.01", TestApp.Scalar("SELECT CONCAT_WS('|', IntRate, UpdDate) FROM historyloan"))
         Assert.Equal(11.0, CDbl(TestApp.Scalar("SELECT IntRate FROM infoloan")))
+
+        ' The history and the guarantor lists open on the loan's own type, with its rows.
+        Frm.BtnEditList.PerformClick()
+        Dim Hist As Soldavo.FrmHistory = TestApp.Forms.FrmHistory
+        Assert.EndsWith("110.01", Hist.CmbAccType.Text)
+        Assert.Equal("8|110.01", Hist.BimGrid.Cell(1, 1).Text & "|" & Hist.BimGrid.Cell(1, 2).Text)
+        FormDriver.Raise(Frm.lblJam1, "OnClick", EventArgs.Empty)
+        Dim Jam As Soldavo.FrmJamaniNep = TestApp.Forms.FrmJamaniNep
+        Assert.EndsWith("110.01", Jam.CmbAccType.Text)
+        Assert.Equal("7", Jam.BimGrid.Cell(1, 1).Text)
     End Sub
 
     <Fact>
@@ -62,6 +72,9 @@ Public Class FrmNewLoanTests
         Find_Member(Frm, "999")
         Assert.False(Frm.ButtAddNew.Visible)
         Assert.Equal("तपाईले खोज्नु भएको ऋण खाता भेटीएन ।", Frm.LblInfoz.Text)
+        Find_Member(Frm, "8")
+        Assert.True(Frm.ButtAddNew.Visible)
+        Assert.NotEmpty(Frm.LstDetail.Items)
     End Sub
 
     <Fact>

@@ -41,6 +41,21 @@ Public Class FrmUserSettingTests
     End Sub
 
     <Fact>
+    Public Sub A_right_no_user_can_set_is_not_passed_on_nor_taken_away()
+        Dim Main As MuliFormNep = TestApp.Start()
+        Dim Frm As FrmUserSetting = Open_Checked(Main, "admin")
+        Assert.True(Frm.SpcDevlpr.Checked)
+        Frm.TxtUserName.Text = "ram"
+        Frm.TxtPassword.Text = "ram123" : Frm.TxtRePw.Text = "ram123"
+        Frm.ButtAddNew.PerformClick()
+        Assert.Equal("11110", TestApp.Scalar("SELECT SpcLevel FROM userlist WHERE UserName = 'ram'"))
+
+        Frm.CmbUser.SelectedIndex = Frm.CmbUser.Items.IndexOf("admin")
+        Frm.ButtUpdate.PerformClick()
+        Assert.Equal("11111", TestApp.Scalar("SELECT SpcLevel FROM userlist WHERE UserName = 'admin'"))
+    End Sub
+
+    <Fact>
     Public Sub A_wrong_check_or_differing_passwords_are_refused()
         Dim Main As MuliFormNep = TestApp.Start()
         Dim Frm As FrmUserSetting = Open_Checked(Main, "wrong")
