@@ -155,7 +155,7 @@ Public Class FrmSalSheetEng
                 If Val(.Cell(PrivivikCnt, 6).Text) > 0 Then
                     ' Columns 6, 7 and 8 use their own debit ledgers and credit the ledger in cell
                     ' (28,4).
-                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(17, 6).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 6).Text) & ", " & Val(.Cell(PrivivikCnt, 6).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
+                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(3, 12).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 6).Text) & ", " & Val(.Cell(PrivivikCnt, 6).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
                     PrivivikCmnd = New MySqlCommand(PrivivikQuery, PrivivikConn)
                     PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(30, 2).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@Particular", .Cell(4, 3).Text)
@@ -200,7 +200,7 @@ Public Class FrmSalSheetEng
                 ' The column 10 amount also debits the ledger in cell (28,4), crediting the one in
                 ' cell (3,6).
                 If Val(.Cell(PrivivikCnt, 10).Text) > 0 Then
-                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(3, 6).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 10).Text) & ", " & Val(.Cell(PrivivikCnt, 10).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
+                    PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(16, 12).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 10).Text) & ", " & Val(.Cell(PrivivikCnt, 10).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
                     PrivivikCmnd = New MySqlCommand(PrivivikQuery, PrivivikConn)
                     PrivivikCmnd.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(30, 2).Text)
                     PrivivikCmnd.Parameters.AddWithValue("@Particular", .Cell(6, 10).Text & " [" & CmbMonth.Text & "]")

@@ -68,5 +68,8 @@ Public Class FrmSalSheetTests
         Assert.Equal(20000.0, CDbl(TestApp.Scalar("SELECT DebAmtRs FROM mainledger WHERE DebNote = 'Ram' ORDER BY TransCode LIMIT 1")))
         Assert.Equal(0L, CLng(TestApp.Scalar("SELECT COUNT(*) FROM mainledger WHERE DebLedgCode = 0 OR CrdLedgCode = 0")))
         Assert.Equal("150.07/60.01", TestApp.Scalar("SELECT CONCAT(DebLedgCode, '/', CrdLedgCode) FROM mainledger WHERE DebAmtRs = 5000"))
+        ' Basic pay to the salary expense head, tax to the salary tax head, as FrmSalSheet posts them.
+        Assert.Equal("150.05/60.01", TestApp.Scalar("SELECT CONCAT(DebLedgCode, '/', CrdLedgCode) FROM mainledger WHERE DebAmtRs = 20000"))
+        Assert.Equal("60.01/60.04", TestApp.Scalar("SELECT CONCAT(DebLedgCode, '/', CrdLedgCode) FROM mainledger WHERE DebAmtRs = 270"))
     End Sub
 End Class
