@@ -198,7 +198,7 @@ Public Class FrmSalSheetEng
                     PrivivikCmnd.ExecuteNonQuery()
                 End If
                 ' The column 10 amount also debits the ledger in cell (28,4), crediting the one in
-                ' cell (3,6).
+                ' cell (16,12).
                 If Val(.Cell(PrivivikCnt, 10).Text) > 0 Then
                     PrivivikQuery = "INSERT INTO mainledger (MembIDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, EntryBy, ModiBy) VALUES (" & Val(.Cell(PrivivikCnt, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(28, 4).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(16, 12).Text) & ", @Particular, " & Val(.Cell(PrivivikCnt, 10).Text) & ", " & Val(.Cell(PrivivikCnt, 10).Text) & ", 0, @DebNote, @CrdNote, 0, 0, @EntryBy,'-')"
                     PrivivikCmnd = New MySqlCommand(PrivivikQuery, PrivivikConn)
