@@ -12,7 +12,7 @@ Module DBupdate
     ''' <summary>
     ''' The caller must set MuliFormNep.ConnStr to the target MySQL database first.
     ''' MuliFormNep.MainGrid must already hold the working date in cell (30, 2), which the voucherno
-    ''' step reads. Any exception before the first Try, from Open or from a CREATE TABLE, leaves the
+    ''' step reads. Any exception from Open or from a CREATE TABLE leaves the
     ''' Sub without running the ALTERs and without the completion message.
     ''' </summary>
     Sub Upd_DB_Structre()
@@ -20,6 +20,7 @@ Module DBupdate
         BimConn.ConnectionString = MuliFormNep.ConnStr
         BimConn.Open()
         Dim ErrStr As String = ""
+        Try
 
         ' IF NOT EXISTS checks only the table name. An existing table with fewer columns is left
         ' as it is, which is why the later columns are also added by the ALTER steps below.
@@ -106,6 +107,17 @@ Module DBupdate
         LoanIntTempStr = "CREATE TABLE IF NOT EXISTS querylog (QSN int NOT NULL AUTO_INCREMENT, ComandText longtext COLLATE utf8mb4_unicode_ci, TheDate varchar(15) COLLATE utf8mb4_unicode_ci DEFAULT NULL, FireBy varchar(45) COLLATE utf8mb4_unicode_ci DEFAULT NULL, IPAddress varchar(45) COLLATE utf8mb4_unicode_ci DEFAULT NULL, SQLCode int DEFAULT NULL, PRIMARY KEY (QSN)) ENGINE=InnoDB AUTO_INCREMENT=246 DEFAULT CHARSET=utf8mb4 COLLATE=utf8mb4_unicode_ci"
         Dim querylogCmd1 As New MySqlConnector.MySqlCommand(LoanIntTempStr, BimConn)
         querylogCmd1.ExecuteNonQuery()
+
+        ' The server runs these two statements in order and stops at the first error, so the
+        ' second RENAME runs only if the first succeeds.
+        Try
+            LoanIntTempStr = "RENAME TABLE milklog TO milkproduct; " &
+                "RENAME TABLE marketlog TO milkmarket;"
+            Dim milkCmd1 As New MySqlConnector.MySqlCommand(LoanIntTempStr, BimConn)
+            milkCmd1.ExecuteNonQuery()
+        Catch ex As Exception
+
+        End Try
 
         LoanIntTempStr = "CREATE TABLE IF NOT EXISTS milkproduct (RecNo int NOT NULL AUTO_INCREMENT, " &
                                                        " TheDate varchar(12) DEFAULT NULL, " &
@@ -237,23 +249,10 @@ Module DBupdate
         Dim Cmdxxf As New MySqlConnector.MySqlCommand(LoanIntTempStr, BimConn)
         Cmdxxf.ExecuteNonQuery()
 
-        ' The server runs these two statements in order and stops at the first error, so the
-        ' second RENAME runs only if the first succeeds.
         Try
-            LoanIntTempStr = "RENAME TABLE milklog TO milkproduct; " &
-                "RENAME TABLE marketlog TO milkmarket;"
-            Dim milkCmd1 As New MySqlConnector.MySqlCommand(LoanIntTempStr, BimConn)
-            milkCmd1.ExecuteNonQuery()
-        Catch ex As Exception
-
-        End Try
-
-        Try
-            ' The server stops a batch at its first failing statement. Once infodeposit already
-            ' has ApproveCode, none of the later ALTERs in this text run again, so a table further
-            ' down gets the column only on a run where every earlier statement succeeds. AFTER
-            ' RecordNo also needs RecordNo in each table, and the info tables get RecordNo only
-            ' further down in this Sub.
+            ' Each statement in this text runs on its own, so one that fails does not stop the
+            ' ones after it. AFTER RecordNo also needs RecordNo in each table, and the info tables
+            ' get RecordNo only further down in this Sub.
             LoanIntTempStr = "ALTER TABLE infodeposit 
                     ADD COLUMN ApproveCode INT NULL DEFAULT 0 AFTER RecordNo;
 
@@ -284,8 +283,13 @@ Module DBupdate
                     ALTER TABLE historymember 
                     ADD COLUMN ApproveCode INT NULL DEFAULT 0 AFTER RecordNo;
                     "
-            Dim alterCmd As New MySqlConnector.MySqlCommand(LoanIntTempStr, BimConn)
-            alterCmd.ExecuteNonQuery()
+            For Each ApproveStr As String In LoanIntTempStr.Split(";"c)
+                Try
+                    Dim alterCmd As New MySqlConnector.MySqlCommand(ApproveStr, BimConn)
+                    alterCmd.ExecuteNonQuery()
+                Catch ex As Exception
+                End Try
+            Next
         Catch ex As Exception
 
         End Try
@@ -484,10 +488,19 @@ Module DBupdate
         End Try
 
         Try
+            ' With no AFTER, RegInt, PrvInt and PnlAmt go to the end of balamtlist. The PostInt
+            ' step below can succeed only once PnlAmt exists.
+            LoanIntTempStr = "ALTER TABLE balamtlist ADD COLUMN RegInt Double Default 0, ADD COLUMN PrvInt Double Default 0, ADD COLUMN PnlAmt Double Default 0;"
+            Dim intloanCmd As New MySqlConnector.MySqlCommand(LoanIntTempStr, BimConn)
+            intloanCmd.ExecuteNonQuery()
+        Catch ex As Exception
+
+        End Try
+
+        Try
             ' One ALTER with several clauses is applied whole or not at all. PostInt is placed
-            ' AFTER PnlAmt, which only a later step adds. On a balamtlist without PnlAmt this
-            ' whole statement fails, including the CHANGE COLUMN defaults, and takes effect only
-            ' on a later run.
+            ' AFTER PnlAmt, which the step before this one adds. On a balamtlist without PnlAmt
+            ' this whole statement fails, including the CHANGE COLUMN defaults.
             LoanIntTempStr = "ALTER TABLE balamtlist ADD COLUMN PostInt DOUBLE NULL DEFAULT 0 AFTER PnlAmt, ADD COLUMN PrvDeb DOUBLE NULL DEFAULT 0 AFTER PostInt, ADD COLUMN PrvCrd DOUBLE NULL DEFAULT 0 AFTER PrvDeb, ADD COLUMN IsCrd DOUBLE NULL DEFAULT 0 AFTER PrvCrd, ADD COLUMN TmpCrd DOUBLE NULL DEFAULT 0 AFTER IsCrd, ADD COLUMN TmpDeb DOUBLE NULL DEFAULT 0 AFTER TmpCrd, CHANGE COLUMN OpnDeb OpnDeb DOUBLE NULL DEFAULT 0 , CHANGE COLUMN OpnCrd OpnCrd DOUBLE NULL DEFAULT 0 , CHANGE COLUMN CurDeb CurDeb DOUBLE NULL DEFAULT 0 , CHANGE COLUMN CurCrd CurCrd DOUBLE NULL DEFAULT 0 ;"
             Dim intloanCmd As New MySqlConnector.MySqlCommand(LoanIntTempStr, BimConn)
             intloanCmd.ExecuteNonQuery()
@@ -504,8 +517,15 @@ Module DBupdate
         End Try
 
         Try
-            ' AFTER AEVal needs AEVal, which a step further down adds. On a userlist without AEVal
-            ' this step fails quietly until a later run.
+            LoanIntTempStr = "ALTER TABLE userlist ADD COLUMN AEVal INT NULL DEFAULT 0;"
+            Dim intloanCmd As New MySqlConnector.MySqlCommand(LoanIntTempStr, BimConn)
+            intloanCmd.ExecuteNonQuery()
+        Catch ex As Exception
+
+        End Try
+
+        Try
+            ' AFTER AEVal needs AEVal, which the step before this one adds.
             LoanIntTempStr = "ALTER TABLE userlist ADD COLUMN EntryBy VARCHAR(20) NULL DEFAULT NULL AFTER AEVal, ADD COLUMN ModiBy VARCHAR(20) NULL DEFAULT NULL AFTER EntryBy;"
             Dim uCmd As New MySqlConnector.MySqlCommand(LoanIntTempStr, BimConn)
             uCmd.ExecuteNonQuery()
@@ -569,14 +589,6 @@ Module DBupdate
         End Try
 
         Try
-            LoanIntTempStr = "ALTER TABLE userlist ADD COLUMN AEVal INT NULL DEFAULT 0;"
-            Dim intloanCmd As New MySqlConnector.MySqlCommand(LoanIntTempStr, BimConn)
-            intloanCmd.ExecuteNonQuery()
-        Catch ex As Exception
-
-        End Try
-
-        Try
             ' Existing users get StatCode 0 from the default, which also satisfies NOT NULL.
             LoanIntTempStr = "ALTER TABLE userlist ADD COLUMN StatCode INT NOT NULL DEFAULT 0;"
             Dim intloanCmd As New MySqlConnector.MySqlCommand(LoanIntTempStr, BimConn)
@@ -597,16 +609,6 @@ Module DBupdate
 
         Try
             LoanIntTempStr = "ALTER TABLE intloan DROP COLUMN DayNo, DROP COLUMN MonthNo, DROP COLUMN YearNo, ADD COLUMN ExpLoan DOUBLE NULL DEFAULT 0 AFTER TheNepDate, ADD COLUMN ExpDays INT NULL DEFAULT 0 AFTER ExpLoan;"
-            Dim intloanCmd As New MySqlConnector.MySqlCommand(LoanIntTempStr, BimConn)
-            intloanCmd.ExecuteNonQuery()
-        Catch ex As Exception
-
-        End Try
-
-        Try
-            ' With no AFTER, RegInt, PrvInt and PnlAmt go to the end of balamtlist. The PostInt
-            ' step above can succeed only once PnlAmt exists.
-            LoanIntTempStr = "ALTER TABLE balamtlist ADD COLUMN RegInt Double Default 0, ADD COLUMN PrvInt Double Default 0, ADD COLUMN PnlAmt Double Default 0;"
             Dim intloanCmd As New MySqlConnector.MySqlCommand(LoanIntTempStr, BimConn)
             intloanCmd.ExecuteNonQuery()
         Catch ex As Exception
@@ -1039,6 +1041,9 @@ Module DBupdate
         ' Reached whichever Try steps failed, because every Catch discards its exception. The
         ' message only reports that the run finished.
         MsgBox("डाटावेसको संरचनात्मक सुधार गर्ने कार्य सम्पन्न भयो ।")
+        Finally
+            BimConn.Close()
+        End Try
 
     End Sub
 End Module
