@@ -29,6 +29,7 @@ Public Class FrmDayEndEng
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            ButtClosing.Enabled = False
         End Try
     End Sub
     ''' <summary>
