@@ -163,6 +163,7 @@ Public Class FrmDepActPas
         BimStr = SQLReq
         BimCmd = New MySqlCommand(BimStr, BimConn)
         BimRdr = BimCmd.ExecuteReader()
+        Try
         With BimGrid
             ' Data starts at grid row 7 below the template header, so the serial number is RowCou
             ' - 6.
@@ -193,8 +194,10 @@ Public Class FrmDepActPas
                 .Cell(.Rows - 1, 12).Text = Val(.Cell(RowCou, 12).Text) + Val(.Cell(.Rows - 1, 12).Text)
             Next
         End With
-        BimRdr.Close()
-        BimConn.Close()
+        Finally
+            BimRdr.Close()
+            BimConn.Close()
+        End Try
     End Sub
     Private Sub BtnMore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMore.Click
         If GrpDayCalc.Visible = True Then
