@@ -411,7 +411,7 @@ Public Class FrmEditTrans
                 SQLStr = "SELECT TransCode, voucherno, MembIDNO, AccGroup, IDNO, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, DebNote, CrdNote, BillNo, BrCode, LedgerNo, IsOpening, EntryBy, ModiBy, HwIp, TheDate FROM mainledger Where (TheDate = @TheDate) AND (TransCode >= " & Val(TxtTrnFrm.Text) & ") AND (TransCode <= " & Val(TxtTrnEnd.Text) & ") Order By TransCode"
                 Dim GetCmnd As New MySqlCommand(SQLStr, BimConn)
                 GetCmnd.Parameters.AddWithValue("@TheDate", TxtDate.Text)
-                Dim DetRdr As MySqlDataReader = GetCmnd.ExecuteReader()
+                Using DetRdr As MySqlDataReader = GetCmnd.ExecuteReader()
                 Do While DetRdr.Read()
                     .Cell(RecRow, 1).Text = RecRow - 5
                     .Cell(RecRow, 2).Text = DetRdr(0).ToString 'Trans.Code
@@ -440,7 +440,7 @@ Public Class FrmEditTrans
                     CrTotal = CrTotal + Val(.Cell(RecRow, 11).Text)
                     RecRow = RecRow + 1
                 Loop
-                DetRdr.Close()
+                End Using
                 .Rows = RecRow + 1
                 .Cell(RecRow, 10).Text = DrTotal
                 .Cell(RecRow, 11).Text = CrTotal
@@ -448,6 +448,7 @@ Public Class FrmEditTrans
             ' Bulk delete is enabled only after a filter finishes without an exception.
             BtnDelAll.Enabled = True
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
