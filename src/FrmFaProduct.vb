@@ -47,6 +47,7 @@ Public Class FrmFaProduct
             Dim Comm As MySqlCommand = New MySqlCommand("SELECT TheDate, ProdCode, PrdName, PrdGroup, JiKhaPa, PrdUnit, FstPRate, CurRate, DepRate, TheNote FROM faproducts Order By ProdCode, TheDate", BimConn)
 
             Dim Rdr As MySqlDataReader = Comm.ExecuteReader
+            Try
             While Rdr.Read()
                 ' Data starts at grid row 5, under the template's header rows. The serial is MRow
                 ' - 4, so row 5 shows 1.
@@ -65,8 +66,10 @@ Public Class FrmFaProduct
                 .Cell(MRow, 13).Text = Rdr(9)
                 MRow += 1
             End While
+            Finally
             ' The reader must be closed before any other command can run on the shared connection.
             Rdr.Close()
+            End Try
             ' For three records in rows 5 to 7, Rows becomes 8. This drops rows left over from a
             ' longer earlier listing.
             .Rows = CInt(MRow)
@@ -109,7 +112,7 @@ Public Class FrmFaProduct
 
     Sub Upd_ExItem()
         Dim Sel_Str As String
-        Sel_Str = "UPDATE faproducts Set NepDate = @NepDate, PrdName = @PrdName, PrdGroup=" & CmbGroup.SelectedIndex & ", FstPRate = " & Val(TxtFstPrice.Text) & ", CurRate=" & Val(TxtCurPrice.Text) &
+        Sel_Str = "UPDATE faproducts Set TheDate = @NepDate, PrdName = @PrdName, PrdGroup=" & CmbGroup.SelectedIndex & ", FstPRate = " & Val(TxtFstPrice.Text) & ", CurRate=" & Val(TxtCurPrice.Text) &
             ", PrdUnit = @PrdUnit, DepRate = " & Val(TxtDepRate.Text) & ", JiKhaPa=" & Val(TxtLedgNo.Text) & ", TheNote= @TheNote Where ProdCode = " & Val(TxtCode.Text)
         Dim Comm As MySqlCommand = New MySqlCommand(Sel_Str, BimConn)
         Comm.Parameters.AddWithValue("@NepDate", TxtDate.Text)
@@ -124,6 +127,12 @@ Public Class FrmFaProduct
 
         Close()
 
+    End Sub
+
+    Private Sub FrmFaProduct_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If BimConn IsNot Nothing Then
+            BimConn.Dispose()
+        End If
     End Sub
 
     Private Sub ButtPrint_Click(sender As Object, e As EventArgs) Handles ButtPrint.Click
