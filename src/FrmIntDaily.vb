@@ -44,7 +44,7 @@ Public Class FrmIntDaily
             Dim BimCmnd As MySqlCommand = New MySqlCommand("SELECT TheNepDate, BalanceRs, IntRate, IntAmt, PenalPrn, PenalInt FROM intloan Where (AccGroup = " & Val(TxtAccGroup.Text) & ") AND (IDNO = " & Val(TxtIDNO.Text) & ") AND (TheNepDate >=@StDate AND TheNepDate <=@EnDate) Order By TheNepDate", BimConn)
             BimCmnd.Parameters.AddWithValue("@StDate", TxtStDate.Text)
             BimCmnd.Parameters.AddWithValue("@EnDate", TxtEnDate.Text)
-            Dim BimRdr As MySqlDataReader = BimCmnd.ExecuteReader
+            Using BimRdr As MySqlDataReader = BimCmnd.ExecuteReader
 
             With BimGrid
                 ' Reloading the template clears any earlier result before filling starts at row 1.
@@ -73,7 +73,9 @@ Public Class FrmIntDaily
                 .Cell(367, 6).Text = PenalInt
             End With
             BimRdr.Close()
+            End Using
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub Get_Deposit_Interest()
@@ -83,7 +85,7 @@ Public Class FrmIntDaily
                 Dim BimCmnd As MySqlCommand = New MySqlCommand("SELECT TheNepDate, BalanceRs, IntRate, IntAmt, PostCode FROM intdeposit Where (AccGroup = " & Val(TxtAccGroup.Text) & ") AND (IDNO = " & Val(TxtIDNO.Text) & ") AND (TheNepDate >=@StDate AND TheNepDate <=@EnDate) Order By TheNepDate", BimConn)
                 BimCmnd.Parameters.AddWithValue("@StDate", TxtStDate.Text)
                 BimCmnd.Parameters.AddWithValue("@EnDate", TxtEnDate.Text)
-                Dim BimRdr As MySqlDataReader = BimCmnd.ExecuteReader
+                Using BimRdr As MySqlDataReader = BimCmnd.ExecuteReader
                 With BimGrid
                     .OpenFile(Application.StartupPath & "\ReportNp\IntDailySave.flx")
                     MuliFormNep.MainGrid.Cell(40, 2).Text = Path.GetFileNameWithoutExtension(.Filename)
@@ -112,6 +114,7 @@ Public Class FrmIntDaily
 
                 End With
                 BimRdr.Close()
+                End Using
             End With
         Catch ex As Exception
             MsgBox(ex.Message)
