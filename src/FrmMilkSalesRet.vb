@@ -92,8 +92,7 @@ Public Class FrmMilkSalesRet
     End Sub
     ''' <summary>
     ''' Val turns non-numeric input into 0. Post is enabled only when a member is found. When there
-    ''' is no match, the name and address are cleared, but Post stays in whatever state it was
-    ''' already in.
+    ''' is no match, the name and address are cleared and Post is disabled.
     ''' </summary>
     Sub Sho_ByID()
         If BimConn.State = ConnectionState.Closed Then BimConn.Open()
@@ -104,12 +103,15 @@ Public Class FrmMilkSalesRet
         BillCmd = New MySqlCommand(sql, BimConn)
         BillRDR = BillCmd.ExecuteReader
         If BillRDR.Read() Then
+            Dim typedID As String = txtMembIDNO.Text
             cmbFullName.Text = BillRDR(0).ToString()
+            txtMembIDNO.Text = typedID
             txtAddress.Text = BillRDR(1).ToString() + " " + BillRDR(2).ToString() + ", " + BillRDR(3).ToString
             ButtPost.Enabled = True
         Else
             cmbFullName.Text = ""
             txtAddress.Text = ""
+            ButtPost.Enabled = False
         End If
         BillRDR.Close()
         BimConn.Close()
@@ -139,6 +141,7 @@ Public Class FrmMilkSalesRet
         Dim readr As MySqlDataReader
         If BimConn.State = ConnectionState.Closed Then BimConn.Open()
         MuliFormNep.Get_New_Vch()
+        logmsg = ""
         If Val(txtQty.Text) <= 0 Then GoTo GoToPost:
         ' InType and SaleType are always 2 for this screen. CollTime and AmPm both store the
         ' session as 1 for morning and 2 for evening, and MilkType stores the milk list index plus
