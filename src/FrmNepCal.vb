@@ -7,6 +7,7 @@ Public Class FrmNepCal
             Make_Patro()
             Me.Location = MousePosition
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -61,6 +62,8 @@ Public Class FrmNepCal
     End Sub
 
     Private Sub BimGrid_Click(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles BimGrid.Click
+        ' Only day cells (rows 3 to 8, weekday columns 1 to 7) holding a day number are taken.
+        If BimGrid.ActiveCell.Row < 3 Or BimGrid.ActiveCell.Row > 8 Or BimGrid.ActiveCell.Col < 1 Or BimGrid.ActiveCell.Col > 7 Or Val(BimGrid.ActiveCell.Text) < 1 Then Exit Sub
         ' Single-digit days get a leading zero so the date stays yyyy.mm.dd.
         If Val(BimGrid.ActiveCell.Text) > 0 And Val(BimGrid.ActiveCell.Text) < 10 Then
             TxtNepDate.Text = BimGrid.Cell(1, 1).Text & "." & TxtMonth.Text & ".0" & BimGrid.ActiveCell.Text
@@ -108,6 +111,7 @@ Public Class FrmNepCal
                 Make_Patro()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
