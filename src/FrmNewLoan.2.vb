@@ -62,7 +62,7 @@ Partial Public Class FrmNewLoan
     End Sub
 
     Public Sub Fnd_Memb_Detail()
-        ' Any error here is dropped without a message, so the steps after the failing line do not
+        ' Any error here is shown in a message, and the steps after the failing line do not
         ' run.
         Try
             Call ClrFields()
@@ -72,7 +72,7 @@ Partial Public Class FrmNewLoan
             ' Val keeps only the leading number of the text, so "12ab" searches for 12 and an
             ' empty box searches for 0.
             SelCmd = New MySqlCommand("Select MemName, MemFather, MemVDCMP, MemWardNo, MemTole, MemMobile, BrCode From infomember Where MembIDNO = " & Val(TxtMembIDNo.Text) & "", BimConn)
-            Dim InfoRdr As MySqlDataReader = SelCmd.ExecuteReader()
+            Using InfoRdr As MySqlDataReader = SelCmd.ExecuteReader()
             If InfoRdr.Read Then
                 LstDetail.Items.Add("gfdM " & InfoRdr.Item(0).ToString())
                 LstDetail.Items.Add("lktfM " & InfoRdr.Item(1).ToString())
@@ -99,9 +99,10 @@ Partial Public Class FrmNewLoan
                 ButtAddNew.Visible = False
                 ButtUpdate.Visible = False
             End If
-            InfoRdr.Close()
+            End Using
             LblInfoz.Text = ""
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
