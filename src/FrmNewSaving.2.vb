@@ -72,7 +72,7 @@ Partial Public Class FrmNewSaving
             LstDetail.Items.Clear()
             Dim foundCmd As New MySqlCommand("Select MemName, MemFather, MemVDCMP, MemWardNo, MemTole, MemMobile, BrCode From infomember Where MembIDNO = @MembIDNO", BimConn)
             foundCmd.Parameters.AddWithValue("@MembIDNO", Val(TxtMembIDNo.Text))
-            Dim foundRder As MySqlDataReader = foundCmd.ExecuteReader
+            Using foundRder As MySqlDataReader = foundCmd.ExecuteReader
             If foundRder.Read Then
                 LstDetail.Items.Add("gfdM " & foundRder(0).ToString)
                 LstDetail.Items.Add("lktfM " & foundRder(1).ToString)
@@ -98,9 +98,10 @@ Partial Public Class FrmNewSaving
                 ' earlier match stays.
                 ButtAddNew.Enabled = False : ButtUpdate.Enabled = False
             End If
-            foundRder.Close()
+            End Using
             LblInfoz.Text = ""
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
