@@ -231,8 +231,8 @@ Public Class FrmNewSavingEng
         i.Close()
     End Sub
 
-    Private Sub TxtIDNO_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtIDNO.KeyDown
-        ' KeyDown fires before the key changes the text, so TxtNomID gets the value from before
+    Private Sub TxtIDNO_KeyUp(sender As Object, e As KeyEventArgs) Handles TxtIDNO.KeyUp
+        ' KeyUp fires after the key changes the text, so TxtNomID gets the value including
         ' this keystroke.
         TxtNomID.Text = TxtIDNO.Text
     End Sub
@@ -279,7 +279,7 @@ Public Class FrmNewSavingEng
             CmbNomini.SelectedIndex = LstAccType.FindString(i(10))
             TxtNomMID.Text = i(11)
             TxtNomID.Text = i(12)
-            CmbColl.SelectedIndex = LstColl.FindString(i(13))
+            CmbColl.SelectedIndex = LstColl.FindStringExact(i(13))
 
             ' SMSCode is written from CmbSMS.SelectedIndex, so it maps straight back to an index.
             CmbSMS.SelectedIndex = i(14)
