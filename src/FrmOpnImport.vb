@@ -13,6 +13,7 @@ Public Class FrmOpnImport
     Dim MsgAddA As String = "उल्लेखित विवरण डाटावेसमा सार्ने कार्य सम्पन्न भयो । एक पटक निश्चित गर्नुहोस ।"
     Dim TheTblName As String = "mainledger"
     Dim logmsg As String
+    Dim XlProcIds() As Integer = {}
     ''' <summary>
     ''' One connection is opened here and reused by every import, which reopens it if it is closed.
     ''' FrmOpnImport_Closed closes it.
@@ -44,9 +45,8 @@ Public Class FrmOpnImport
             ' covers.
             For BmRow = 3 To Val(TxtLine.Text) + 3
                 With BimGrid
-                    ' The test reads row 4 every time, not BmRow, so either every row in the range
-                    ' is inserted or none is.
-                    If Val(.Cell(4, 2).Text) > 0 Then
+                    ' The test reads the current row, so rows without an ID are skipped.
+                    If Val(.Cell(BmRow, 2).Text) > 0 Then
                         Dim strCmd As String = "INSERT INTO infomember (MembIDNO, MemName, MemEngName, MemDOB, MemSex, MemCtzNo, CtzOffice, MemMother, MemFather, MemGFather, MemMarStat, MemSpouce, MemProvince, MemDistrict, MemVDCMP, MemWardNo, MemTole, MemPhone, MemMobile, MemEmail, TheDate, TheDateSN, BrCode, EntryBy) VALUES (@MembIDNO, @MemName, @MemEngName, @MemDOB, @MemSex, @MemCtzNo, @CtzOffice, @MemMother, @MemFather, @MemGFather, @MemMarStat, @MemSpouce, @MemProvince, @MemDistrict, @MemVDCMP, @MemWardNo, @MemTole, @MemPhone, @MemMobile, @MemEmail, @TheDate, @TheDateSN, @BrCode, @EntryBy)"
                         Dim Cmd = New MySqlCommand(strCmd, BimConn)
                         ' Val turns blank or non-numeric text into 0 instead of failing, so bad
@@ -58,7 +58,7 @@ Public Class FrmOpnImport
                         Cmd.Parameters.AddWithValue("@MemSex", .Cell(BmRow, 6).Text)
                         Cmd.Parameters.AddWithValue("@MemCtzNo", .Cell(BmRow, 7).Text)
                         Cmd.Parameters.AddWithValue("@CtzOffice", .Cell(BmRow, 8).Text)
-                        Cmd.Parameters.AddWithValue("@MemMother", Val(.Cell(BmRow, 9).Text))
+                        Cmd.Parameters.AddWithValue("@MemMother", .Cell(BmRow, 9).Text)
                         Cmd.Parameters.AddWithValue("@MemFather", .Cell(BmRow, 10).Text)
                         Cmd.Parameters.AddWithValue("@MemGFather", .Cell(BmRow, 11).Text)
                         Cmd.Parameters.AddWithValue("@MemMarStat", Val(.Cell(BmRow, 12).Text))
@@ -104,7 +104,7 @@ Public Class FrmOpnImport
             If BimConn.State = ConnectionState.Closed Then BimConn.Open()
             For BmRow = 3 To Val(TxtLine.Text) + 3
                 With BimGrid
-                    If Val(.Cell(4, 2).Text) > 0 Then
+                    If Val(.Cell(BmRow, 2).Text) > 0 Then
                         Dim strCmd As String = "INSERT INTO infodeposit (MembIDNO, AccGroup, IDNO, Gname, GRelation, NomiName, NomiRelation, IntRate, AccountNat, MinBal, ComitRs, ReturnDate, DateSN, IntGrpCode, IntMembID, IntAccount, StaffCode, SMSCode, StatCode, AccDate, AccDateSN, EntryBy) VALUES (@MembIDNO, @AccGroup, @IDNO, @Gname, @GRelation, @NomiName, @NomiRelation, @IntRate, @AccountNat, @MinBal, @ComitRs, @ReturnDate, @DateSN, @IntGrpCode, @IntMembID, @IntAccount, @StaffCode, @SMSCode, @StatCode, @AccDate, @AccDateSN, @EntryBy)"
                         Dim Cmd = New MySqlCommand(strCmd, BimConn)
                         Cmd.Parameters.AddWithValue("@MembIDNO", Val(.Cell(BmRow, 2).Text))
@@ -219,8 +219,8 @@ Public Class FrmOpnImport
                         Cmd.Parameters.AddWithValue("@APayIDNO", Val(.Cell(BmRow, 18).Text))
                         Cmd.Parameters.AddWithValue("@SMSCode", Val(.Cell(BmRow, 19).Text))
                         Cmd.Parameters.AddWithValue("@StaffCode", 0)
-                        Cmd.Parameters.AddWithValue("@StatCode", .Cell(BmRow, 21).Text)
-                        Cmd.Parameters.AddWithValue("@AccDate", MoreJOBs.DateSN(.Cell(BmRow, 21).Text))
+                        Cmd.Parameters.AddWithValue("@StatCode", .Cell(BmRow, 20).Text)
+                        Cmd.Parameters.AddWithValue("@AccDate", .Cell(BmRow, 21).Text)
                         Cmd.Parameters.AddWithValue("@AccDateSN", MoreJOBs.DateSN(.Cell(BmRow, 21).Text))
                         Cmd.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
                         Cmd.ExecuteNonQuery()
@@ -244,6 +244,7 @@ Public Class FrmOpnImport
     Public Sub Imprt_Amount()
         Dim BmRow As Long
         Dim TheVno As Double
+        Dim Tran As MySqlTransaction = Nothing
         Try
             If BimConn.State = ConnectionState.Closed Then BimConn.Open()
             Dim command As MySqlCommand = New MySqlCommand("Select Max(VoucherNo) from " + TheTblName, BimConn)
@@ -255,6 +256,7 @@ Public Class FrmOpnImport
             End If
 
             Reader.Close()
+            Tran = BimConn.BeginTransaction()
             ' Rows 1 to 3 are header rows. With TxtLine 8 this inserts rows 4 to 11, one voucher
             ' each, with no skip for blank rows.
             For BmRow = 4 To Val(TxtLine.Text) + 3
@@ -263,6 +265,7 @@ Public Class FrmOpnImport
                     ' this form are ever assigned to it.
                     Dim strCmd As String = "INSERT INTO " + TheTblName + " (MembIDNO, AccGroup, IDNo, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, DebNote, CrdNote, BillNo, CollCode, IsOpening, BrCode, EntryBy) VALUES (@MembIDNO, @AccGroup, @IDNo, @TheDate, @TheDateSN, @voucherno, @DebLedgCode, @CrdLedgCode, @Particular, @DebAmtRs, @CrdAmtRs, @DebNote, @CrdNote, @BillNo, @CollCode, @IsOpening, @BrCode, @EntryBy)"
                     Dim Cmd = New MySqlCommand(strCmd, BimConn)
+                    Cmd.Transaction = Tran
                     Cmd.Parameters.AddWithValue("@MembIDNO", Val(.Cell(BmRow, 1).Text))
                     Cmd.Parameters.AddWithValue("@AccGroup", Val(.Cell(BmRow, 2).Text))
                     Cmd.Parameters.AddWithValue("@IDNo", Val(.Cell(BmRow, 3).Text))
@@ -298,6 +301,8 @@ Public Class FrmOpnImport
                         & " ]"
                 End With
             Next
+            Tran.Commit()
+            Tran = Nothing
             logmsg = logmsg + " (bulk)"
             MoreJOBs.Write_Logs(logmsg)
             ' This must run after every insert, because it reads the new maximum. Its subquery
@@ -305,6 +310,7 @@ Public Class FrmOpnImport
             Call Updt_VchNo()
             MessageBox.Show(MsgAddA)
         Catch ex As Exception
+            If Tran IsNot Nothing Then Tran.Rollback()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -410,11 +416,11 @@ Public Class FrmOpnImport
     Private Sub KillExcelProcess()
         Try
             Dim MyProcess() As Process
-            ' This kills every process named EXCEL, including workbooks the user opened
-            ' separately, and ignores failures such as access denied.
+            ' This kills only EXCEL processes that were not running before Sho_Tebul started its
+            ' own, and ignores failures such as that process having already exited.
             MyProcess = Process.GetProcessesByName("EXCEL")
             For Each thisprocess As Process In MyProcess
-                thisprocess.Kill()
+                If Array.IndexOf(XlProcIds, thisprocess.Id) < 0 Then thisprocess.Kill()
             Next
         Catch ex As Exception
 
@@ -455,38 +461,41 @@ Public Class FrmOpnImport
 
             If strDestination <> "" Then 'if user clicks Cancel on OpenFileDialog nothing is read
 
+                XlProcIds = Array.ConvertAll(Process.GetProcessesByName("EXCEL"), Function(p) p.Id)
                 Xlapp = New Microsoft.Office.Interop.Excel.Application
                 Xlbook = Xlapp.Workbooks.Open(strDestination)
-                ' The workbook must contain a sheet named "Sheet1", or the lookup throws here and
-                ' nothing below runs.
-                Xlsheet = CType(Xlbook.Worksheets(Sh_value), Microsoft.Office.Interop.Excel.Worksheet)
-                Ysheet = Xlsheet.UsedRange
+                Try
+                    ' The workbook must contain a sheet named "Sheet1", or the lookup throws here and
+                    ' nothing else in this block runs.
+                    Xlsheet = CType(Xlbook.Worksheets(Sh_value), Microsoft.Office.Interop.Excel.Worksheet)
+                    Ysheet = Xlsheet.UsedRange
 
-                If Ysheet.Columns.Count > 0 Then
+                    If Ysheet.Columns.Count > 0 Then
 
-                    ' The grid is sized one column and one row beyond the sheet's used range.
-                    .Cols = Ysheet.Columns.Count + 1
+                        ' The grid is sized one column and one row beyond the sheet's used range.
+                        .Cols = Ysheet.Columns.Count + 1
 
-                    If Ysheet.Rows.Count > 0 Then
+                        If Ysheet.Rows.Count > 0 Then
 
-                        .Rows = Ysheet.Rows.Count + 1
+                            .Rows = Ysheet.Rows.Count + 1
 
-                        ' Copying starts at sheet row 3, so the template's own header rows 1 and 2
-                        ' are kept.
-                        For Brow = 3 To Ysheet.Rows.Count
-                            For Bcol = 1 To Ysheet.Columns.Count
-                                .Cell(Brow, Bcol).Text = Ysheet.Cells(Brow, Bcol).text
-                                .Cell(Brow, Bcol).Text = Ysheet.Cells(Brow, Bcol).text
+                            ' Copying starts at sheet row 3, so the template's own header rows 1 and 2
+                            ' are kept.
+                            For Brow = 3 To Ysheet.Rows.Count
+                                For Bcol = 1 To Ysheet.Columns.Count
+                                    .Cell(Brow, Bcol).Text = Ysheet.Cells(Brow, Bcol).text
+                                    .Cell(Brow, Bcol).Text = Ysheet.Cells(Brow, Bcol).text
+                                Next
+
                             Next
-
-                        Next
-                        ' Excel is closed only when the used range has rows, so an empty sheet
-                        ' leaves the instance running.
-                        Xlbook.Close()
-                        Xlapp.Quit()
-                        Call KillExcelProcess()
+                        End If
                     End If
-                End If
+                Finally
+                    ' Excel is closed whether or not the sheet was read.
+                    Xlbook.Close()
+                    Xlapp.Quit()
+                    Call KillExcelProcess()
+                End Try
 
                 ' Setting TxtLine fires TxtLine_TextChanged, which sizes the grid to TxtLine + 4 rows,
                 ' the last one read by the imports. With 10 used rows, Rows is 11 and stays 11.
