@@ -34,7 +34,7 @@ Public Class FrmOpnImportEng
             Dim MaxRow = Val(TxtLine.Text) + 3
             For i = 4 To MaxRow
                 With BimGrid
-                    If Val(.Cell(4, 2).Text) > 0 Then
+                    If Val(.Cell(i, 2).Text) > 0 Then
                         ' Numeric columns are placed in the SQL through Val, so a blank or
                         ' non-numeric cell becomes 0. Text columns go in as parameters.
                         Dim TheQuery As String = "INSERT INTO infomember " &
@@ -190,7 +190,7 @@ Public Class FrmOpnImportEng
     Private Sub ButtExport_Click(sender As Object, e As EventArgs) Handles ButtExport.Click
         With MuliFormNep.SVDlg
             .FileName = MuliFormNep.MainGrid.Cell(40, 2).Text
-            .ShowDialog()
+            If .ShowDialog() <> DialogResult.OK Then Exit Sub
             If .FileName = "" Then Exit Sub
             ' ".xls" is always appended, so the name typed in the dialog should not include an
             ' extension.
