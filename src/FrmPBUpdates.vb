@@ -4,6 +4,7 @@ Public Class FrmPBUpdates
     Dim BimCmnd As MySqlCommand
     Dim BimRdr As MySqlDataReader
     Public Kntr As Long
+    Private ReviewedRows As New System.Collections.Generic.HashSet(Of Long)
     Private Sub BimGrid_Click(Sender As Object, e As EventArgs) Handles BimGrid.Click
         With Frmpayback
             ' Assumes LstCrd and CmbAccType list types in the same order; an unmatched type gives
@@ -12,10 +13,11 @@ Public Class FrmPBUpdates
             .TxtIDNO.Text = BimGrid.Cell(BimGrid.ActiveCell.Row, 5).Text
             .MdiParent = MuliFormNep
             .Show()
-            Kntr += 1
-            ' Every click counts, even a repeat on the same row; with Rows = 5, the fifth click
-            ' enables the button.
-            If Kntr > (BimGrid.Rows - 1) Then
+            If Kntr = 0 Then ReviewedRows.Clear()
+            If ReviewedRows.Add(CLng(BimGrid.ActiveCell.Row)) Then Kntr += 1
+            ' Only the first click on each row counts; with Rows = 5 (a heading and four listed
+            ' rows), the fourth distinct row enables the button.
+            If Kntr >= (BimGrid.Rows - 1) Then
                 ButtPost.Enabled = True
             End If
         End With
