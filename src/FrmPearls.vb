@@ -265,7 +265,7 @@ Public Class FrmPearls
             .Cell(14, 6).Text = Val(.Cell(25, 14).Text)
             .Cell(14, 7).Text = Math.Round(Val(.Cell(14, 5).Text) / Val(.Cell(14, 6).Text) * 100, 2)
 
-            .Cell(15, 5).Text = Val(.Cell(36, 14).Text)
+            .Cell(15, 5).Text = Val(.Cell(35, 14).Text)
             .Cell(15, 6).Text = Val(.Cell(25, 14).Text)
             .Cell(15, 7).Text = Math.Round(Val(.Cell(15, 5).Text) / Val(.Cell(15, 6).Text) * 100, 2)
 
