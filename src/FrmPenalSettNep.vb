@@ -13,6 +13,7 @@ Public Class FrmPenalSettNep
             BimConn.Open()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
 
         Lod_Groupz()
@@ -25,10 +26,12 @@ Public Class FrmPenalSettNep
         ' Data rows begin at 3; the rows above come from the template file.
         Dim r As Long = 3
         Dim grplst As Double = 0
+        Try
         With BimGrid
             .OpenFile(Application.StartupPath & "\ReportNP\" & "PenalSetting.flx")
             .Rows = 20
             While reader.Read
+                If r >= .Rows Then .Rows = r + 1
                 .Cell(r, 1).Text = reader(0).ToString()
                 .Cell(r, 2).Text = reader(1).ToString()
                 .Cell(r, 3).Text = reader(2).ToString()
@@ -38,8 +41,9 @@ Public Class FrmPenalSettNep
             ' Trims the grid to end right after the last record read.
             .Rows = r
         End With
-
-        reader.Close()
+        Finally
+            reader.Close()
+        End Try
         ' The third type (overdue interest) has one fixed range of 1 to 365 days, so the day
         ' fields are locked and adding stays disabled once a row exists (r > 3).
         If cmbHarjana.SelectedIndex = 2 Then
