@@ -60,6 +60,7 @@ Public Class FrmRokka
                 .Locked = True
             End With
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -137,15 +138,19 @@ Public Class FrmRokka
             End If
             Dim Cmd = New MySqlCommand(query, BimConn)
             DR = Cmd.ExecuteReader
-            ' Only the first matching row is used. With no match, the name, member number and
-            ' button stay as they were.
+            ' Only the first matching row is used. With no match, freezing stays disabled until
+            ' a lookup succeeds.
             If DR.Read Then
                 CmbNameList.Text = DR(1).ToString
                 TxtMembID.Text = DR(0).ToString
                 ButtRokka.Enabled = True
+            Else
+                ButtRokka.Enabled = False
             End If
             DR.Close()
         Catch ex As Exception
+            ButtRokka.Enabled = False
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -191,6 +196,14 @@ Public Class FrmRokka
             If .ActiveCell.Row > 2 Then
                 TxtMembID.Text = .Cell(.ActiveCell.Row, 2).Text
                 txtCode.Text = .Cell(.ActiveCell.Row, 3).Text
+                ' Selects the same group in the lists that the release query reads.
+                CmbAccType.SelectedIndex = -1
+                For i As Integer = 0 To lstAccType.Items.Count - 1
+                    If Val(lstAccType.Items(i).ToString) = Val(txtCode.Text) Then
+                        CmbAccType.SelectedIndex = i
+                        Exit For
+                    End If
+                Next
                 TxtIDNO.Text = .Cell(.ActiveCell.Row, 4).Text
                 TxtReson.Text = .Cell(.ActiveCell.Row, 6).Text
             End If
