@@ -21,6 +21,12 @@ Public Class FrmSQLEng
             MessageBox.Show(ex.Message)
         End Try
     End Sub
+
+    Private Sub FrmSQL_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        If BimConn IsNot Nothing Then
+            BimConn.Dispose()
+        End If
+    End Sub
     ''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     ' ROUTINE USED FOR UPDATING TABLE - INSERT - UPDATE
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''
@@ -100,8 +106,10 @@ Public Class FrmSQLEng
             Dim myread As MySqlDataReader = BimCmd.ExecuteReader
             While (myread.Read())
                 Tbl = myread.GetValue(0)
-                ' The list is not cleared first, so each press of Tables appends the names again.
-                CmbTable.Items.Add(Tbl)  'shows all tables of the Soldavo schema in the comboBox
+                ' Names already in the list are skipped, so pressing Tables again adds no duplicates.
+                If Not CmbTable.Items.Contains(Tbl) Then
+                    CmbTable.Items.Add(Tbl)  'shows all tables of the Soldavo schema in the comboBox
+                End If
             End While
             myread.Close()
         Catch ex As Exception
