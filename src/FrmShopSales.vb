@@ -8,7 +8,7 @@ Partial Public Class FrmShopSales
     ''' <summary>
     ''' Saves each sold grid line to tblsales, then writes the ledger rows to mainledger. Every row
     ''' uses AccType 12 and the voucher number in MuliFormNep.lblLastVch. If any insert throws, rows
-    ''' already written stay, and the log, message and Close at the end are not reached.
+    ''' already written are rolled back, and the log, message and Close at the end are not reached.
     ''' </summary>
     Sub Add_Purchase()
 
@@ -19,12 +19,14 @@ Partial Public Class FrmShopSales
         ' Must run before any insert, because every row below reads its VoucherNo from
         ' MuliFormNep.lblLastVch.
         MuliFormNep.Get_New_Vch()
+        Dim Trans As MySqlTransaction = BimConn.BeginTransaction()
 
         ' VchQty counts saved lines and starts at 0. PrdDesc starts as Nothing, so two lines give
         ' ", A, B".
         Dim VchQty As Long
         Dim PrdDesc As String
         Dim TheGrid As FlexCell.Grid = BimGrid
+        Try
 
         ' Rows 2 to 69 are item lines and row 70 holds the bill totals read below. A line is saved
         ' only when column 7 is above zero, and Val gives 0 for blank or non-numeric text.
@@ -43,6 +45,7 @@ Partial Public Class FrmShopSales
                 cmd7.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(30, 2).Text)
                 cmd7.Parameters.AddWithValue("@MemName", cmbFullName.Text)
                 cmd7.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
+                cmd7.Transaction = Trans
                 Dim cmdrecok7 = cmd7.ExecuteNonQuery
                 ' Each pass overwrites logmsg, so only the last saved line's SQL reaches the log.
                 logmsg = cmd7.CommandText
@@ -66,7 +69,7 @@ Partial Public Class FrmShopSales
             ' Only for a non-member who paid less than the net bill. Example: total 1000, line
             ' discounts 50, bill discount 50 gives net 900. A payment of 800 posts this row; a
             ' payment of 900 does not.
-            If membfound = False And Val(TxtAmt.Text) < Val(BimGrid.Cell(70, 8).Text) - (Val(BimGrid.Cell(70, 9).Text) + Val(TxtTotDiscAmt.Text)) Then
+            If membfound = False And Val(TxtAmt.Text) < Val(BimGrid.Cell(70, 8).Text) - (Val(BimGrid.Cell(70, 9).Text) + If(ChkTotPCT.Checked, Val(BimGrid.Cell(70, 8).Text) * Val(TxtTotDiscAmt.Text) / 100, Val(TxtTotDiscAmt.Text))) Then
                 ' Debit and credit both carry total plus VAT (column 8 + column 10), e.g. 1000 +
                 ' 130 = 1130.
                 Dim cmd4 As MySqlCommand = New MySqlCommand("INSERT INTO mainledger (AccType, MembIDNO, IDNo, TheDate, TheDateSN, VoucherNo, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, DebNote, CrdNote, CollCode, BillNo, IsOpening, BrCode, EntryBy, ModiBy) VALUES (12, " & Val(txtMembIDNO.Text) & ", " & Val(txtMembIDNO.Text) & ", @TheDate, " & MoreJOBs.DateSN(MuliFormNep.MainGrid.Cell(30, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(3, 10).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(4, 10).Text) & ", 'सामान विक्री आम्दानी विल नं. " & Val(txtBillNo.Text) & " बाट', " & Val(TheGrid.Cell(70, 8).Text) + Val(TheGrid.Cell(70, 10).Text) & ", " & Val(TheGrid.Cell(70, 8).Text) + Val(TheGrid.Cell(70, 10).Text) & ", @DebNote, @MemName, 0, " & Val(txtBillNo.Text) & " , 0, " & Val(MuliFormNep.MainGrid.Cell(19, 2).Text) & ", @EntryBy, '-')", BimConn)
@@ -74,6 +77,7 @@ Partial Public Class FrmShopSales
                 cmd4.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(30, 2).Text)
                 cmd4.Parameters.AddWithValue("@MemName", cmbFullName.Text)
                 cmd4.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
+                cmd4.Transaction = Trans
                 Dim cmdrecok4 As Integer = cmd4.ExecuteNonQuery
                 logmsg = logmsg & ", [ " & Val(txtMembIDNO.Text) & ", 0, " & Val(txtMembIDNO.Text) & ",  " & Val(MuliFormNep.MainGrid.Cell(3, 10).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(4, 10).Text) & ", " & Val(TheGrid.Cell(70, 8).Text) + Val(TheGrid.Cell(70, 10).Text) & ", " & Val(TheGrid.Cell(70, 8).Text) + Val(TheGrid.Cell(70, 10).Text) & " ]"
 
@@ -86,6 +90,7 @@ Partial Public Class FrmShopSales
                 cmd5.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(30, 2).Text)
                 cmd5.Parameters.AddWithValue("@MemName", cmbFullName.Text)
                 cmd5.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
+                cmd5.Transaction = Trans
                 Dim cmdrecok5 As Integer = cmd5.ExecuteNonQuery
                 logmsg = logmsg & ", [ " & Val(txtMembIDNO.Text) & ", 0, " & Val(txtMembIDNO.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(3, 10).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(4, 10).Text) & ", " & Val(TheGrid.Cell(70, 8).Text) + Val(TheGrid.Cell(70, 10).Text) & ", " & Val(TheGrid.Cell(70, 8).Text) + Val(TheGrid.Cell(70, 10).Text) & " ]"
             End If
@@ -97,6 +102,7 @@ Partial Public Class FrmShopSales
                 cmd6.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(30, 2).Text)
                 cmd6.Parameters.AddWithValue("@MemName", cmbFullName.Text)
                 cmd6.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
+                cmd6.Transaction = Trans
                 Dim cmdrecok6 As Integer = cmd6.ExecuteNonQuery
                 logmsg = logmsg & ", [ " & Val(txtMembIDNO.Text) & ", 0, " & Val(txtMembIDNO.Text) & "," & Val(MuliFormNep.MainGrid.Cell(6, 10).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(11, 10).Text) & ", " & Val(TheGrid.Cell(70, 12).Text) & ", " & Val(TheGrid.Cell(70, 12).Text) & " ]"
             End If
@@ -109,6 +115,7 @@ Partial Public Class FrmShopSales
                 cmd9.Parameters.AddWithValue("@Particular", "भ्याट काटिएको विल नं. " & txtBillNo.Text & " बाट")
                 cmd9.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(30, 2).Text)
                 cmd9.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
+                cmd9.Transaction = Trans
                 Dim cmdrecok9 As Integer = cmd9.ExecuteNonQuery
                 logmsg = logmsg & ", [ " & Val(txtMembIDNO.Text) & ", 0, " & Val(txtMembIDNO.Text) & ", 0, " & Val(MuliFormNep.MainGrid.Cell(10, 10).Text) & ", 0, " & Val(TheGrid.Cell(70, 10).Text) & " ]"
             End If
@@ -120,6 +127,7 @@ Partial Public Class FrmShopSales
                 cmd10.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(30, 2).Text)
                 cmd10.Parameters.AddWithValue("@MemName", cmbFullName.Text)
                 cmd10.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
+                cmd10.Transaction = Trans
                 Dim cmdrecok10 As Integer = cmd10.ExecuteNonQuery
                 logmsg = logmsg & ", [ " & Val(txtMembIDNO.Text) & ", 0, " & Val(txtMembIDNO.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(17, 6).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(7, 10).Text) & ", " & Val(TxtAmt.Text) & ", " & Val(TxtAmt.Text) & "]"
                 ' For members, this row reverses the codes of the receivable row. Example: a bill
@@ -130,6 +138,7 @@ Partial Public Class FrmShopSales
                     cmd11.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(30, 2).Text)
                     cmd11.Parameters.AddWithValue("@MemName", cmbFullName.Text)
                     cmd11.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
+                    cmd11.Transaction = Trans
                     Dim cmdrecok11 As Integer = cmd11.ExecuteNonQuery
                     logmsg = logmsg & ", [ " & Val(txtMembIDNO.Text) & ", 0, " & Val(txtMembIDNO.Text) & "," & Val(MuliFormNep.MainGrid.Cell(4, 10).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(3, 10).Text) & ", " & Val(TxtAmt.Text) & ", " & Val(TxtAmt.Text) & "]"
                 End If
@@ -174,8 +183,9 @@ Partial Public Class FrmShopSales
             cmdDisc.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(30, 2).Text)
             cmdDisc.Parameters.AddWithValue("@MemName", cmbFullName.Text)
             cmdDisc.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
+            cmdDisc.Transaction = Trans
             Dim cmdDiscResult As Integer = cmdDisc.ExecuteNonQuery
-            logmsg = logmsg & ", [ " & Val(txtMembIDNO.Text) & ", 0, " & Val(txtMembIDNO.Text) & "," & Val(MuliFormNep.MainGrid.Cell(8, 10).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(8, 10).Text) & ", " & MyDiscAmt & ", " & MyCrdAmtRs & "]"
+            logmsg = logmsg & ", [ " & Val(txtMembIDNO.Text) & ", 0, " & Val(txtMembIDNO.Text) & "," & Val(MuliFormNep.MainGrid.Cell(8, 10).Text) & ", " & MyDebLedgCode & ", " & MyDiscAmt & ", " & MyCrdAmtRs & "]"
 
             ' Credits (7,10) with the full discount. For members it debits (4,10) with the same
             ' amount.
@@ -184,11 +194,18 @@ Partial Public Class FrmShopSales
             cmdPLAcctDb.Parameters.AddWithValue("@TheDate", MuliFormNep.MainGrid.Cell(30, 2).Text)
             cmdPLAcctDb.Parameters.AddWithValue("@MemName", cmbFullName.Text)
             cmdPLAcctDb.Parameters.AddWithValue("@EntryBy", MuliFormNep.MainGrid.Cell(20, 2).Text)
+            cmdPLAcctDb.Transaction = Trans
             Dim cmdPLAcctDbResult As Integer = cmdPLAcctDb.ExecuteNonQuery
-            logmsg = logmsg & ", [ " & Val(txtMembIDNO.Text) & ", 0, " & Val(txtMembIDNO.Text) & "," & Val(MuliFormNep.MainGrid.Cell(8, 10).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(8, 10).Text) & ", " & MyCrdAmtRs & ", " & MyDiscAmt & "]"
+            logmsg = logmsg & ", [ " & Val(txtMembIDNO.Text) & ", 0, " & Val(txtMembIDNO.Text) & "," & MyCrdLedgCode & ", " & Val(MuliFormNep.MainGrid.Cell(7, 10).Text) & ", " & MyCrdAmtRs & ", " & MyDiscAmt & "]"
 
 
         End If
+
+            Trans.Commit()
+        Catch
+            Trans.Rollback()
+            Throw
+        End Try
 
         ' One log entry covers the whole posting and is written only after every insert has
         ' succeeded.
