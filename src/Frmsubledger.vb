@@ -404,6 +404,7 @@ Public Class Frmsubledger
             cmd.Parameters.AddWithValue("@TitleText", BimGrid.Cell(i, 3).Text)
             cmd.ExecuteNonQuery()
             logmsg = cmd.CommandText
+            MoreJOBs.Write_Logs(logmsg)
         Next i
         logmsg = logmsg & " (bulk)"
         MessageBox.Show(MsgUpdA)
