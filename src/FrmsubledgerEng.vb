@@ -28,9 +28,7 @@ Public Class FrmsubledgerEng
 
         DlgSave.FileName = MuliFormNep.MainGrid.Cell(40, 2).Text
 
-        DlgSave.ShowDialog()
-
-        If DlgSave.FileName <> "" Then
+        If DlgSave.ShowDialog() = System.Windows.Forms.DialogResult.OK AndAlso DlgSave.FileName <> "" Then
             ' ".xls" is appended, so the chosen name should not include an extension.
             BimGrid.ExportToExcel(DlgSave.FileName & ".xls")
             MsgBox("Report has been exported successfully." & vbCrLf & DlgSave.FileName)
@@ -48,6 +46,7 @@ Public Class FrmsubledgerEng
             BimConn.Open()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
 
         Get_SLedgers()
