@@ -11,6 +11,7 @@ Public Class FrmNewGroupEng
             BimConn.Open()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
 
         Lod_Groupz()
@@ -57,8 +58,14 @@ Public Class FrmNewGroupEng
         Mycmd.Parameters.AddWithValue("@GrpLeader", TxtGRep.Text)
         Mycmd.Parameters.AddWithValue("@GrpPhone", TxtGPhone.Text)
         Mycmd.Parameters.AddWithValue("@GrpNote", TxtGNote.Text)
-        Mycmd.ExecuteNonQuery()
+        Try
+            Mycmd.ExecuteNonQuery()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
         MsgBox("New group has been created successfully.")
+        Lod_Groupz()
     End Sub
     Private Sub ButtAddNew_Click(sender As Object, e As EventArgs) Handles ButtAddNew.Click
         Dim Msg As Integer = MsgBox("Are you sure to add new group?", vbYesNo)
@@ -72,10 +79,14 @@ Public Class FrmNewGroupEng
     Private Sub ButtExit_Click(sender As Object, e As EventArgs) Handles ButtExit.Click
         Me.Close()
     End Sub
+    Private Sub FrmNewGroup_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        If BimConn IsNot Nothing Then BimConn.Dispose()
+    End Sub
     Private Sub BimGrid_Click(Sender As Object, e As EventArgs) Handles BimGrid.Click
         With BimGrid
-            ' Clicking a header row copies template text into the boxes.
+            ' Rows 1 to 4 hold the template's header, so clicks there copy nothing.
             Dim R As Long = .ActiveCell.Row
+            If R < 5 Then Exit Sub
             TxtGIDNo.Text = .Cell(R, 2).Text
             TxtGName.Text = .Cell(R, 3).Text
             TxtGAdd.Text = .Cell(R, 4).Text
@@ -88,11 +99,12 @@ Public Class FrmNewGroupEng
     Private Sub ButtExport_Click(sender As Object, e As EventArgs) Handles ButtExport.Click
         With MuliFormNep.SVDlg
             .FileName = MuliFormNep.MainGrid.Cell(40, 2).Text
-            .ShowDialog()
-            If .FileName <> "" Then
-                ' ".xls" is always appended, so a name that already ends in it is doubled.
-                Me.BimGrid.ExportToExcel(.FileName + ".xls", False, False)
-                MsgBox("Report has been exported successfully." & vbCrLf & .FileName)
+            If .ShowDialog() = DialogResult.OK AndAlso .FileName <> "" Then
+                ' ".xls" is appended only when the name does not already end in it.
+                Dim FName As String = .FileName
+                If Not FName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase) Then FName = FName & ".xls"
+                Me.BimGrid.ExportToExcel(FName, False, False)
+                MsgBox("Report has been exported successfully." & vbCrLf & FName)
             End If
         End With
     End Sub
