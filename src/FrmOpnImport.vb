@@ -153,7 +153,7 @@ Public Class FrmOpnImport
             If BimConn.State = ConnectionState.Closed Then BimConn.Open()
             For BmRow = 3 To Val(TxtLine.Text) + 3
                 With BimGrid
-                    If Val(.Cell(4, 2).Text) > 0 Then
+                    If Val(.Cell(BmRow, 2).Text) > 0 Then
                         Dim strCmd As String = "INSERT INTO infoshare (MembIDNO, AccGroup, IDNO, Gname, GRelation, NomiName, NomiRelation, BonCode, BonMembID, BonIDNO, StatCode, SmsCode, AccDate, AccDateSN, EntryBy) VALUES (@MembIDNO, @AccGroup, @IDNO, @Gname, @GRelation, @NomiName, @NomiRelation, @BonCode, @BonMembID, @BonIDNO, @StatCode, @SmsCode, @AccDate, @AccDateSN, @EntryBy)"
                         Dim Cmd = New MySqlCommand(strCmd, BimConn)
                         Cmd.Parameters.AddWithValue("@MembIDNO", Val(.Cell(BmRow, 2).Text))
@@ -197,7 +197,7 @@ Public Class FrmOpnImport
             If BimConn.State = ConnectionState.Closed Then BimConn.Open()
             For BmRow = 3 To Val(TxtLine.Text) + 3
                 With BimGrid
-                    If Val(.Cell(4, 2).Text) > 0 Then
+                    If Val(.Cell(BmRow, 2).Text) > 0 Then
                         Dim strCmd As String = "INSERT INTO infoloan (MembIDNO, AccGroup, IDNO, Jamani, JamaniTwo, Dhito1, Dhito2, IntRate, LoanAims, PassedAmt, InvestDate, ChuktaMiti, ChuktaDSN, PayMethod, APayGrp, APayMID, APayIDNO, SMSCode, StaffCode, StatCode, AccDate, AccDateSN, EntryBy) VALUES (@MembIDNO, @AccGroup, @IDNO, @Jamani, @JamaniTwo, @Dhito1, @Dhito2, @IntRate, @LoanAims, @PassedAmt, @InvestDate, @ChuktaMiti, @ChuktaDSN, @PayMethod, @APayGrp, @APayMID, @APayIDNO, @SMSCode, @StaffCode, @StatCode, @AccDate, @AccDateSN, @EntryBy)"
                         Dim Cmd = New MySqlCommand(strCmd, BimConn)
                         Cmd.Parameters.AddWithValue("@MembIDNO", Val(.Cell(BmRow, 2).Text))
