@@ -226,9 +226,9 @@ Partial Public Class FrmNewLoan
             TxtSetlDate.Text = BimReader(13).ToString
             CmbSMS.SelectedIndex = Val(BimReader(14).ToString)
             TxtSmsUpto.Text = BimReader(15).ToString
-            ' FindString returns -1 when the code is not listed, which clears the collector
+            ' FindStringExact returns -1 when the code is not listed, which clears the collector
             ' selection.
-            CmbColl.SelectedIndex = LstColl.FindString(BimReader(16).ToString)
+            CmbColl.SelectedIndex = LstColl.FindStringExact(BimReader(16).ToString)
             CmbAccStat.SelectedIndex = Val(BimReader(17).ToString)
             ' This reverses the +1 used when saving, so BrCode 1 becomes index 0.
             CmbMembBranch.SelectedIndex = Val(BimReader(18).ToString) - 1
@@ -292,7 +292,7 @@ Partial Public Class FrmNewLoan
             TxtSetlDate.Text = BimReader2(13).ToString
             CmbSMS.SelectedIndex = Val(BimReader2(14).ToString)
             TxtSmsUpto.Text = BimReader2(15).ToString
-            CmbColl.SelectedIndex = LstColl.FindString(BimReader2(16).ToString)
+            CmbColl.SelectedIndex = LstColl.FindStringExact(BimReader2(16).ToString)
             CmbAccStat.SelectedIndex = Val(BimReader2(17).ToString)
             CmbMembBranch.SelectedIndex = Val(BimReader2(18).ToString) - 1
             ButtAddNew.Enabled = False
