@@ -14,6 +14,7 @@ Public Class FrmNewSavingEng
             BimConn.Open()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
 
         Load_subledgers()
