@@ -242,8 +242,8 @@ Public Class FrmNewSavingEng
         With My.Forms.MuliFormNep.SVDlg
             .FileName = My.Forms.MuliFormNep.MainGrid.Cell(40, 2).Text
             If .ShowDialog() = DialogResult.OK AndAlso Not .FileName = "" Then
-                ' ".xls" is appended to the chosen name.
-                BimGrid.ExportToExcel(.FileName & ".xls", False, False)
+                ' ".xls" is appended unless the chosen name already ends in it.
+                BimGrid.ExportToExcel(.FileName & If(.FileName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase), "", ".xls"), False, False)
                 MsgBox("Report has been exported successfully." & vbNewLine & .FileName)
             End If
         End With

@@ -192,9 +192,8 @@ Public Class FrmOpnImportEng
             .FileName = MuliFormNep.MainGrid.Cell(40, 2).Text
             If .ShowDialog() <> DialogResult.OK Then Exit Sub
             If .FileName = "" Then Exit Sub
-            ' ".xls" is always appended, so the name typed in the dialog should not include an
-            ' extension.
-            BimGrid.ExportToExcel(.FileName & ".xls", False, False)
+            ' ".xls" is appended unless the name typed in the dialog already ends in it.
+            BimGrid.ExportToExcel(.FileName & If(.FileName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase), "", ".xls"), False, False)
             MsgBox("Report has been exported successfully." & vbCrLf & .FileName)
         End With
     End Sub

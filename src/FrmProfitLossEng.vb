@@ -241,8 +241,8 @@ Public Class FrmProfitLossEng
             If .ShowDialog() <> DialogResult.OK Then Exit Sub
 
             If (.FileName <> "") Then
-                ' ".xls" is always appended to the chosen name.
-                BimGrid.ExportToExcel(.FileName & ".xls", False, False)
+                ' ".xls" is appended unless the chosen name already ends in it.
+                BimGrid.ExportToExcel(.FileName & If(.FileName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase), "", ".xls"), False, False)
 
                 MsgBox("Report has been exported successfully." & vbCrLf & .FileName)
             End If

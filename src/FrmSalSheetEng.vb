@@ -57,8 +57,8 @@ Public Class FrmSalSheetEng
         Dim PrivivikSV = MuliFormNep.SVDlg
         PrivivikSV.FileName = MuliFormNep.MainGrid.Cell(40, 2).Text
         If PrivivikSV.ShowDialog() = DialogResult.OK AndAlso PrivivikSV.FileName <> "" Then
-            ' ".xls" is always appended to whatever name the dialog returns.
-            PrivivikGrid.ExportToExcel(PrivivikSV.FileName & ".xls", False, False)
+            ' ".xls" is appended unless the name the dialog returns already ends in it.
+            PrivivikGrid.ExportToExcel(PrivivikSV.FileName & If(PrivivikSV.FileName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase), "", ".xls"), False, False)
             MsgBox("Report has been exported successfully." & vbCrLf & PrivivikSV.FileName)
         End If
     End Sub

@@ -56,8 +56,8 @@ Public Class FrmTrialBalEng
             .FileName = MuliFormNep.MainGrid.Cell(40, 2).Text
             Dim Res As DialogResult = .ShowDialog()
             If Res = DialogResult.OK AndAlso .FileName <> "" Then
-                ' ".xls" is always appended to the name returned by the dialog.
-                BimGrid.ExportToExcel(.FileName & ".xls", False, False)
+                ' ".xls" is appended unless the name returned by the dialog already ends in it.
+                BimGrid.ExportToExcel(.FileName & If(.FileName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase), "", ".xls"), False, False)
                 MsgBox("Report has been exported successfully." & vbCrLf & .FileName)
             End If
         End With

@@ -29,8 +29,8 @@ Public Class FrmsubledgerEng
         DlgSave.FileName = MuliFormNep.MainGrid.Cell(40, 2).Text
 
         If DlgSave.ShowDialog() = System.Windows.Forms.DialogResult.OK AndAlso DlgSave.FileName <> "" Then
-            ' ".xls" is appended, so the chosen name should not include an extension.
-            BimGrid.ExportToExcel(DlgSave.FileName & ".xls")
+            ' ".xls" is appended unless the chosen name already ends in it.
+            BimGrid.ExportToExcel(DlgSave.FileName & If(DlgSave.FileName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase), "", ".xls"))
             MsgBox("Report has been exported successfully." & vbCrLf & DlgSave.FileName)
         End If
 

@@ -64,7 +64,7 @@ Module MoreJOBs
         With MuliFormNep.SVDlg
             .FileName = MuliFormNep.MainGrid.Cell(40, 2).Text
             If .ShowDialog() = DialogResult.OK And .FileName <> "" Then
-                ExpGrid.ExportToExcel(.FileName & ".xls", False, False)
+                ExpGrid.ExportToExcel(.FileName & If(.FileName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase), "", ".xls"), False, False)
                 MsgBox("रिपोर्ट एक्सेलमा सुरक्षित भयो ।" & vbCrLf & .FileName)
             End If
         End With
