@@ -51,4 +51,16 @@ Public Class FrmDayEndEngTests
         Assert.Equal(1, CInt(TestApp.Scalar("SELECT daystart FROM daystart WHERE TheDate = '2081.04.01'")))
         Assert.Equal(1, CInt(TestApp.Scalar("SELECT DayOpen FROM voucherno")))
     End Sub
+
+    <Fact>
+    Public Sub Closing_waits_until_each_listed_schedule_is_opened()
+        Open_Form(2)
+        Dim Check As FrmPBUpdates = TestApp.Forms.FrmPBUpdates
+        For Click As Integer = 1 To 3
+            FormDriver.Click_Cell(Check.BimGrid, 1, 5)
+        Next
+        Assert.False(Check.ButtPost.Enabled)
+        FormDriver.Click_Cell(Check.BimGrid, 2, 5)
+        Assert.True(Check.ButtPost.Enabled)
+    End Sub
 End Class

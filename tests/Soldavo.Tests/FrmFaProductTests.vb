@@ -23,4 +23,16 @@ Public Class FrmFaProductTests
         Frm.ButtPost.PerformClick()
         Assert.Equal(1L, CLng(TestApp.Scalar("SELECT COUNT(*) FROM faproducts")))
     End Sub
+
+    <Fact>
+    Public Sub An_edit_changes_the_listed_date()
+        TestApp.Start().mcFixAset.PerformClick()
+        Dim Frm As FrmFaProduct = TestApp.Forms.FrmFaProduct
+        Frm.TxtItemName.Text = "टेबल" : Frm.CmbGroup.SelectedIndex = 0
+        Frm.ButtPost.PerformClick()
+        Frm.TxtCode.Text = "1" : Frm.TxtDate.Text = "2081.03.15"
+        Frm.ButtUpdate.PerformClick()
+        Frm.ButtShow.PerformClick()
+        Assert.Equal("2081.03.15", Frm.BimGrid.Cell(5, 2).Text)
+    End Sub
 End Class

@@ -64,4 +64,15 @@ Public Class FrmMilkSalesRetTests
         Assert.Equal({"खाता नम्वर उल्लेख गर्नुहोस"}, TestApp.Messages)
         Assert.Equal(0L, CLng(TestApp.Scalar("SELECT COUNT(*) FROM mainledger")))
     End Sub
+
+    <Fact>
+    Public Sub A_number_that_matches_no_account_turns_posting_off()
+        Dim Frm As FrmMilkSalesRet = Open_Bill()
+        For Each Number As String In {"5", "9"}
+            Frm.txtMembIDNO.Text = Number
+            FormDriver.Raise(Frm.txtMembIDNO, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Next
+        Assert.Equal("", Frm.cmbFullName.Text)
+        Assert.False(Frm.ButtPost.Enabled)
+    End Sub
 End Class

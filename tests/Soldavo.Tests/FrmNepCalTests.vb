@@ -45,4 +45,13 @@ Public Class FrmNepCalTests
         Assert.Equal(Left(Today, 8) & "08", Edit.TxtDate.Text)
         Assert.True(Frm.IsDisposed)
     End Sub
+
+    <Fact>
+    Public Sub A_click_on_the_year_keeps_the_date()
+        TestApp.Start().mcNepCal.PerformClick()
+        Dim Frm As FrmNepCal = TestApp.Forms.FrmNepCal
+        Dim Before As String = Frm.TxtNepDate.Text
+        FormDriver.Click_Cell(Frm.BimGrid, 1, 1)
+        Assert.Equal(Before, Frm.TxtNepDate.Text)
+    End Sub
 End Class

@@ -87,4 +87,13 @@ Public Class FrmOpnImportTests
         Assert.Equal(0.0, CDbl(TestApp.Scalar("SELECT SUM(DebAmtRs) - SUM(CrdAmtRs) FROM mainledger")))
         Assert.Equal(3.0, CDbl(TestApp.Scalar("SELECT voucherno FROM voucherno")))
     End Sub
+
+    <Fact>
+    Public Sub Member_rows_without_a_number_are_skipped_and_names_kept_whole()
+        Dim Main As MuliFormNep = TestApp.Start()
+        Dim Frm As FrmOpnImport = Open_Import(Main, 0, Workbook(23, 2, {
+            New String() {"1", "501", "सीता", "Sita", "2040.01.01", "2", "", "", "माया"}, New String() {}, New String() {"2", "502", "गीता", "Gita", "2042.05.01", "2"}}))
+        Frm.ButtImport.PerformClick()
+        Assert.Equal("501 माया,502 -", TestApp.Scalar("SELECT GROUP_CONCAT(MembIDNO, ' ', IFNULL(NULLIF(MemMother, ''), '-') ORDER BY MembIDNO) FROM infomember"))
+    End Sub
 End Class

@@ -57,4 +57,15 @@ Public Class FrmRokkaTests
         Assert.True(Frm.ButtRokka.Enabled)
         Assert.False(Frm.ButtFukuwa.Enabled)
     End Sub
+
+    <Fact>
+    Public Sub Releasing_a_listed_account_releases_that_one()
+        TestApp.Start()
+        Dim Frm As FrmRokka = Open_Form()
+        TestApp.Scalar("INSERT INTO rokkalist (TheDate, MembIDNO, AccGroup, IDNO, Reason) VALUES ('2081.04.01', 101, 30.01, 7, 'क'), ('2081.04.01', 101, 30.02, 7, 'ख')")
+        Frm.ButtShow.PerformClick()
+        FormDriver.Click_Cell(Frm.BimGrid, If(Frm.BimGrid.Cell(3, 3).Text = "30.02", 3, 4), 5)
+        Frm.ButtFukuwa.PerformClick()
+        Assert.Equal("30.01", TestApp.Scalar("SELECT GROUP_CONCAT(AccGroup) FROM rokkalist").ToString)
+    End Sub
 End Class
