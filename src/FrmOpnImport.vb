@@ -484,9 +484,7 @@ Public Class FrmOpnImport
                             For Brow = 3 To Ysheet.Rows.Count
                                 For Bcol = 1 To Ysheet.Columns.Count
                                     .Cell(Brow, Bcol).Text = Ysheet.Cells(Brow, Bcol).text
-                                    .Cell(Brow, Bcol).Text = Ysheet.Cells(Brow, Bcol).text
                                 Next
-
                             Next
                         End If
                     End If

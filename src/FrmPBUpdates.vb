@@ -14,7 +14,7 @@ Public Class FrmPBUpdates
             .MdiParent = MuliFormNep
             .Show()
             If Kntr = 0 Then ReviewedRows.Clear()
-            If ReviewedRows.Add(CLng(BimGrid.ActiveCell.Row)) Then Kntr += 1
+            If ReviewedRows.Add(BimGrid.ActiveCell.Row) Then Kntr += 1
             ' Only the first click on each row counts; with Rows = 5 (a heading and four listed
             ' rows), the fourth distinct row enables the button.
             If Kntr >= (BimGrid.Rows - 1) Then
