@@ -100,11 +100,9 @@ Public Class FrmNewGroupEng
         With MuliFormNep.SVDlg
             .FileName = MuliFormNep.MainGrid.Cell(40, 2).Text
             If .ShowDialog() = DialogResult.OK AndAlso .FileName <> "" Then
-                ' ".xls" is appended only when the name does not already end in it.
-                Dim FName As String = .FileName
-                If Not FName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase) Then FName = FName & ".xls"
-                Me.BimGrid.ExportToExcel(FName, False, False)
-                MsgBox("Report has been exported successfully." & vbCrLf & FName)
+                ' ".xls" is appended unless the chosen name already ends in it.
+                Me.BimGrid.ExportToExcel(.FileName & If(.FileName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase), "", ".xls"), False, False)
+                MsgBox("Report has been exported successfully." & vbCrLf & .FileName)
             End If
         End With
     End Sub
