@@ -243,7 +243,7 @@ Public Class FrmNewSavingEng
             .FileName = My.Forms.MuliFormNep.MainGrid.Cell(40, 2).Text
             If .ShowDialog() = DialogResult.OK AndAlso Not .FileName = "" Then
                 ' ".xls" is appended unless the chosen name already ends in it.
-                BimGrid.ExportToExcel(.FileName & If(.FileName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase), "", ".xls"), False, False)
+                BimGrid.ExportToExcel(Xls_Name(.FileName), False, False)
                 MsgBox("Report has been exported successfully." & vbNewLine & .FileName)
             End If
         End With

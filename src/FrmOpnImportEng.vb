@@ -193,7 +193,7 @@ Public Class FrmOpnImportEng
             If .ShowDialog() <> DialogResult.OK Then Exit Sub
             If .FileName = "" Then Exit Sub
             ' ".xls" is appended unless the name typed in the dialog already ends in it.
-            BimGrid.ExportToExcel(.FileName & If(.FileName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase), "", ".xls"), False, False)
+            BimGrid.ExportToExcel(Xls_Name(.FileName), False, False)
             MsgBox("Report has been exported successfully." & vbCrLf & .FileName)
         End With
     End Sub

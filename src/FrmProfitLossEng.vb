@@ -242,7 +242,7 @@ Public Class FrmProfitLossEng
 
             If (.FileName <> "") Then
                 ' ".xls" is appended unless the chosen name already ends in it.
-                BimGrid.ExportToExcel(.FileName & If(.FileName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase), "", ".xls"), False, False)
+                BimGrid.ExportToExcel(Xls_Name(.FileName), False, False)
 
                 MsgBox("Report has been exported successfully." & vbCrLf & .FileName)
             End If

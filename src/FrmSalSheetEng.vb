@@ -58,7 +58,7 @@ Public Class FrmSalSheetEng
         PrivivikSV.FileName = MuliFormNep.MainGrid.Cell(40, 2).Text
         If PrivivikSV.ShowDialog() = DialogResult.OK AndAlso PrivivikSV.FileName <> "" Then
             ' ".xls" is appended unless the name the dialog returns already ends in it.
-            PrivivikGrid.ExportToExcel(PrivivikSV.FileName & If(PrivivikSV.FileName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase), "", ".xls"), False, False)
+            PrivivikGrid.ExportToExcel(Xls_Name(PrivivikSV.FileName), False, False)
             MsgBox("Report has been exported successfully." & vbCrLf & PrivivikSV.FileName)
         End If
     End Sub

@@ -57,7 +57,7 @@ Public Class FrmTrialBalEng
             Dim Res As DialogResult = .ShowDialog()
             If Res = DialogResult.OK AndAlso .FileName <> "" Then
                 ' ".xls" is appended unless the name returned by the dialog already ends in it.
-                BimGrid.ExportToExcel(.FileName & If(.FileName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase), "", ".xls"), False, False)
+                BimGrid.ExportToExcel(Xls_Name(.FileName), False, False)
                 MsgBox("Report has been exported successfully." & vbCrLf & .FileName)
             End If
         End With

@@ -30,7 +30,7 @@ Public Class FrmsubledgerEng
 
         If DlgSave.ShowDialog() = System.Windows.Forms.DialogResult.OK AndAlso DlgSave.FileName <> "" Then
             ' ".xls" is appended unless the chosen name already ends in it.
-            BimGrid.ExportToExcel(DlgSave.FileName & If(DlgSave.FileName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase), "", ".xls"))
+            BimGrid.ExportToExcel(Xls_Name(DlgSave.FileName))
             MsgBox("Report has been exported successfully." & vbCrLf & DlgSave.FileName)
         End If
 

@@ -58,16 +58,23 @@ Module MoreJOBs
 
     ''' <summary>
     ''' Asks for a file name with the main window's save dialog (the last template's name by
-    ''' default) and exports the grid to that name with ".xls" appended.
+    ''' default) and exports the grid to that name, given ".xls" by Xls_Name.
     ''' </summary>
     Sub Excel_Dump(ByVal ExpGrid As FlexCell.Grid)
         With MuliFormNep.SVDlg
             .FileName = MuliFormNep.MainGrid.Cell(40, 2).Text
             If .ShowDialog() = DialogResult.OK And .FileName <> "" Then
-                ExpGrid.ExportToExcel(.FileName & If(.FileName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase), "", ".xls"), False, False)
+                ExpGrid.ExportToExcel(Xls_Name(.FileName), False, False)
                 MsgBox("रिपोर्ट एक्सेलमा सुरक्षित भयो ।" & vbCrLf & .FileName)
             End If
         End With
     End Sub
+
+    ''' <summary>
+    ''' An export file name: ".xls" is appended unless the chosen name already ends in it.
+    ''' </summary>
+    Function Xls_Name(ByVal FileName As String) As String
+        Return If(FileName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase), FileName, FileName & ".xls")
+    End Function
 
 End Module

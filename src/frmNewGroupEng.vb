@@ -101,7 +101,7 @@ Public Class FrmNewGroupEng
             .FileName = MuliFormNep.MainGrid.Cell(40, 2).Text
             If .ShowDialog() = DialogResult.OK AndAlso .FileName <> "" Then
                 ' ".xls" is appended unless the chosen name already ends in it.
-                Me.BimGrid.ExportToExcel(.FileName & If(.FileName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase), "", ".xls"), False, False)
+                Me.BimGrid.ExportToExcel(Xls_Name(.FileName), False, False)
                 MsgBox("Report has been exported successfully." & vbCrLf & .FileName)
             End If
         End With
