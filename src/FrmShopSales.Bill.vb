@@ -65,13 +65,18 @@ Partial Public Class FrmShopSales
     End Sub
 
     ''' <summary>
-    ''' The bill after line and bill discounts, VAT included; ChkTotPCT makes TxtTotDiscAmt a
-    ''' percentage of the column 8 total.
+    ''' The bill discount: TxtTotDiscAmt, or with ChkTotPCT that percentage of the column 8 total.
+    ''' </summary>
+    Function Bill_Disc() As Double
+        If ChkTotPCT.Checked Then Return Val(BimGrid.Cell(70, 8).Text) * Val(TxtTotDiscAmt.Text) / 100
+        Return Val(TxtTotDiscAmt.Text)
+    End Function
+
+    ''' <summary>
+    ''' The bill after line and bill discounts, VAT included.
     ''' </summary>
     Function Net_Bill() As Double
-        Dim tot As Double = Val(BimGrid.Cell(70, 11).Text)
-        If ChkTotPCT.Checked Then Return tot - Val(BimGrid.Cell(70, 8).Text) * Val(TxtTotDiscAmt.Text) / 100
-        Return tot - Val(TxtTotDiscAmt.Text)
+        Return Val(BimGrid.Cell(70, 11).Text) - Bill_Disc()
     End Function
 
     Sub Put_Line(r As Integer, code As String, name As String, brand As String, unit As String, qty As Double, rate As Double, disc As Double, vat As Double, purRate As Double, remark As String)

@@ -69,7 +69,7 @@ Partial Public Class FrmShopSales
             ' Only for a non-member who paid less than the net bill. Example: total 1000, line
             ' discounts 50, bill discount 50 gives net 900. A payment of 800 posts this row; a
             ' payment of 900 does not.
-            If membfound = False And Val(TxtAmt.Text) < Val(BimGrid.Cell(70, 8).Text) - (Val(BimGrid.Cell(70, 9).Text) + If(ChkTotPCT.Checked, Val(BimGrid.Cell(70, 8).Text) * Val(TxtTotDiscAmt.Text) / 100, Val(TxtTotDiscAmt.Text))) Then
+            If membfound = False And Val(TxtAmt.Text) < Val(BimGrid.Cell(70, 8).Text) - (Val(BimGrid.Cell(70, 9).Text) + Bill_Disc()) Then
                 ' Debit and credit both carry total plus VAT (column 8 + column 10), e.g. 1000 +
                 ' 130 = 1130.
                 Dim cmd4 As MySqlCommand = New MySqlCommand("INSERT INTO mainledger (AccType, MembIDNO, IDNo, TheDate, TheDateSN, VoucherNo, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, DebNote, CrdNote, CollCode, BillNo, IsOpening, BrCode, EntryBy, ModiBy) VALUES (12, " & Val(txtMembIDNO.Text) & ", " & Val(txtMembIDNO.Text) & ", @TheDate, " & MoreJOBs.DateSN(MuliFormNep.MainGrid.Cell(30, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(3, 10).Text) & ", " & Val(MuliFormNep.MainGrid.Cell(4, 10).Text) & ", 'सामान विक्री आम्दानी विल नं. " & Val(txtBillNo.Text) & " बाट', " & Val(TheGrid.Cell(70, 8).Text) + Val(TheGrid.Cell(70, 10).Text) & ", " & Val(TheGrid.Cell(70, 8).Text) + Val(TheGrid.Cell(70, 10).Text) & ", @DebNote, @MemName, 0, " & Val(txtBillNo.Text) & " , 0, " & Val(MuliFormNep.MainGrid.Cell(19, 2).Text) & ", @EntryBy, '-')", BimConn)
@@ -154,11 +154,7 @@ Partial Public Class FrmShopSales
 
             ' Percent mode takes the percentage of the column 8 total. Example: 5% of 1000 plus 20
             ' line discount gives 70. In amount mode, 30 plus 20 gives 50.
-            If ChkTotPCT.Checked = True Then
-                MyDiscAmt = (Val(TheGrid.Cell(70, 8).Text) * Val(TxtTotDiscAmt.Text) / 100) + Val(TheGrid.Cell(70, 9).Text)
-            Else
-                MyDiscAmt = Val(TxtTotDiscAmt.Text) + Val(TheGrid.Cell(70, 9).Text)
-            End If
+            MyDiscAmt = Bill_Disc() + Val(TheGrid.Cell(70, 9).Text)
 
             Dim MyDebLedgCode As Double = 0
             Dim MyCrdLedgCode As Double = 0
