@@ -13,8 +13,8 @@ Public Class FrmPBUpdates
             .TxtIDNO.Text = BimGrid.Cell(BimGrid.ActiveCell.Row, 5).Text
             .MdiParent = MuliFormNep
             .Show()
-            If Kntr = 0 Then ReviewedRows.Clear()
-            If ReviewedRows.Add(BimGrid.ActiveCell.Row) Then Kntr += 1
+            ReviewedRows.Add(BimGrid.ActiveCell.Row)
+            Kntr = ReviewedRows.Count
             ' Only the first click on each row counts; with Rows = 5 (a heading and four listed
             ' rows), the fourth distinct row enables the button.
             If Kntr >= (BimGrid.Rows - 1) Then
