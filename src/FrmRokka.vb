@@ -197,13 +197,7 @@ Public Class FrmRokka
                 TxtMembID.Text = .Cell(.ActiveCell.Row, 2).Text
                 txtCode.Text = .Cell(.ActiveCell.Row, 3).Text
                 ' Selects the same group in the lists that the release query reads.
-                CmbAccType.SelectedIndex = -1
-                For i As Integer = 0 To lstAccType.Items.Count - 1
-                    If Val(lstAccType.Items(i).ToString) = Val(txtCode.Text) Then
-                        CmbAccType.SelectedIndex = i
-                        Exit For
-                    End If
-                Next
+                CmbAccType.SelectedIndex = lstAccType.FindStringExact(txtCode.Text)
                 TxtIDNO.Text = .Cell(.ActiveCell.Row, 4).Text
                 TxtReson.Text = .Cell(.ActiveCell.Row, 6).Text
             End If
