@@ -72,7 +72,6 @@ Public Class FrmIntDaily
                 .Cell(367, 5).Text = PenalPrn
                 .Cell(367, 6).Text = PenalInt
             End With
-            BimRdr.Close()
             End Using
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -113,7 +112,6 @@ Public Class FrmIntDaily
                     .Locked = True
 
                 End With
-                BimRdr.Close()
                 End Using
             End With
         Catch ex As Exception
