@@ -298,7 +298,7 @@ Partial Public Class FrmNewLoan
             ButtAddNew.Enabled = False
             ButtUpdate.Enabled = True
             If TwoStepVer = True Then
-                Change_UpdBtn(Val(BimReader2(AddApproveCol).ToString))
+                Change_UpdBtn(Val(BimReader2("ApproveCode").ToString))
             End If
             LblInfoz.Text = MsgFnd
             LblInfoz.ImageIndex = 2

@@ -67,6 +67,20 @@ Public Class FrmNewLoanTests
     End Sub
 
     <Fact>
+    Public Sub With_two_step_verification_an_unapproved_loan_found_by_number_cannot_be_updated()
+        Dim Frm = Open_Loan()
+        Soldavo.Approval.TwoStepVer = True
+        Try
+            Add_Loan(Frm, "50000")
+            Find_Member(Frm, "8")
+            Press_Enter(Frm.TxtIDNO)
+            Assert.False(Frm.ButtUpdate.Enabled)
+        Finally
+            Soldavo.Approval.TwoStepVer = False
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub An_unknown_member_is_refused()
         Dim Frm = Open_Loan()
         Find_Member(Frm, "999")
