@@ -383,9 +383,9 @@ Public Class FrmSalSheet
                     Dim Cmnda As New MySqlCommand(qrystr, BimConn)
                     Add_Posting_Params(Cmnda, MuliFormNep.MainGrid.Cell(3, 11).Text & " -" & CmbMonth.Text & "_", .Cell(ctr, 3).Text, .Cell(6, 6).Text & ", " & CmbMonth.Text)
                     Cmnda.ExecuteNonQuery()
-                    ' This call overwrites IDNO, AccGrpCol and AccGrpVal for the rest of the row.
-                    ' Every later insert in the same row, including the first insert of each
-                    ' following block, uses the IDNO it chose rather than column 2.
+                    ' This call overwrites IDNO, AccGrpCol and AccGrpVal for the rest of the row,
+                    ' so the first insert of each following addition block takes the staff number
+                    ' from column 2 again.
                     Make_AcGrpCol_AcGrpVal_IDNO(6, 12)
                     qrystr = "INSERT INTO mainledger (AccType, MembIDNO, IDNO " & AccGrpCol & ", TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, BrCode, EntryBy, ModiBy) VALUES (148, " & MembIDNO & ", " & IDNO & " " & AccGrpVal & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", 0, " & Val(MuliFormNep.MainGrid.Cell(6, 12).Text) & ", @Particular, 0, " & Val(.Cell(ctr, 6).Text) & ", 0, @DebNote, @CrdNote, 0, 0, " & MuliFormNep.MainGrid.Cell(19, 2).Text & ", @EntryBy,'-')"
                     Dim Cmndb As New MySqlCommand(qrystr, BimConn)
@@ -396,7 +396,7 @@ Public Class FrmSalSheet
                 ' Column 9 is grade count × grade rate. It is posted as AccType 149, which
                 ' Show_Statement reads back as the grade column.
                 If Val(.Cell(ctr, 9).Text) > 0 Then  'Sarwik  Bhatta
-                    qrystr = "INSERT INTO mainledger (AccType, MembIDNO, IDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, BrCode, EntryBy, ModiBy) VALUES (149, " & MembIDNO & ", " & IDNO & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(5, 12).Text) & ", 0, @Particular, " & Val(.Cell(ctr, 9).Text) & ", 0, 0, @DebNote, @CrdNote, 0, 0, " & MuliFormNep.MainGrid.Cell(19, 2).Text & ", @EntryBy,'-')"
+                    qrystr = "INSERT INTO mainledger (AccType, MembIDNO, IDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, BrCode, EntryBy, ModiBy) VALUES (149, " & MembIDNO & ", " & Val(.Cell(ctr, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(5, 12).Text) & ", 0, @Particular, " & Val(.Cell(ctr, 9).Text) & ", 0, 0, @DebNote, @CrdNote, 0, 0, " & MuliFormNep.MainGrid.Cell(19, 2).Text & ", @EntryBy,'-')"
                     Dim Cmndc As New MySqlCommand(qrystr, BimConn)
                     Add_Posting_Params(Cmndc, MuliFormNep.MainGrid.Cell(5, 11).Text & " -" & CmbMonth.Text & "_", .Cell(ctr, 3).Text, .Cell(6, 6).Text & ", " & CmbMonth.Text)
                     Cmndc.ExecuteNonQuery()
@@ -414,7 +414,7 @@ Public Class FrmSalSheet
                 End If
 
                 If Val(.Cell(ctr, 10).Text) > 0 Then  'Bhatta Bhatta
-                    qrystr = "INSERT INTO mainledger (AccType, MembIDNO, IDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, BrCode, EntryBy, ModiBy) VALUES (150, " & MembIDNO & ", " & IDNO & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(4, 12).Text) & ", 0, @Particular, " & Val(.Cell(ctr, 10).Text) & ", 0, 0, @DebNote, @CrdNote, 0, 0, " & MuliFormNep.MainGrid.Cell(19, 2).Text & ", @EntryBy,'-')"
+                    qrystr = "INSERT INTO mainledger (AccType, MembIDNO, IDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, BrCode, EntryBy, ModiBy) VALUES (150, " & MembIDNO & ", " & Val(.Cell(ctr, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(4, 12).Text) & ", 0, @Particular, " & Val(.Cell(ctr, 10).Text) & ", 0, 0, @DebNote, @CrdNote, 0, 0, " & MuliFormNep.MainGrid.Cell(19, 2).Text & ", @EntryBy,'-')"
                     Dim Cmnde As New MySqlCommand(qrystr, BimConn)
                     Add_Posting_Params(Cmnde, MuliFormNep.MainGrid.Cell(4, 11).Text & " -" & CmbMonth.Text & "_", .Cell(ctr, 3).Text, .Cell(6, 8).Text & ", " & CmbMonth.Text)
                     Cmnde.ExecuteNonQuery()
@@ -430,7 +430,7 @@ Public Class FrmSalSheet
                 End If
 
                 If Val(.Cell(ctr, 21).Text) > 0 Then  'PF Add
-                    qrystr = "INSERT INTO mainledger (AccType, MembIDNO, IDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, BrCode, EntryBy, ModiBy) VALUES (151, " & MembIDNO & ", " & IDNO & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(8, 12).Text) & ", 0, @Particular, " & Val(.Cell(ctr, 21).Text) & ", 0, 0, @DebNote, @CrdNote, 0, 0, " & MuliFormNep.MainGrid.Cell(19, 2).Text & ", @EntryBy,'-')"
+                    qrystr = "INSERT INTO mainledger (AccType, MembIDNO, IDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, BrCode, EntryBy, ModiBy) VALUES (151, " & MembIDNO & ", " & Val(.Cell(ctr, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(8, 12).Text) & ", 0, @Particular, " & Val(.Cell(ctr, 21).Text) & ", 0, 0, @DebNote, @CrdNote, 0, 0, " & MuliFormNep.MainGrid.Cell(19, 2).Text & ", @EntryBy,'-')"
                     Dim CmndG As New MySqlCommand(qrystr, BimConn)
                     Add_Posting_Params(CmndG, MuliFormNep.MainGrid.Cell(8, 11).Text & "yk -" & CmbMonth.Text & "_", .Cell(ctr, 3).Text, .Cell(6, 21).Text & ", " & CmbMonth.Text)
                     CmndG.ExecuteNonQuery()
@@ -482,7 +482,7 @@ Public Class FrmSalSheet
                 End If
 
                 If Val(.Cell(ctr, 25).Text) > 0 Then  ' Nagarik lagani Add
-                    qrystr = "INSERT INTO mainledger (AccType, MembIDNO, IDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, BrCode, EntryBy, ModiBy) VALUES (154, " & MembIDNO & ", " & IDNO & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(10, 12).Text) & ", 0, @Particular, " & Val(.Cell(ctr, 25).Text) & ", 0, 0, @DebNote, @CrdNote, 0, 0, " & MuliFormNep.MainGrid.Cell(19, 2).Text & ", @EntryBy,'-')"
+                    qrystr = "INSERT INTO mainledger (AccType, MembIDNO, IDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, BrCode, EntryBy, ModiBy) VALUES (154, " & MembIDNO & ", " & Val(.Cell(ctr, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(10, 12).Text) & ", 0, @Particular, " & Val(.Cell(ctr, 25).Text) & ", 0, 0, @DebNote, @CrdNote, 0, 0, " & MuliFormNep.MainGrid.Cell(19, 2).Text & ", @EntryBy,'-')"
                     Dim Cmndm As New MySqlCommand(qrystr, BimConn)
                     Add_Posting_Params(Cmndm, MuliFormNep.MainGrid.Cell(10, 11).Text & " -" & CmbMonth.Text & "_", .Cell(ctr, 3).Text, .Cell(6, 25).Text & ", " & CmbMonth.Text)
                     Cmndm.ExecuteNonQuery()
@@ -508,7 +508,7 @@ Public Class FrmSalSheet
                     Cmndp.ExecuteNonQuery()
                 End If
                 If Val(.Cell(ctr, 27).Text) > 0 Then  ' Dharauti Add
-                    qrystr = "INSERT INTO mainledger (AccType, MembIDNO, IDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, BrCode, EntryBy, ModiBy) VALUES (154, " & MembIDNO & ", " & IDNO & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(14, 12).Text) & ", 0, @Particular, " & Val(.Cell(ctr, 27).Text) & ", 0, 0, @DebNote, @CrdNote, 0, 0, " & MuliFormNep.MainGrid.Cell(19, 2).Text & ", @EntryBy,'-')"
+                    qrystr = "INSERT INTO mainledger (AccType, MembIDNO, IDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, BrCode, EntryBy, ModiBy) VALUES (154, " & MembIDNO & ", " & Val(.Cell(ctr, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(14, 12).Text) & ", 0, @Particular, " & Val(.Cell(ctr, 27).Text) & ", 0, 0, @DebNote, @CrdNote, 0, 0, " & MuliFormNep.MainGrid.Cell(19, 2).Text & ", @EntryBy,'-')"
                     Dim Cmndq As New MySqlCommand(qrystr, BimConn)
                     Add_Posting_Params(Cmndq, MuliFormNep.MainGrid.Cell(14, 11).Text & " -" & CmbMonth.Text & "_", .Cell(ctr, 3).Text, .Cell(6, 27).Text & ", " & CmbMonth.Text)
                     Cmndq.ExecuteNonQuery()
@@ -534,7 +534,7 @@ Public Class FrmSalSheet
                     Cmndt.ExecuteNonQuery()
                 End If
                 If Val(.Cell(ctr, 23).Text) > 0 Then  'Karmachari Kosh Add
-                    qrystr = "INSERT INTO mainledger (AccType, MembIDNO, IDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, BrCode, EntryBy, ModiBy) VALUES (154, " & MembIDNO & ", " & IDNO & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(12, 12).Text) & ", 0, @Particular, " & Val(.Cell(ctr, 23).Text) & ", 0, 0, @DebNote, @CrdNote, 0, 0, " & MuliFormNep.MainGrid.Cell(19, 2).Text & ", @EntryBy,'-')"
+                    qrystr = "INSERT INTO mainledger (AccType, MembIDNO, IDNO, TheDate, TheDateSN, voucherno, DebLedgCode, CrdLedgCode, Particular, DebAmtRs, CrdAmtRs, BalAmtRs, DebNote, CrdNote, BillNo, IsOpening, BrCode, EntryBy, ModiBy) VALUES (154, " & MembIDNO & ", " & Val(.Cell(ctr, 2).Text) & ", @TheDate, " & Val(MuliFormNep.MainGrid.Cell(31, 2).Text) & ", " & Val(MuliFormNep.lblLastVch.Text) & ", " & Val(MuliFormNep.MainGrid.Cell(12, 12).Text) & ", 0, @Particular, " & Val(.Cell(ctr, 23).Text) & ", 0, 0, @DebNote, @CrdNote, 0, 0, " & MuliFormNep.MainGrid.Cell(19, 2).Text & ", @EntryBy,'-')"
                     Dim Cmndu As New MySqlCommand(qrystr, BimConn)
                     Add_Posting_Params(Cmndu, MuliFormNep.MainGrid.Cell(12, 11).Text & " -" & CmbMonth.Text & "_", .Cell(ctr, 3).Text, .Cell(6, 23).Text & ", " & CmbMonth.Text)
                     Cmndu.ExecuteNonQuery()

@@ -23,6 +23,8 @@ Public Class FrmSalSheetTests
         Assert.Contains("खातामा तलवभत्ता चढाउने कार्य सफलतापुर्वक सम्पन्न भयो ।", TestApp.Messages)
         Assert.Equal(0.0, CDbl(TestApp.Scalar("SELECT SUM(DebAmtRs) - SUM(CrdAmtRs) FROM mainledger")))
         Assert.Equal(0L, CLng(TestApp.Scalar("SELECT COUNT(*) FROM mainledger WHERE MembIDNO NOT IN (0, 101) OR voucherno <> " & Val(Main.lblLastVch.Text))))
+        ' The grade and allowance debits carry the staff number, as the report reads them.
+        Assert.Equal("3", TestApp.Scalar("SELECT GROUP_CONCAT(DISTINCT IDNO) FROM mainledger WHERE AccType IN (148, 149, 150) AND DebAmtRs > 0"))
         ' The staff payable ledger is left holding the net pay of the sheet.
         Assert.Equal(31650.0, CDbl(TestApp.Scalar("SELECT SUM(CrdAmtRs) - SUM(DebAmtRs) FROM mainledger WHERE DebLedgCode = 60.01 OR CrdLedgCode = 60.01")))
 
