@@ -201,11 +201,12 @@ Public Class Frmsubledger
                     TxtIntRate.Text = Val(.Cell(.ActiveCell.Row, 5).Text)
                     Txtminbal.Text = Val(.Cell(.ActiveCell.Row, 6).Text)
                     ' The combo indexes undo the offsets used when saving: GrpCode - 1, LedgNat as
-                    ' is, LedgerNo - 2. For example, LedgerNo 4 selects main ledger index 2. An
-                    ' out-of-range value throws, and the empty Catch leaves the later fields
-                    ' unloaded.
+                    ' is, LedgerNo - 2. For example, LedgerNo 4 selects main ledger index 2. A
+                    ' LedgNat that the code's list lacks (cash, 80, has no list) leaves it
+                    ' unselected; any other out-of-range value throws, and the empty Catch leaves
+                    ' the later fields unloaded.
                     CmbType.SelectedIndex = Val(.Cell(.ActiveCell.Row, 7).Text) - 1
-                    CmbSType.SelectedIndex = Val(.Cell(.ActiveCell.Row, 8).Text)
+                    If Val(.Cell(.ActiveCell.Row, 8).Text) < CmbSType.Items.Count Then CmbSType.SelectedIndex = Val(.Cell(.ActiveCell.Row, 8).Text)
                     CmbMainLedg.SelectedIndex = Val(.Cell(.ActiveCell.Row, 9).Text) - 2
                     TxtLastBal.Text = .Cell(.ActiveCell.Row, 10).Text
                     ' The discount box shows only for codes strictly between 110 and 111. Every

@@ -189,7 +189,7 @@ Public Class FrmsubledgerEng
                     Txtminbal.Text = Val(.Cell(.ActiveCell.Row, 6).Text)
 
                     CmbType.SelectedIndex = CInt(Val(.Cell(.ActiveCell.Row, 7).Text)) - 1
-                    CmbSType.SelectedIndex = CInt(Val(.Cell(.ActiveCell.Row, 8).Text))
+                    If Val(.Cell(.ActiveCell.Row, 8).Text) < CmbSType.Items.Count Then CmbSType.SelectedIndex = CInt(Val(.Cell(.ActiveCell.Row, 8).Text))
 
                     ' LedgerNo is stored as the combo index plus 2, so LedgerNo 2 to 5 maps back
                     ' to the four entries at index 0 to 3. Any other stored value throws here and

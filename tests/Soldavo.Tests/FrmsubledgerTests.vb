@@ -43,6 +43,20 @@ Public Class FrmsubledgerTests
     End Sub
 
     <Fact>
+    Public Sub Cash_with_no_sub_type_list_still_loads_its_own_balance()
+        Dim Main As MuliFormNep = TestApp.Start()
+        TestApp.Scalar("UPDATE subledgers SET LastFYBal = 5000 WHERE TitleNo = 80")
+        Main.mcSubLedg.PerformClick()
+        Application.DoEvents()
+        Dim Frm As Frmsubledger = TestApp.Forms.Frmsubledger
+        Frm.CmbMainLedg.SelectedIndex = 2
+        FormDriver.Raise(Frm.LabFilter, "OnClick", EventArgs.Empty)
+        FormDriver.Click_Cell(Frm.BimGrid, Row_Of(Frm.BimGrid, "110.01"), 3)
+        FormDriver.Click_Cell(Frm.BimGrid, Row_Of(Frm.BimGrid, "80"), 3)
+        Assert.Equal("5000", Frm.TxtLastBal.Text)
+    End Sub
+
+    <Fact>
     Public Sub A_code_already_in_use_is_refused()
         TestApp.Start().mcSubLedg.PerformClick()
         Application.DoEvents()
@@ -67,6 +81,7 @@ Public Class FrmsubledgerTests
         Assert.Equal("ह्रास खर्च", Frm.BimGrid.Cell(Row_Of(Frm.BimGrid, "150.09"), 3).Text)
 
         TestApp.Messages.Clear()
+        FormDriver.Click_Cell(Frm.BimGrid, Row_Of(Frm.BimGrid, "80"), 3)
         FormDriver.Click_Cell(Frm.BimGrid, Row_Of(Frm.BimGrid, "60.01"), 3)
         Assert.Empty(TestApp.Messages)
         Assert.Equal({"दायित्व समूह ४", "दायित्व खाता - ५"}, {Frm.CmbType.Text, Frm.CmbMainLedg.Text})
