@@ -337,7 +337,7 @@ Partial Public Class FrmNewLoan
             If reader2.Read() Then
                 Imgbyte = reader2(0)
                 Dim ms As New System.IO.MemoryStream(Imgbyte)
-                MemPhoto.Image = Image.FromStream(ms)
+                MemPhoto.Image = New Bitmap(Image.FromStream(ms))
                 ms.Close()
             End If
             reader2.Close()

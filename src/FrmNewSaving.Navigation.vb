@@ -353,12 +353,12 @@ Partial Public Class FrmNewSaving
                 signbyte = membreader.Item(1)
 
                 Dim ms As New System.IO.MemoryStream(photobyte)
-                MemPhoto.Image = System.Drawing.Image.FromStream(ms)
+                MemPhoto.Image = New Bitmap(System.Drawing.Image.FromStream(ms))
                 ms.Close()
 
 
                 ms = New System.IO.MemoryStream(signbyte)
-                MemSign.Image = System.Drawing.Image.FromStream(ms)
+                MemSign.Image = New Bitmap(System.Drawing.Image.FromStream(ms))
                 ms.Close()
 
             End If

@@ -516,7 +516,7 @@ Public Class FrmNewStaff
             If imgReader.Read Then
                 Photobyte = imgReader(0)
                 Dim BimStream As New MemoryStream(Photobyte)
-                MemPhoto.Image = Image.FromStream(BimStream)
+                MemPhoto.Image = New Bitmap(Image.FromStream(BimStream))
                 BimStream.Close()
             End If
 
