@@ -64,6 +64,7 @@ Public Class FrmNewStaff
     Public Sub Fnd_Memb_Detail()
         Try
             LstDetail.Items.Clear()
+            If BimConn.State = ConnectionState.Closed Then BimConn.Open()
 
             ' Val keeps only the leading number, so "12a" looks up 12 and empty text looks up 0.
             ' This runs on every keystroke through TextChanged.
@@ -217,6 +218,7 @@ Public Class FrmNewStaff
 
     Sub Get_Stf_Acc()
         ClrFields()
+        If BimConn.State = ConnectionState.Closed Then BimConn.Open()
         BimCmd = New MySqlCommand("SELECT IDNO, ShortName, ApntMiti, Post, SalaryScale, Allowance, PFAdd, PFCut, GradeNo, GradeRate, PANno, AccDate, StatCode, BrCode, InsAdd, InsCut, GrantAdd, GrantCut, NLKAdd, NLKCut, IncTax, InactDate, ApproveCode FROM infostaff s Where (MembIDNO = " & Val(TxtMembIDNo.Text) & ")", BimConn)
         Dim reader As MySqlDataReader = BimCmd.ExecuteReader()
         If reader.Read() = True Then

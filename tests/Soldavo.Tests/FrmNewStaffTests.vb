@@ -41,6 +41,18 @@ Public Class FrmNewStaffTests
     End Sub
 
     <Fact>
+    Public Sub After_a_failed_photo_download_the_next_member_is_still_found()
+        Dim Frm As FrmNewStaff = Open_Form()
+        TestApp.Scalar("INSERT INTO infomember (MembIDNO, MemName) VALUES (102, 'सीता थापा'); INSERT INTO infostaff (MembIDNO, IDNO, Post) VALUES (102, 4, 'सहायक');" &
+            "INSERT INTO infophoto (MembIDNO, SignIMG) VALUES (101, 'x')")
+        Find(Frm, "101")
+        FormDriver.Raise(Frm.MemPhoto, "OnClick", EventArgs.Empty)
+        Assert.Contains("यो सदस्यको फोटो अपलोड गरिएको छैन।", TestApp.Messages)
+        Find(Frm, "102")
+        Assert.Equal("gfdM सीता थापा|4|सहायक", Frm.LstDetail.Items(0) & "|" & Frm.TxtIDNO.Text & "|" & Frm.TxtPost.Text)
+    End Sub
+
+    <Fact>
     Public Sub An_unknown_member_cannot_be_given_a_staff_account()
         Dim Frm As FrmNewStaff = Open_Form()
         Find(Frm, "999")
