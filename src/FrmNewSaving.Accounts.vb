@@ -81,6 +81,7 @@ Partial Public Class FrmNewSaving
                 " From infodeposit, infomember" &
                 " Where (infomember.MembIDNO = infodeposit.MembIDNO) AND (infodeposit.AccGroup = " & Val(LstAccType.Text) & ")" & DBraFltCmd &
                 " Order By infodeposit.IDNO", BimConn)
+            If BimConn.State = ConnectionState.Closed Then BimConn.Open()
             Dim BimRead As MySqlDataReader = BimCmd.ExecuteReader()
             ' Data starts at grid row 4, below the report header. Column 1 shows r - 3, so the
             ' first account is numbered 1.
@@ -194,6 +195,7 @@ Partial Public Class FrmNewSaving
                                   "AccDate, BrCode, " &
                                   "ApproveCode From infodeposit Where" & QueryStr &
                                   " (IDNO = " & Val(TxtIDNO.Text) & ") And (AccGroup = " & Val(LstAccType.Text) & ")", BimConn)
+        If BimConn.State = ConnectionState.Closed Then BimConn.Open()
         Dim BimRead As MySqlDataReader = BimCmd.ExecuteReader()
         If BimRead.Read() Then
             TxtMembIDNo.Text = BimRead(0).ToString
@@ -237,6 +239,7 @@ Partial Public Class FrmNewSaving
         BimRead.Close()
     End Sub
     Public Sub Get_By_MIDNO()
+        If BimConn.State = ConnectionState.Closed Then BimConn.Open()
         BimCmd = New MySqlCommand("Select IDNO, Gname, GRelation, " &
                                   "NomiName, NomiRelation, IntRate, " &
                                   "AccountNat, minbal, ComitRs, ReturnDate, " &

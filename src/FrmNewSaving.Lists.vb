@@ -70,6 +70,7 @@ Partial Public Class FrmNewSaving
         Try
             Call ClrFields()
             LstDetail.Items.Clear()
+            If BimConn.State = ConnectionState.Closed Then BimConn.Open()
             Dim foundCmd As New MySqlCommand("Select MemName, MemFather, MemVDCMP, MemWardNo, MemTole, MemMobile, BrCode From infomember Where MembIDNO = @MembIDNO", BimConn)
             foundCmd.Parameters.AddWithValue("@MembIDNO", Val(TxtMembIDNo.Text))
             Using foundRder As MySqlDataReader = foundCmd.ExecuteReader

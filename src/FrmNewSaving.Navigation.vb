@@ -378,8 +378,9 @@ Partial Public Class FrmNewSaving
             End If
 
         Catch ex As Exception
-            ' The connection is closed on any error. Dep_Ac_Delete and Dwnlod_Image reopen it, but
-            ' Find_MaxAC and Ato_AC do not check its state.
+            ' The connection is closed on any error. The member, account and list lookups,
+            ' Dep_Ac_Delete and Dwnlod_Image reopen it, but Find_MaxAC and Ato_AC do not check its
+            ' state.
             BimConn.Close()
             MsgBox("यो सदस्यको फोटो वा साइन अपलोड गरिएको छैन।")
         End Try

@@ -529,8 +529,8 @@ Public Class FrmNewStaff
                 anImage.Save(Application.StartupPath & PhotoDir & "Pict_" & Val(TxtMembIDNo.Text) & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
             End If
         Catch ex As Exception
-            ' The connection is closed on any failure. This method and UpdSavRecord reopen it when
-            ' they find it closed.
+            ' The connection is closed on any failure. This method, UpdSavRecord and the member and
+            ' staff lookups reopen it when they find it closed.
             BimConn.Close()
             MsgBox("यो सदस्यको फोटो अपलोड गरिएको छैन।")
         End Try

@@ -39,6 +39,19 @@ Public Class FrmNewSavingTests
     End Sub
 
     <Fact>
+    Public Sub After_a_failed_photo_download_the_member_is_still_found_and_given_an_account()
+        Dim Frm = Open_Saving()
+        TestApp.Scalar("INSERT INTO infophoto (MembIDNO, SignIMG) VALUES (7, 'x')")
+        Frm.TxtMembIDNo.Text = "7"
+        FormDriver.Raise(Frm.MemPhoto, "OnClick", EventArgs.Empty)
+        Assert.Contains("यो सदस्यको फोटो वा साइन अपलोड गरिएको छैन।", TestApp.Messages)
+        Frm.TxtMembIDNo.Text = ""
+        Add_Account(Frm)
+        Assert.Contains("राम थापा", Frm.LstDetail.Items(0).ToString)
+        Assert.Equal(1L, CLng(TestApp.Scalar("SELECT COUNT(*) FROM infodeposit WHERE MembIDNO = 7")))
+    End Sub
+
+    <Fact>
     Public Sub Signed_in_with_English_the_twin_form_adds_an_account()
         Dim Main = TestApp.Start()
         Assert.True(Main.Sign_In("admin", "admin", True))
