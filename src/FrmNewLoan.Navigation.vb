@@ -278,6 +278,7 @@ Partial Public Class FrmNewLoan
     End Sub
 
     Sub Ato_AC()
+        If BimConn.State = ConnectionState.Closed Then BimConn.Open()
         ' Only the first matching deposit account is used. When there is no match, the number box
         ' is cleared.
         Dim SqlCmmd4 As String = "SELECT IDNO FROM infodeposit where accgroup = " & Val(TxtNomGrp.Text) & " and membidno = " & Val(TxtNomMID.Text)

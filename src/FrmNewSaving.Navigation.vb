@@ -259,6 +259,7 @@ Partial Public Class FrmNewSaving
     ''' Only the first matching row is used. With no match, the nominee account box is emptied.
     ''' </summary>
     Sub Ato_AC()
+        If BimConn.State = ConnectionState.Closed Then BimConn.Open()
         Dim autoacsql As String = "SELECT IDNO FROM infodeposit where accgroup = " & Val(TxtNomGrp.Text) & " and membidno = " & Val(TxtNomMID.Text)
         Dim autoaccommand As MySqlCommand = New MySqlCommand(autoacsql, BimConn)
         Dim autoacid As MySqlDataReader
@@ -378,9 +379,8 @@ Partial Public Class FrmNewSaving
             End If
 
         Catch ex As Exception
-            ' The connection is closed on any error. The member, account and list lookups,
-            ' Dep_Ac_Delete and Dwnlod_Image reopen it, but Find_MaxAC and Ato_AC do not check its
-            ' state.
+            ' The connection is closed on any error. The member, account, nominee and list lookups,
+            ' Dep_Ac_Delete and Dwnlod_Image reopen it; Find_MaxAC runs after the account lookup.
             BimConn.Close()
             MsgBox("यो सदस्यको फोटो वा साइन अपलोड गरिएको छैन।")
         End Try

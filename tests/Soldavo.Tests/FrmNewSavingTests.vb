@@ -41,14 +41,16 @@ Public Class FrmNewSavingTests
     <Fact>
     Public Sub After_a_failed_photo_download_the_member_is_still_found_and_given_an_account()
         Dim Frm = Open_Saving()
-        TestApp.Scalar("INSERT INTO infophoto (MembIDNO, SignIMG) VALUES (7, 'x')")
+        TestApp.Scalar("INSERT INTO infophoto (MembIDNO, SignIMG) VALUES (7, 'x'); INSERT INTO infodeposit (MembIDNO, AccGroup, IDNO) VALUES (7, 30.02, 5)")
         Frm.TxtMembIDNo.Text = "7"
         FormDriver.Raise(Frm.MemPhoto, "OnClick", EventArgs.Empty)
         Assert.Contains("यो सदस्यको फोटो वा साइन अपलोड गरिएको छैन।", TestApp.Messages)
+        Frm.CmbNomini.SelectedIndex = 1
+        Assert.Equal("5", Frm.TxtNomID.Text)
         Frm.TxtMembIDNo.Text = ""
         Add_Account(Frm)
         Assert.Contains("राम थापा", Frm.LstDetail.Items(0).ToString)
-        Assert.Equal(1L, CLng(TestApp.Scalar("SELECT COUNT(*) FROM infodeposit WHERE MembIDNO = 7")))
+        Assert.Equal(1L, CLng(TestApp.Scalar("SELECT COUNT(*) FROM infodeposit WHERE MembIDNO = 7 AND AccGroup = 30.01")))
     End Sub
 
     <Fact>
